@@ -1,0 +1,3 @@
+Public Class popupProgress
+
+End Class
