@@ -11,6 +11,12 @@ namespace SBXPCLib
     [ComImport, Guid("6C1D3CFC-712A-41B4-A53F-CC10F6412791"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface _DSBXPC
     {
+        [DispId(1)]
+        int CommPort { get; set; }
+        [DispId(2)]
+        int Baudrate { get; set; }
+        [DispId(3)]
+        bool ReadMark { get; set; }
         [DispId(4)]
         bool SetMachineType(string lpszMachineType);
         [DispId(5)]
@@ -243,10 +249,45 @@ namespace SBXPCLib
         [DispId(0x57)]
         bool SetDeviceTime1(int dwMachineNumber, int dwYear, int dwMonth, int dwDay, int dwHour, int dwMinute, int dwSecond);
         /// <summary>
+        /// The _EXT members' DispIds are not known, so none is given here.
+        /// </summary>
+        bool Open_EXT(int dwMachineNumber, int dwCommMode, int dwPassWord, int lParam1, int lParam2);
+        void Close_EXT();
+        int SearchSerialBaudrate_EXT(int dwPortNumber, int dwMachineNumber, int dwPassWord);
+        int ReadAllUserID_EXT();
+        int GetAllUserID_EXT(ref int pAllIDInfo);
+        bool GetUserInfo_EXT(int dwUserID, int dwInfo, ref int pData);
+        bool SetUserInfo_EXT(int dwUserID, int dwInfo, ref int pData);
+        bool GetLogCount_EXT(int dwLogType, ref int dwCount, ref int dwReadPos);
+        int GetSuperLog_EXT(int dwStartPos, int dwCount, int dwMarkReadPos, ref int pData);
+        int GetGeneralLog_EXT(int dwStartPos, int dwCount, int dwMarkReadPos, ref int pData);
+        bool GetDeviceStatus_EXT(int dwStatus, ref int pData);
+        bool GetDeviceInfo_EXT(int dwInfo, ref int pData);
+        bool SetDeviceInfo_EXT(int dwInfo, ref int pData);
+        int GetPhotoList_EXT(int dwStartPos, int dwCount, ref int pData);
+        int GetDataFile_EXT(int dwfiletype, string pfilename, ref int pData, int nSize);
+        bool SetDataFile_EXT(int dwfiletype, string pfilename, ref int pData, int nSize);
+        bool EnableDevice_EXT(int bEnable);
+        bool PowerControl_EXT(int dwPowerAction);
+        bool EmptyData_EXT(int dwDataKind);
+        bool UpgradeFirmware_EXT(ref int pData, int nSize);
+        int GetLastError_EXT();
+        bool StartEventCapture_EXT(int srcIP);
+        void StopEventCapture_EXT();
+        /// <summary>
         /// DispId -552 is the standard DISPID_ABOUTBOX that ActiveX controls use for their About
         /// dialog, so it must stay negative and fixed.
         /// </summary>
         [DispId(-552)]
         void AboutBox();
+    }
+
+    /// <summary>
+    /// Coclass interface: it carries the default interface's GUID, and `new SBXPC()` creates
+    /// SBXPCClass.
+    /// </summary>
+    [ComImport, Guid("6C1D3CFC-712A-41B4-A53F-CC10F6412791"), CoClass(typeof(SBXPCClass))]
+    public interface SBXPC : _DSBXPC, _DSBXPCEvents_Event
+    {
     }
 }

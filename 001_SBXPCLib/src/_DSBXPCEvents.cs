@@ -27,4 +27,13 @@ namespace SBXPCLib {
     /// </summary>
     [ComVisible(false)]
     public delegate void _DSBXPCEvents_OnReceiveEventXMLEventHandler([MarshalAs(UnmanagedType.BStr)] string lpszEventXML);
+    
+    /// <summary>
+    /// Event interface of the SBXPC coclass. It stays empty: the event provider offers its
+    /// add_/remove_ methods as plain methods, which C# does not take as event accessors.
+    /// </summary>
+    [ComEventInterface(typeof(_DSBXPCEvents), typeof(_DSBXPCEvents_EventProvider))]
+    [ComVisible(false)]
+    public interface _DSBXPCEvents_Event {
+    }
 }

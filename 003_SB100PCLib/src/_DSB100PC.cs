@@ -438,4 +438,15 @@ namespace SB100PCLib
 		[DispId(-552)]
 		void AboutBox();
 	}
+
+	/// <summary>
+	/// Coclass interface: it carries the default interface's GUID, and `new SB100PC()` creates
+	/// SB100PCClass.
+	/// </summary>
+	[ComImport]
+	[Guid("746FB421-B7D9-4EB8-9737-EEC7FFB74136")]
+	[CoClass(typeof(SB100PCClass))]
+	public interface SB100PC : _DSB100PC, _DSB100PCEvents_Event
+	{
+	}
 }

@@ -180,7 +180,7 @@ Public Class CachedA_CALL002Thai
     ''' Returns a fresh instance on every call.
     ''' </summary>
     Public Overridable Function CreateReport() As ReportDocument Implements ICachedReport.CreateReport
-        Dim rpt As A_CALL001Thai = New A_CALL001Thai()
+        Dim rpt As A_CALL002Thai = New A_CALL002Thai()
 
         ' Handing over this component's Site places the report in the same container. Site is
         ' Nothing when the component has not been sited.

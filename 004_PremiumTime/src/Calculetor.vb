@@ -16,7 +16,7 @@ Module Calculetor
         If StratTime > _BOT1 Then
             CountOT1 = CountOT1 + 1
             If StratTime < _BOT2 Then
-                OT1 = OT1 + DateDiff(DateInterval.Minute, StratTime, _BOT2)
+                OT1 = OT1 + DateDiff(DateInterval.Minute, CDate(StratTime), _BOT2)
             End If
         End If
     End Sub
@@ -39,7 +39,7 @@ Module Calculetor
                 End If
                 OT2 = OT2 + DateDiff(DateInterval.Minute, _AOT1.AddHours(plusdate), _AOT2)
             Else
-                OT2 = OT2 + DateDiff(DateInterval.Minute, _AOT1, TimeEnd)
+                OT2 = OT2 + DateDiff(DateInterval.Minute, _AOT1, CDate(TimeEnd))
             End If
         End If
     End Sub

@@ -318,13 +318,13 @@ xx:
                 Select Case f
                     Case 0
                         Try
-                            Return FormatDateTime(Convert.ToDateTime(ds.Tables(0).Rows(0).Item("CHECKTIME")), DateFormat.ShortTime).ToString()
+                            Return FormatDateTime(Convert.ToDateTime(ds.Tables(0).Rows(0).Item("CHECKTIME")), VB.DateFormat.ShortTime).ToString()
                         Catch ex As Exception
                             Return "-----"
                         End Try
                     Case 1
                         Try
-                            Return FormatDateTime(Convert.ToDateTime(ds.Tables(0).Rows(ds.Tables(0).Rows.Count - 1).Item("CHECKTIME")), DateFormat.ShortTime).ToString()
+                            Return FormatDateTime(Convert.ToDateTime(ds.Tables(0).Rows(ds.Tables(0).Rows.Count - 1).Item("CHECKTIME")), VB.DateFormat.ShortTime).ToString()
                         Catch ex As Exception
                             Return "-----"
                         End Try

@@ -817,4 +817,5 @@ Partial Class MDIParentmain
         Me.PerformLayout()
 
     End Sub
+    Private components As System.ComponentModel.IContainer
 End Class

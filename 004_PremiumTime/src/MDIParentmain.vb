@@ -135,4 +135,12 @@ Partial Public Class MDIParentmain
             .ExpandAll()
         End With
     End Sub
+
+    ''' <summary>
+    ''' Reconnects on the saved database link and rebuilds the tree from it.
+    ''' </summary>
+    Public Sub CallMenu()
+        ConnectDBsql(DBConn)
+        MENUTreeview()
+    End Sub
 End Class

@@ -10,7 +10,6 @@ Imports Riss.Devices
 Partial Public Class frm_realtime
     Inherits System.Windows.Forms.Form
 
-    Private Property Connection As Riss.Devices.DeviceConnection
 
     ''' <summary>
     ''' Parses the 2808-char hex form made by GetFingerprintString back into bytes. Input shorter

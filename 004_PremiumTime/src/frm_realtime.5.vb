@@ -5,7 +5,6 @@ Imports Riss.Devices
 Partial Public Class frm_realtime
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents Connection As Riss.Devices.DeviceConnection
 
 #Region " Upload User "
     ''' <summary>

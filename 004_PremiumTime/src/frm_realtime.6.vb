@@ -18,7 +18,7 @@ Partial Public Class frm_realtime
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         ' Models whose name ends in "U" use deviceConnectionG2 and deviceG2. All other models open
         ' a connection through OpenDevice and use Connection and CurrentDevice.
-        If Right(DMODEL, 1) = "U" Then
+        If Strings.Right(DMODEL, 1) = "U" Then
             Dim extraProperty As New Object
             Dim extraData As New Object
             Dim Result As Boolean
@@ -425,7 +425,7 @@ Partial Public Class frm_realtime
     End Sub
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
-        If Right(DMODEL, 1) = "U" Then
+        If Strings.Right(DMODEL, 1) = "U" Then
             Try
                 For Each index In CheckedListBox1.CheckedIndices
                     ' Each checked item is handled in its own Try. An error shows a message box

@@ -155,7 +155,7 @@ Partial Public Class frm_realtime
     Private newThread As Thread
     Dim Rset As Boolean
     Dim zmd As New Zkmodule
-    Private _int As Integer, _obj As New Object(), _connection As New Object
+    Private _int As Integer, _obj As New Object(), _connection As Object
     Dim extraProperty As New Object()
     Dim extraData As New Object()
     ''' <summary>

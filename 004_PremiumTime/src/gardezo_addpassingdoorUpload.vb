@@ -120,6 +120,15 @@ Public Class gardezo_addpassingdoorUpload
 
     End Sub
 
+    ''' <summary>
+    ''' Ticks the check box column col on every row of g.
+    ''' </summary>
+    Private Sub GridCheckTrue(ByVal g As DataGridView, ByVal col As Integer)
+        For Each r As DataGridViewRow In g.Rows
+            r.Cells(col).Value = True
+        Next
+    End Sub
+
     Private Sub SetPanelvisible(ByVal text As Boolean, ByVal obj As Panel)
         Try
 

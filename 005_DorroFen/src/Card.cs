@@ -1220,6 +1220,307 @@ namespace DorroFen
             return false;
         }
 
+        // Like OpenDevice, the members below do nothing on this class and say so: false, an
+        // empty list or Status, or DateTime.MinValue.
+        public override Status GetStatus()
+        {
+            return new Status();
+        }
+
+        public override Status GetStatusO()
+        {
+            return new Status();
+        }
+
+        public override System.Collections.Generic.List<Record> GetNewlyRecords()
+        {
+            return new System.Collections.Generic.List<Record>();
+        }
+
+        public override bool GetGeneralLogDataO(Record record)
+        {
+            return false;
+        }
+
+        public override bool GetAllGLogDataO(Record record)
+        {
+            return false;
+        }
+
+        public override System.Collections.Generic.List<Record> GetAllRecords()
+        {
+            return new System.Collections.Generic.List<Record>();
+        }
+
+        public override System.Collections.Generic.List<SuperRecord> GetNewlySuperRecords()
+        {
+            return new System.Collections.Generic.List<SuperRecord>();
+        }
+
+        public override bool ReadGeneralLogData()
+        {
+            return false;
+        }
+
+        public override bool ReadAllGLogData()
+        {
+            return false;
+        }
+
+        public override bool ReadSuperLogData()
+        {
+            return false;
+        }
+
+        public override bool ReadAllSLogData()
+        {
+            return false;
+        }
+
+        public override System.Collections.Generic.List<SuperRecord> GetAllSuperRecords()
+        {
+            return new System.Collections.Generic.List<SuperRecord>();
+        }
+
+        public override bool GetEnroll(Enroll enroll)
+        {
+            return false;
+        }
+
+        public override bool GetEnrollO(Enroll enroll)
+        {
+            return false;
+        }
+
+        public override bool SetEnroll(Enroll enroll)
+        {
+            return false;
+        }
+
+        public override bool SetEnrollO(Enroll enroll)
+        {
+            return false;
+        }
+
+        public override bool DelEnroll(Enroll enroll, bool isOpened)
+        {
+            return false;
+        }
+
+        public override System.Collections.Generic.List<Enroll> GetAllEnroll()
+        {
+            return new System.Collections.Generic.List<Enroll>();
+        }
+
+        public override System.Collections.Generic.List<Enroll> GetAllEnrollO()
+        {
+            return new System.Collections.Generic.List<Enroll>();
+        }
+
+        public override bool EmptyAllEnroll()
+        {
+            return false;
+        }
+
+        public override bool GetUserName(Enroll enroll, bool isOpened)
+        {
+            return false;
+        }
+
+        public override bool SetUserName(Enroll enroll)
+        {
+            return false;
+        }
+
+        public override bool GetUserLongName(Enroll enroll, bool isOpened)
+        {
+            return false;
+        }
+
+        public override bool SetUserLongName(Enroll enroll, bool isOpened)
+        {
+            return false;
+        }
+
+        public override bool SetUserNameO(Enroll enroll)
+        {
+            return false;
+        }
+
+        public override bool EmptyAllRecords()
+        {
+            return false;
+        }
+
+        public override bool EmptyAllSuperRecords()
+        {
+            return false;
+        }
+
+        public override bool CloseDevice()
+        {
+            return false;
+        }
+
+        public override DateTime GetDateTime()
+        {
+            return DateTime.MinValue;
+        }
+
+        public override bool SetDateTime(bool isOpened)
+        {
+            return false;
+        }
+
+        public override bool Shutdown()
+        {
+            return false;
+        }
+
+        public override bool ClearKeeperData()
+        {
+            return false;
+        }
+
+        public override bool ModifyPrivilege(Enroll enroll)
+        {
+            return false;
+        }
+
+        public override bool ModifyPrivilegeO(Enroll enroll)
+        {
+            return false;
+        }
+
+        public override bool SetPassTime(System.Collections.Generic.List<TimeSpan> times)
+        {
+            return false;
+        }
+
+        public override bool GetPassTime(System.Collections.Generic.List<TimeSpan> times)
+        {
+            return false;
+        }
+
+        public override bool SetGroupTime(byte[] bytes)
+        {
+            return false;
+        }
+
+        public override bool GetGroupTime(ref byte[] bytes)
+        {
+            return false;
+        }
+
+        public override bool SetTimeZone(byte[] bytes)
+        {
+            return false;
+        }
+
+        public override bool GetTimeZone(ref byte[] bytes)
+        {
+            return false;
+        }
+
+        public override bool SetLockGroup(int[] data)
+        {
+            return false;
+        }
+
+        public override bool GetLockGroup(ref int[] data)
+        {
+            return false;
+        }
+
+        public override bool SetBellTime(byte[] bytes, int bellRepeatTimes, bool isOpened)
+        {
+            return false;
+        }
+
+        public override bool GetBellTime(ref byte[] bytes, ref int bellRepeatTimes, bool isOpened)
+        {
+            return false;
+        }
+
+        public override bool SetDoorKey(AccessControlSettings settings)
+        {
+            return false;
+        }
+
+        public override bool GetDoorKey(AccessControlSettings settings)
+        {
+            return false;
+        }
+
+        public override bool SetUserCtrl(Enroll enroll, bool isOpened)
+        {
+            return false;
+        }
+
+        public override bool GetUserCtrl(Enroll enroll)
+        {
+            return false;
+        }
+
+        public override bool SetUserBirthday(Enroll enroll, DateTime birthday, int flag, bool isOpened)
+        {
+            return false;
+        }
+
+        public override bool GetMonitoringRecord(Record record)
+        {
+            return false;
+        }
+
+        public override bool OpenCommunication()
+        {
+            return false;
+        }
+
+        public override bool GetDoorStatus(ref int value)
+        {
+            return false;
+        }
+
+        public override bool SetDoorStatus(int value, bool isOpened)
+        {
+            return false;
+        }
+
+        public override bool GetProductCode(ref string code, bool isOpened)
+        {
+            return false;
+        }
+
+        public override bool GetDeviceText(ref string name, bool isOpened)
+        {
+            return false;
+        }
+
+        public override bool SetDeviceText(string name, bool isOpened)
+        {
+            return false;
+        }
+
+        public override bool GetDeviceInfo(int info, ref byte[] data, bool isOpened)
+        {
+            return false;
+        }
+
+        public override bool SetDeviceInfo(int info, byte[] data, bool isOpened)
+        {
+            return false;
+        }
+
+        public override bool SetDeviceDisplay(int GBK, bool isOpened)
+        {
+            return false;
+        }
+
+        public override void CloseCommunication()
+        {
+        }
+
         #endregion
     }
 }

@@ -1,0 +1,3 @@
+Public Class Gardezo_EmployeetoDept
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,4 @@
+Public Class Gardezo_addVocation
+    Inherits System.Windows.Forms.Form
+    Public sUSERID As String
+End Class

@@ -1,0 +1,3 @@
+Public Class Gardezo_authen
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Gardezo_camera
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Gardezo_method
+    Inherits System.Windows.Forms.Form
+End Class

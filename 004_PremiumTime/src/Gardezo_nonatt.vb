@@ -1,0 +1,3 @@
+Public Class Gardezo_nonatt
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class gardezo_TimeZone
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class gardezo_addpassingdoor
+    Inherits gardezo_TimeZone
+End Class

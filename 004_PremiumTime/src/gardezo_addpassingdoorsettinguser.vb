@@ -1,0 +1,3 @@
+Public Class gardezo_addpassingdoorsettinguser
+    Inherits System.Windows.Forms.Form
+End Class

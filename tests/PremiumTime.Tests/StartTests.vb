@@ -1,0 +1,27 @@
+Imports PremiumTime
+
+Public Class StartTests
+    <Fact>
+    Public Sub MainWindowLoadsWithTreeAndCaptions()
+        TestDb.NewDatabase()
+        Dim f As New MDIParentmain
+        f.Show()
+        Application.DoEvents()
+        Assert.Equal(4, f.TreeView1.Nodes.Count)
+        Assert.Equal(mdtext.m14, f.TreeView1.Nodes(0).Nodes("C1").Text)
+        Assert.NotEqual("", mdtext.m14)
+        Assert.Contains("V 1.3.7", f.Text)
+        Assert.Equal(ConnectionState.Open, clsConn.DBConn.State)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub TerminalModelRules()
+        Assert.True(Module1.IsZd101("ZD2F2V03"))
+        Assert.False(Module1.IsZd101("ZD2F2V02"))
+        Assert.False(Module1.IsZd101("ZD2F2"))
+        Assert.True(Module1.IsZd100("SB2880"))
+        Assert.False(Module1.IsZd100("ZDC30"))
+        Assert.True(Module1.IsZD3000("ZDC30"))
+    End Sub
+End Class
