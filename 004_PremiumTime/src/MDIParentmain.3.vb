@@ -278,7 +278,7 @@ Partial Public Class MDIParentmain
     End Sub
 
 
-    Private Sub OptionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem.Click
+    Private Sub OptionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem.Click, ToolStripButton6.Click
         Try
             Dim f1 As New Gardezo_authen
             f1.ShowDialog()
@@ -586,6 +586,7 @@ Partial Public Class MDIParentmain
 
 
     Private Sub btsetTimezone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btsetTimezone.Click
+        ToolStripButton10_Click(sender, e)
     End Sub
 
     Private Sub btexitnow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btexitnow.Click

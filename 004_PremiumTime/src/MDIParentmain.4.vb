@@ -28,7 +28,7 @@ Partial Public Class MDIParentmain
     Dim sPic_ As String
 #End Region
 
-    Private Sub btdeletdData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btdeletdData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btdeletData.Click
         Try
             If MsgBox(mdtext.m198, vbOKCancel, "") = vbOK Then
 
@@ -482,7 +482,7 @@ Partial Public Class MDIParentmain
     ''' Starts autodownload.exe from the program folder without waiting for it; a missing file
     ''' raises an exception that is swallowed.
     ''' </summary>
-    Private Sub AutoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAutoDownload.Click
+    Private Sub AutoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAutoDownload.Click, Settingsystem.Click
         Try
             Dim pro1 As Process
             Dim psi As ProcessStartInfo

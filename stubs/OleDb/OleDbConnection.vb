@@ -21,6 +21,12 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
+        Public ReadOnly Property DataSource As String
+            Get
+                Return DataSourceFile(_connectionString)
+            End Get
+        End Property
+
         Public ReadOnly Property State As ConnectionState
             Get
                 Return Sqlite.State
@@ -29,7 +35,7 @@ Namespace Global.System.Data.OleDb
 
         Public Sub Open()
             If Sqlite.State = ConnectionState.Open Then Throw New InvalidOperationException("The connection is already open.")
-            Dim file As String = DataSource(_connectionString)
+            Dim file As String = DataSourceFile(_connectionString)
             If Not IO.File.Exists(file) Then CreateDatabase(file)
             Sqlite.ConnectionString = SqliteString(file)
             Sqlite.Open()
@@ -46,7 +52,7 @@ Namespace Global.System.Data.OleDb
 
         ' The file of "Provider=...;Data Source=<path>;..." (or of a bare path): |DataDirectory| is
         ' the program's folder, and a backslash separates folders as on Windows.
-        Friend Shared Function DataSource(connectionString As String) As String
+        Friend Shared Function DataSourceFile(connectionString As String) As String
             Dim path As String = If(connectionString.Contains("="), "", connectionString)
             For Each part As String In connectionString.Split(";"c)
                 Dim pair() As String = part.Split(New Char() {"="c}, 2)

@@ -20,3 +20,42 @@ Public Module TestDb
         Return FunctionMain.GetData(sql).Rows(0)(0)
     End Function
 End Module
+
+''' <summary>
+''' Answers the modal windows a handler opens (message boxes, dialogs), so no test waits on a user:
+''' each modal form that shows while the handler runs is handed to answer, once.
+''' </summary>
+Public Class DialogAnswer
+    Implements IDisposable
+    Private WithEvents Tick As New Timer With {.Interval = 50}
+    Private ReadOnly seen As New HashSet(Of Form)
+    Private ReadOnly answer As Action(Of Form)
+    Public ReadOnly Texts As New List(Of String)
+
+    Public Sub New(ByVal answer As Action(Of Form))
+        Me.answer = answer
+        Tick.Start()
+    End Sub
+
+    ''' <summary>Closes every modal window with the given result (Yes/OK answers a question).</summary>
+    Public Shared Function Always(ByVal result As DialogResult) As DialogAnswer
+        Return New DialogAnswer(Sub(f)
+                                    f.DialogResult = result
+                                    f.Close()
+                                End Sub)
+    End Function
+
+    Private Sub Tick_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Tick.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal AndAlso f.Visible AndAlso seen.Add(f) Then
+                Dim msg = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Texts.Add(f.Text & " " & If(msg IsNot Nothing, msg.GetValue(f), String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text))))
+                answer(f)
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Tick.Stop()
+    End Sub
+End Class
