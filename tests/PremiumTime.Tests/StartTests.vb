@@ -16,6 +16,23 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub TrayRestoresAndCloseAsks()
+        TestDb.NewDatabase()
+        Dim f As New MDIParentmain
+        f.Show()
+        f.Visible = False
+        TestDb.CallPrivate(f, "NotifyIcon2_MouseDown", f.NotifyIcon2, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Assert.True(f.Visible)
+        Assert.Equal(FormWindowState.Normal, f.WindowState)
+        Using d = DialogAnswer.Always(DialogResult.No)
+            f.Close()
+            Assert.Contains(d.Texts, Function(t) t.Contains("Close software?"))
+        End Using
+        Assert.True(f.Visible)
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub TerminalModelRules()
         Assert.True(Module1.IsZd101("ZD2F2V03"))
         Assert.False(Module1.IsZd101("ZD2F2V02"))

@@ -16,6 +16,16 @@ Public Module TestDb
         Return dir
     End Function
 
+    ''' <summary>Calls a form's private handler or helper by name, as the event it handles would.</summary>
+    Public Function CallPrivate(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Dim m = target.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+        Try
+            Return m.Invoke(target, args)
+        Catch ex As Reflection.TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Function
+
     Public Function Scalar(ByVal sql As String) As Object
         Return FunctionMain.GetData(sql).Rows(0)(0)
     End Function
