@@ -160,4 +160,90 @@ falsevalue:
         End If
         Return result
     End Function
+
+    ''' <summary>
+    ''' Makes a Menusubview row the terminal in use: the D* settings above take its number, address,
+    ''' port and model. MCon 2 (URL) is InitDevice's type 3.
+    ''' </summary>
+    Public Sub SelectTerminal(ByVal row As DataRow)
+        DMODEL = row("MPicture").ToString
+        DDN = CInt(Val(row("Mnum").ToString))
+        DIP = row("MIPaddress").ToString
+        DPW = 0
+        DPORT = CInt(Val(row("MPort").ToString))
+        DBROUDRAT = 115200
+        DSERIALPORT = 0
+        DCONNECTTYPE = CInt(Val(row("MCon").ToString))
+        If DCONNECTTYPE = 2 Then DCONNECTTYPE = 3
+    End Sub
+
+    ''' <summary>
+    ''' Runs job on each terminal of Menusubview in turn and gives back "name : result" lines; the
+    ''' terminal in use before is put back afterwards.
+    ''' </summary>
+    Public Function ForEachTerminal(ByVal job As Func(Of String)) As List(Of String)
+        Dim keep() As Object = {DMODEL, DDN, DIP, DPW, DPORT, DBROUDRAT, DSERIALPORT, DCONNECTTYPE}
+        Dim lines As New List(Of String)
+        Try
+            For Each row As DataRow In FunctionMain.GetData("SELECT * FROM Menusubview ORDER BY Mnum").Rows
+                SelectTerminal(row)
+                lines.Add(row("MNameMachine").ToString & " : " & job())
+            Next
+        Catch ex As Exception
+            FunctionMain.ErrorLog(ex.ToString)
+        End Try
+        DMODEL = keep(0) : DDN = keep(1) : DIP = keep(2) : DPW = keep(3)
+        DPORT = keep(4) : DBROUDRAT = keep(5) : DSERIALPORT = keep(6) : DCONNECTTYPE = keep(7)
+        Return lines
+    End Function
+
+    ''' <summary>
+    ''' Reads the attendance logs of the terminal in use and stores each punch through
+    ''' Zkmodule.INserUserINFO (a new badge gets its USERINFO row, the punch goes to CHECKINOUT with
+    ''' SN "S"). Returns how many were stored, or -1 when the terminal does not answer.
+    ''' </summary>
+    Public Function DownloadLogs() As Integer
+        Dim dev As Device = Nothing
+        InitDevice(dev, String.Empty)
+        Dim conn As DeviceConnection = DeviceConnection.CreateConnection(dev)
+        If conn.Open() <> 0 Then Return -1
+        Dim stored As Integer = 0
+        Try
+            Dim logs As Object = Nothing
+            If conn.GetProperty(DeviceProperty.AttRecords, Nothing, dev, logs) Then
+                Dim zmd As New Zkmodule
+                For Each r As Record In CType(logs, List(Of Record))
+                    If zmd.INserUserINFO(CStr(r.DIN), CStr(r.Verify), CStr(DDN), r.Clock, "") Then stored += 1
+                Next
+            End If
+        Finally
+            conn.Close()
+        End Try
+        Return stored
+    End Function
+
+    ''' <summary>
+    ''' Downloads the logs of the terminal in use; gives the count stored, or the failure text.
+    ''' </summary>
+    Public Function LogsStored() As String
+        Dim n As Integer = DownloadLogs()
+        Return If(n < 0, txtNonSuccess, n & " " & m331)
+    End Function
+
+    ''' <summary>
+    ''' Sets the clock of the terminal in use to the PC's time (the G8 model C806 through RIMSDAPI).
+    ''' </summary>
+    Public Function SetTerminalTime() As Boolean
+        If DMODEL = "C806" Then
+            Return callGseries8.OpenCommPort(DDN, DBROUDRAT, DSERIALPORT, DIP, DPORT, DPW, 0) AndAlso callGseries8.SetDeviceTime(DDN)
+        End If
+        Dim dev As Device = Nothing
+        InitDevice(dev, String.Empty)
+        Dim conn As DeviceConnection = DeviceConnection.CreateConnection(dev)
+        If conn.Open() <> 0 Then Return False
+        Dim none As Object = Nothing
+        Dim ok As Boolean = conn.SetProperty(DeviceProperty.RTC_TIME, New Object(), dev, none)
+        conn.Close()
+        Return ok
+    End Function
 End Module

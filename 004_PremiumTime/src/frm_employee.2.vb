@@ -47,7 +47,7 @@ Partial Public Class frm_employee
         End Try
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim i As Integer
         Dim UserIDSec As String
         Dim CNCMD As OleDb.OleDbCommand
@@ -166,7 +166,7 @@ Partial Public Class frm_employee
     ''' selection and loads details, so the last matching row stays selected. An empty cell in the
     ''' searched column throws and ends the search.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Try
 
             Dim DataGR As DataGridViewRow

@@ -116,7 +116,7 @@ Partial Public Class frm_employee
 
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click, btedit.Click
         Try
             EDitEnable("EDIT")
             ' Edit mode keeps the machine ID locked because it is the key matched against column 0
@@ -130,7 +130,7 @@ Partial Public Class frm_employee
 
     End Sub
 
-    Private Sub ลบพนกงานToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ลบพนกงานToolStripMenuItem.Click
+    Private Sub ลบพนกงานToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ลบพนกงานToolStripMenuItem.Click, btdelete.Click
         Try
             EDitEnable("DELETE")
             Try
@@ -254,6 +254,7 @@ Partial Public Class frm_employee
         Try
             Dim frm_employ As New Gardezo_ImportOld
             frm_employ.ShowDialog()
+            SearchEmployee(TreeView1.SelectedNode.Name)
 
         Catch ex As Exception
 
@@ -298,7 +299,7 @@ Partial Public Class frm_employee
         End Try
     End Sub
 
-    Private Sub txtbrithday_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtbrithday_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtbrithday.ValueChanged
         Try
             ' Stored as a short-date string in the thread's current culture, which the export
             ' switches to en-US.
@@ -329,13 +330,13 @@ Partial Public Class frm_employee
         Try
             ' An empty combo text leaves the cell unchanged.
             If ComboBox2.Text <> "" Then
-                DataGridView2.CurrentRow.Cells(14).Value = ComboBox2.SelectedText
+                DataGridView2.CurrentRow.Cells(14).Value = ComboBox2.Text
             End If
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub txtstartwork_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtstartwork_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtstartwork.ValueChanged
         Try
             DataGridView2.CurrentRow.Cells(7).Value = FormatDateTime(txtstartwork.Text, DateFormat.ShortDate).ToString
         Catch ex As Exception
@@ -373,7 +374,7 @@ Partial Public Class frm_employee
         End Try
     End Sub
 
-    Private Sub txtCardID_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtCardID_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCardID.KeyPress, txtidmachine.KeyPress, txtzipcode.KeyPress
         Try
             ' Only the digits 0-9 (codes 48-57) are accepted. All other keys, control keys
             ' included, are blocked.
@@ -402,7 +403,7 @@ Partial Public Class frm_employee
         End Try
     End Sub
 
-    Private Sub DataGridView2_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DataGridView2_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView2.CellMouseClick
         Try
             ' Details, image and fingerprints are loaded in separate Try blocks, so a failure in
             ' one does not stop the others. Clicking the header row (RowIndex -1) throws in each
@@ -450,7 +451,7 @@ Partial Public Class frm_employee
 
         End Try
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             ' Cleared first so that a cancelled dialog leaves no path from an earlier pick.
             Photopath = ""
