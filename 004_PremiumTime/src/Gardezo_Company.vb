@@ -274,7 +274,7 @@ Public Class Gardezo_Company
                         If DBConn.State = ConnectionState.Closed Then
                             ConnectDBsql(DBConn)
                         End If
-                        Dim PhotoInPut() As Byte = GetPhoto(Photopath)
+                        Dim PhotoInPut() As Byte = If(Photopath = "", Nothing, GetPhoto(Photopath))
                         Dim com As OleDbCommand
                         Sqlstr = "INSERT INTO COMPANY(COMID,COMNAMETH,COMNAMEEN,ADDRESSTH1,ADDRESSTH2,PROVICETH,ZIPCODETH,PHONE,FAX,CODENUMBER,CODETAX"
                         ' COMLOGO and its parameter are added only when a file was picked in this
@@ -327,8 +327,7 @@ Public Class Gardezo_Company
                     Dim Sqlstr As String
                     Try
                         Dim PhotoInPut() As Byte
-                        ' Here a failed photo read only leaves PhotoInPut as Nothing. Under ADD
-                        ' the same failure aborts the whole insert.
+                        ' A failed photo read only leaves PhotoInPut as Nothing.
                         Try
                             PhotoInPut = GetPhoto(Photopath)
                         Catch ex As Exception

@@ -144,6 +144,9 @@ Public Class Gardezo_Vacation
 
     Private Sub btaccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btaccept.Click
         Try
+            ' The leave code is required: without it nothing is saved and the hint Label3 shows.
+            Label3.Visible = (txtcode.Text.Trim = "")
+            If Label3.Visible Then Exit Sub
             Select Case FagAction
                 Case "ADD"
                     Try
@@ -238,16 +241,17 @@ Public Class Gardezo_Vacation
             Dim ds As DataSet = New DataSet
             da.Fill(ds, "Tdp")
             If DBConn.State = ConnectionState.Open Then DBConn.Close()
-            ' The DataSource is replaced only when rows come back. Otherwise only the headers of
-            ' the grid's existing columns are renamed.
+            ' The DataSource is replaced even when no rows come back, so a deleted last type
+            ' leaves the grid.
+            T1.DataSource = ds.Tables(0)
             If ds.Tables(0).Rows.Count <> 0 Then
-                T1.DataSource = ds.Tables(0)
                 Me.T1.Columns(0).HeaderText = m153
                 Me.T1.Columns(1).HeaderText = m154
                 Me.T1.Columns(2).Visible = False
             Else
                 Me.T1.Columns(0).HeaderText = m153
                 Me.T1.Columns(1).HeaderText = m154
+                Me.T1.Columns(2).Visible = False
             End If
 
         Catch ex As Exception

@@ -808,6 +808,7 @@ Public Class frm_Vocation
                 For iRows As Integer = 0 To UBound(astrSplitItems)
                     '*** ลบข้อมูลพนักงานออกก่อน ###
                     Try
+                        If clsConn.DBConn.State = ConnectionState.Closed Then clsConn.ConnectDBsql(clsConn.DBConn)
                         Dim com As New OleDbCommand
                         Dim ssql As String = ""
 
@@ -866,6 +867,10 @@ Public Class frm_Vocation
     ''' <remarks></remarks>
     Private Sub ToolStrip2_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles ToolStrip2.ItemClicked
 
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        Me.Close()
     End Sub
 
     '#########################################################################################
