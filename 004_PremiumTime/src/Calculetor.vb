@@ -277,6 +277,7 @@ Module Calculetor
             If _V15 <> "" Then _V15 += ","
             _V15 += mdtext.m298
         ElseIf _V11 <> "" And _V12 = "" Then
+            If _V15 <> "" Then _V15 += ","
             _V15 += mdtext.m299
         End If
         If _V13 <> "" Then
@@ -294,6 +295,99 @@ Module Calculetor
     Public Function CheckSPEDAY()
 
         Return Nothing
+    End Function
+    ''' <summary>
+    ''' "02:15" gives 135; "" gives 0.
+    ''' </summary>
+    Public Function HourTOMinute(ByVal sHour As String) As Integer
+        If sHour = "" Then Return 0
+        Return CInt(sHour.Split(":")(0)) * 60 + CInt(sHour.Split(":")(1))
+    End Function
+    Private Function TimeText(ByVal v As Object) As String
+        If IsDBNull(v) Then Return ""
+        Return CDate(v).ToString("HH:mm")
+    End Function
+    Private Function GetRows(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Dim da As New OleDb.OleDbDataAdapter(sql, clsConn.DBConn)
+        For Each v In values
+            da.SelectCommand.Parameters.AddWithValue("?", v)
+        Next
+        Dim dt As New DataTable
+        da.Fill(dt)
+        Return dt
+    End Function
+    ''' <summary>
+    ''' Each day from sDay to eDay, an employee's punches go through CalculetorTimeWork against
+    ''' the timetables (at most two, by start time) that the employee's shift holds for that
+    ''' weekday (SDAYS numbered as DayOfWeek, 0 = Sunday). Days fill DataTable2; each employee's
+    ''' totals of time, late and early per timetable fill Sumtime. Days with no timetable are
+    ''' skipped.
+    ''' </summary>
+    Public Function SumTimeWork(ByVal sBadge As List(Of String), ByVal sDay As Date, ByVal eDay As Date) As DataSet1
+        Dim ds As New DataSet1
+        Dim dtHoliday As DataTable = GetRows("SELECT STARTTIME FROM HOLIDAYS WHERE STARTTIME BETWEEN ? AND ?", sDay, eDay.AddDays(1))
+        For Each sBadgenumber As String In sBadge
+            Dim dtUser As DataTable = GetRows("SELECT USERINFO.USERID, USERINFO.SSN, USERINFO.Name, DEPARTMENTS.DEPTNAME FROM USERINFO LEFT JOIN DEPARTMENTS ON USERINFO.DEFAULTDEPTID = DEPARTMENTS.DEPTID WHERE USERINFO.Badgenumber = ?", sBadgenumber)
+            If dtUser.Rows.Count = 0 Then Continue For
+            Dim dtTable As DataTable = GetRows("SELECT USER_OF_RUN.STARTDATE, USER_OF_RUN.ENDDATE, NUM_RUN_DEIL.SDAYS, SCHCLASS.* FROM (USER_OF_RUN INNER JOIN NUM_RUN_DEIL ON USER_OF_RUN.NUM_OF_RUN_ID = NUM_RUN_DEIL.NUM_RUNID) INNER JOIN SCHCLASS ON NUM_RUN_DEIL.SCHCLASSID = SCHCLASS.SCHCLASSID WHERE USER_OF_RUN.USERID = ? ORDER BY SCHCLASS.STARTTIME", dtUser.Rows(0)("USERID"))
+            ' Windows crossing midnight reach into the next day.
+            Dim drMain() As DataRow = GetRows("SELECT CHECKTIME, SN FROM CHECKINOUT WHERE Badgenumber = ? AND CHECKTIME BETWEEN ? AND ? ORDER BY CHECKTIME", sBadgenumber, sDay, eDay.AddDays(2)).Select()
+            Dim total(2, 2) As Integer
+            Dim _date As Date = sDay
+            While _date <= eDay
+                Dim d As Date = _date
+                Dim rows = dtTable.Rows.Cast(Of DataRow)().Where(Function(r) CInt(r("SDAYS")) = d.DayOfWeek And CDate(r("STARTDATE")).Date <= d And CDate(r("ENDDATE")).Date >= d).Take(2).ToList()
+                If rows.Count > 0 Then
+                    Dim dr As DataRow = ds.DataTable2.NewRow()
+                    dr("DeviceID") = sBadgenumber
+                    dr("Name") = dtUser.Rows(0)("Name").ToString
+                    dr("Department") = dtUser.Rows(0)("DEPTNAME").ToString
+                    dr("EmpNo") = dtUser.Rows(0)("SSN").ToString
+                    dr("DateALL") = _date.ToString("dd/MM/yyyy")
+                    Dim _V4 As String = ""
+                    If dtHoliday.Select().Any(Function(h) CDate(h("STARTTIME")).Date = d) Then _V4 = mdtext.m243
+                    Dim OTIN As String = ""
+                    Dim OTOUT As String = ""
+                    For i As Integer = 1 To rows.Count
+                        Dim r As DataRow = rows(i - 1)
+                        ListValue.StartTime = TimeText(r("STARTTIME"))
+                        ListValue.EndTime = TimeText(r("ENDTIME"))
+                        ListValue.CheckINTime1 = TimeText(r("CHECKINTIME1"))
+                        ListValue.CheckINTime2 = TimeText(r("CHECKINTIME2"))
+                        ListValue.CheckOUTTime1 = TimeText(r("CHECKOUTTIME1"))
+                        ListValue.CheckOUTTime2 = TimeText(r("CHECKOUTTIME2"))
+                        ListValue.LATEMINUTES = Val(r("LATEMINUTES") & "")
+                        ListValue.EARLYMINUTES = Val(r("EARLYMINUTES") & "")
+                        ListValue.CBOT = Val(r("CBOT") & "")
+                        ListValue.CAOT = Val(r("CAOT") & "")
+                        ListValue.BOT1 = TimeText(r("BOT1"))
+                        ListValue.BOT2 = TimeText(r("BOT2"))
+                        ListValue.AOT1 = TimeText(r("AOT1"))
+                        ListValue.AOT2 = TimeText(r("AOT2"))
+                        Dim _V5 As String = "", _V10 As String = "", _V11 As String = "", _V12 As String = ""
+                        Dim _V13 As String = "", _V14 As String = "", _V15 As String = _V4
+                        Dim _V11_s As String = "", _V12_s As String = ""
+                        CalculetorTimeWork(_V4, _V5, "0", OTIN, OTOUT, _V10, _V11, _V12, _V13, _V14, _V15, _date, drMain, _V11_s, _V12_s)
+                        dr("TIME" & i) = _V10
+                        dr("CIN" & i) = _V11
+                        dr("COUT" & i) = _V12
+                        dr("LATE" & i) = _V13
+                        dr("ERLY" & i) = _V14
+                        dr("REMARK" & i) = _V15
+                        dr("WorkTime" & i) = _V5
+                        total(i, 0) += HourTOMinute(_V5)
+                        total(i, 1) += HourTOMinute(_V13)
+                        total(i, 2) += HourTOMinute(_V14)
+                    Next
+                    dr("OTIN") = OTIN
+                    dr("OTOUT") = OTOUT
+                    ds.DataTable2.Rows.Add(dr)
+                End If
+                _date = _date.AddDays(1)
+            End While
+            ds.Sumtime.AddSumtimeRow(sBadgenumber, dtUser.Rows(0)("Name").ToString, dtUser.Rows(0)("DEPTNAME").ToString, MinuteTOHour(total(1, 0)), MinuteTOHour(total(1, 1)), MinuteTOHour(total(1, 2)), MinuteTOHour(total(2, 0)), MinuteTOHour(total(2, 1)), MinuteTOHour(total(2, 2)))
+        Next
+        Return ds
     End Function
 
 #End Region

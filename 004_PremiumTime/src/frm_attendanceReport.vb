@@ -51,7 +51,7 @@ Public Class frm_attendanceReport
         ' OLE DB binds "?" markers by position, not name, so the two dates must be added before
         ' the code parameters to match the order of markers in the SQL.
         oCmdChk.Parameters.Add("@start", OleDbType.Date).Value = dStart
-        oCmdChk.Parameters.Add("@end", OleDbType.Date).Value = dEnd
+        oCmdChk.Parameters.Add("@end", OleDbType.Date).Value = dEnd.AddHours(23).AddMinutes(59)
         SQL = "SELECT * FROM CHECKINOUT WHERE CHECKTIME BETWEEN ? AND ? AND Badgenumber in (" & AddCodeParameters(oCmdChk) & ")"
         oCmdChk.CommandText = SQL
         oCmdChk.Connection = clsConn.DBConn

@@ -5,6 +5,10 @@ Imports System.Math
 Public Class pupup_reportofDay
     Dim zkmol As New Zkmodule
     Private _idReport As String
+    ''' <summary>
+    ''' Set by the toolbar's calculate-working-time button: the tree then holds only node S1.
+    ''' </summary>
+    Public WorkTime As Boolean
     Private Sub pupup_reportofDay_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Company binds ComboBox1, which loads departments and employees in turn through the
@@ -37,6 +41,10 @@ Public Class pupup_reportofDay
         CheckedListBox1.CheckOnClick = True
         Try
             zkmol.ReportMenuOfDay(TreeView2)
+            If WorkTime Then
+                TreeView2.Nodes.Clear()
+                TreeView2.SelectedNode = TreeView2.Nodes.Add("S1", m7)
+            End If
         Catch ex As Exception
 
         End Try
@@ -289,11 +297,11 @@ Public Class pupup_reportofDay
 
 
         Try
-            ' The A5 layout moves the list down to y 100 and shrinks it to 100 high, and both
+            ' The A5 and S1 layout moves the list down to y 100 and shrinks it to 100 high, and both
             ' layouts end at y 200. Only this layout uncovers the date pickers at y 52 and 78.
             ' Otherwise the list sits over them, because it is added to Controls first and so is
             ' drawn on top.
-            If _idReport = "A5" Then
+            If _idReport = "A5" Or _idReport = "S1" Then
                 CheckedListBox1.Height = 100
                 CheckedListBox1.Location = New Point(300, 100)
             Else
@@ -352,6 +360,12 @@ Public Class pupup_reportofDay
                         SerchOnValueRealtime()
                     Catch ex As Exception
 
+                    End Try
+                Case "S1"
+                    Try
+                        SumTime()
+                    Catch ex As Exception
+                        MsgBox(ex.Message, MsgBoxStyle.OkOnly, HeaderMsg)
                     End Try
 
                 Case Else
@@ -1029,6 +1043,21 @@ Public Class pupup_reportofDay
 
             End If
         End If
+    End Sub
+    ''' <summary>
+    ''' Working time of the checked employees over the picked dates, day by day and in total.
+    ''' </summary>
+    Sub SumTime()
+        Dim sBadge As New List(Of String)
+        For Each n In CheckedListBox1.CheckedIndices
+            sBadge.Add(cutstring(CheckedListBox1.Items(n)))
+        Next
+        Dim fm As New frm_ReportCal
+        fm.sDset = SumTimeWork(sBadge, DateTimePicker1.Value.Date, DateTimePicker2.Value.Date)
+        fm.sHDText = m7
+        fm.sDtname = ""
+        fm.sRptName = "A_SUMTIME.rpt"
+        fm.ShowDialog()
     End Sub
     Private Sub btselects_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btselects.Click
         Try

@@ -60,10 +60,11 @@ namespace CrystalDecisions.CrystalReports.Engine
             tables.Add(dataTable.Copy());
         }
 
+        // A layout reads the tables it names; with no layout, the set's filled tables stand for them.
         public void SetDataSource(DataSet dataSet)
         {
             tables.Clear();
-            foreach (DataTable t in dataSet.Tables) tables.Add(t.Copy());
+            foreach (DataTable t in dataSet.Tables) if (t.Rows.Count > 0) tables.Add(t.Copy());
         }
 
         public void SetParameterValue(string name, object val)
