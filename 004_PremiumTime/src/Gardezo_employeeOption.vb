@@ -57,6 +57,7 @@ Public Class Gardezo_employeeOption
 
                 Case Else
                     Try
+                        CallName()
                         VUserOfRun()
                     Catch ex As Exception
 

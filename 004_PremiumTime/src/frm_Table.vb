@@ -92,7 +92,7 @@ Partial Public Class frm_Table
         Try
 
             beforTimeStart1.Text = ""
-            beforTimeStop2.Text = ""
+            beforTimeStop1.Text = ""
 
             afterTimeStart1.Text = ""
             afterTimeStop1.Text = ""
@@ -258,7 +258,7 @@ Partial Public Class frm_Table
 
 
 
-    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
         Try
             If clsConn.DBConn.State = ConnectionState.Open Then clsConn.DBConn.Close()
             clsConn.ConnectDBsql(clsConn.DBConn)
@@ -297,7 +297,7 @@ Partial Public Class frm_Table
         End Try
     End Sub
 
-    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
         Try
 
             ' An empty NUMRUNID means no schedule has been picked in the list yet.
@@ -323,7 +323,7 @@ Partial Public Class frm_Table
         End Try
     End Sub
 
-    Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click, ToolStripMenuItem3.Click
 
         If MsgBox(txtDeletNow, MsgBoxStyle.OkCancel, HeaderMsg) = MsgBoxResult.Ok Then
             ' A schedule with any USER_OF_RUN row is refused; only schedules with no assigned
@@ -373,7 +373,7 @@ Partial Public Class frm_Table
         End Try
     End Sub
 
-    Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
         Try
             If My.Settings.NUMRUNID = "" Then
                 MsgBox("Please select any before.", 0, HeaderMsg)
@@ -406,7 +406,7 @@ Partial Public Class frm_Table
         End Try
     End Sub
 
-    Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
         If My.Settings.NUMRUNID = "" Then
             MsgBox("Please select any before.", 0, HeaderMsg)
             Exit Sub
@@ -416,7 +416,7 @@ Partial Public Class frm_Table
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
         Try
             listAuthors.View = View.LargeIcon
         Catch ex As Exception
@@ -425,7 +425,7 @@ Partial Public Class frm_Table
 
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
         Try
             listAuthors.View = View.Details
         Catch ex As Exception
@@ -433,7 +433,7 @@ Partial Public Class frm_Table
         End Try
     End Sub
 
-    Private Sub btedistcontip_Click(sender As Object, e As EventArgs)
+    Private Sub btedistcontip_Click(sender As Object, e As EventArgs) Handles btedistcontip.Click
         Try
             If My.Settings.NUMRUNID = "" Then
                 MsgBox("Please select any before.", 0, HeaderMsg)
@@ -459,7 +459,7 @@ Partial Public Class frm_Table
     ''' Several menu items share an icon index: items 6 and 7 both set 2, and items 8, 9 and 10 all
     ''' set 3.
     ''' </summary>
-    Private Sub ToolStripMenuItem6_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem6_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem6.Click
         Try
             updateicon(2)
         Catch ex As Exception
@@ -494,7 +494,7 @@ Partial Public Class frm_Table
         tview()
     End Function
 
-    Private Sub ToolStripMenuItem7_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem7_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem7.Click
         Try
             updateicon(2)
         Catch ex As Exception
@@ -502,7 +502,7 @@ Partial Public Class frm_Table
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem5.Click
         Try
             updateicon(1)
         Catch ex As Exception
@@ -511,7 +511,7 @@ Partial Public Class frm_Table
     End Sub
 
 
-    Private Sub ToolStripMenuItem8_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem8_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem8.Click
         Try
             updateicon(3)
         Catch ex As Exception
@@ -519,7 +519,7 @@ Partial Public Class frm_Table
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem9_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem9_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem9.Click
         Try
             updateicon(3)
         Catch ex As Exception
@@ -527,7 +527,7 @@ Partial Public Class frm_Table
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem10_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem10_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem10.Click
         Try
             updateicon(3)
         Catch ex As Exception
@@ -535,7 +535,7 @@ Partial Public Class frm_Table
         End Try
     End Sub
 
-    Private Sub listAuthors_Click(sender As Object, e As EventArgs)
+    Private Sub listAuthors_Click(sender As Object, e As EventArgs) Handles listAuthors.Click
         Dim selList As String
         Dim indx As Integer
         Dim selIndics As ListView.SelectedIndexCollection
