@@ -26,15 +26,15 @@ Public Class gardezo_addpassingdoorPopup
         Catch ex As Exception
         End Try
 
-        ' IDZone 0 means a new schedule whose number is picked in the combo box. Otherwise the
+        ' eventZone 0 is a new schedule whose number is picked in the combo box. Otherwise the
         ' number is fixed and the stored row is loaded.
-        If _idzone = 0 Then
+        If _idevent = 0 Then
             ComboBox1.Enabled = True
             ComboBox1.SelectedIndex = 0
         Else
             ComboBox1.Enabled = False
-            ' Combo items are "0" to "31", so an IDZone above 32 throws here, outside any Try.
-            ComboBox1.SelectedIndex = _idzone - 1
+            ' Combo items are "0" to "31", so an IDZone above 31 throws here, outside any Try.
+            ComboBox1.SelectedIndex = _idzone
             Try
                 bindv()
             Catch ex As Exception

@@ -91,9 +91,9 @@ Public Class gardezo_addpassingdoorUpload
                     DataGridView2.Item(6, DataGridView2.Rows.Count - 1).Value = ds.Tables(0).Rows(i).Item("MCon").ToString
                 Next
                 ' Header texts are only replaced when at least one device row exists.
-                DataGridView2.Columns.Item(1).HeaderText = m47
-                DataGridView2.Columns.Item(2).HeaderText = m49
-                DataGridView2.Columns.Item(3).HeaderText = m48
+                DataGridView2.Columns.Item(2).HeaderText = m47
+                DataGridView2.Columns.Item(3).HeaderText = m49
+                DataGridView2.Columns.Item(4).HeaderText = m48
             End If
 
         Catch ex As Exception
@@ -285,38 +285,54 @@ Public Class gardezo_addpassingdoorUpload
         Dim nBufferSize As Integer
 
         Application.DoEvents()
+        RsetThread = False
+        ' Connects first, as clsMachineFunction.PoweroffDeviceG6 does: the other calls take the
+        ' handle index it returns.
+        fnCommHandleIndex = FK_ConnectNet(_macnum, _ip, _mports, 500, 0, 0, 1261)
         ' The device is disabled (0) before its pass times are written. A result other than 1
         ' stops here, so nothing is sent and the device is not re-enabled by this method.
-        nRval = FK_EnableDevice(_macnum, 0)
+        nRval = FK_EnableDevice(fnCommHandleIndex, 0)
         If nRval <> 1 Then
+            ListBox1.Items.Add(_ip & " : " & txtNonSuccess)
             Exit Sub
         End If
 
         Dim sBuffer As String
         Dim i As Integer
-        ' Trim removes the 256 leading spaces again. The buffer ends up as the seven entries
-        ' joined by single spaces.
-        sBuffer = Space(256)
+        Dim days() As String = {"Sun", "Mon", "Tues", "Wed", "Thurs", "Fri", "Sat"}
+        ' Each time zone of ACTimeZones is sent as the pass time of the same number, its seven
+        ' days from Sunday; Stop ends the upload after the zone being sent.
+        For Each row As DataRow In FunctionMain.GetData("SELECT * FROM ACTimeZones ORDER BY TimeZoneID").Rows
+            If RsetThread Then Exit For
+            For i = 0 To 6
+                Dim tStart As Date = row(days(i) & "Start"), tEnd As Date = row(days(i) & "End")
+                mPassCtrlInfo.mPassCtrlTime(i) = New PASSTIME With {.StartHour = tStart.Hour, .StartMinute = tStart.Minute, .EndHour = tEnd.Hour, .EndMinute = tEnd.Minute}
+            Next
+            ' Trim removes the 256 leading spaces again. The buffer ends up as the seven entries
+            ' joined by single spaces.
+            sBuffer = Space(256)
 
-        ' Seven entries, indices 0 to 6, the same count as the (6) arrays declared above.
-        For i = 0 To 6
-            sBuffer = sBuffer & ConvertMarshalStructureToString(mPassCtrlInfo.mPassCtrlTime(i)) & " "
+            ' Seven entries, indices 0 to 6, the same count as the (6) arrays declared above.
+            For i = 0 To 6
+                sBuffer = sBuffer & ConvertMarshalStructureToString(mPassCtrlInfo.mPassCtrlTime(i)) & " "
+            Next
+            sBuffer = Trim(sBuffer)
+
+            nBufferSize = row("TimeZoneID")
+            If nBufferSize < 0 Or nBufferSize > 50 Then
+                Continue For
+            End If
+            nRval = FK_SetPassTimeWithString(fnCommHandleIndex, nBufferSize, sBuffer)
+            ListBox1.Items.Add(nBufferSize & " " & row("Name").ToString & " : " & If(nRval = 1, txtSuccess, txtNonSuccess))
+            Application.DoEvents()
         Next
-        sBuffer = Trim(sBuffer)
-
-        ' This value is set to 1 on the line before the check, so the 1 to 50 check never changes
-        ' it.
-        nBufferSize = 1
-        If nBufferSize < 1 Or nBufferSize > 50 Then
-            nBufferSize = 1
-        End If
-        nRval = FK_SetPassTimeWithString(fnCommHandleIndex, nBufferSize, sBuffer)
-        If nRval = 1 Then
-        Else
-        End If
 
         ' Re-enables the device whether or not the upload returned 1.
-        FK_EnableDevice(_macnum, 1)
+        FK_EnableDevice(fnCommHandleIndex, 1)
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        RsetThread = True
     End Sub
 
     Private Sub DataGridView2_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView2.CellMouseClick

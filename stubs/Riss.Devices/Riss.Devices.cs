@@ -21,6 +21,7 @@
 //   photo  din=1  file=1.jpg                a photo (JPEG) file, path relative to the terminals folder
 //   log    din=1  time=2024-05-01 08:01:00  verify=1   an attendance record (verify: 1 finger,
 //                                           2 password, 3 card; any number is kept)
+// Lines of other kinds (e.g. the G6 library stand-in's "passtime") are kept as they are.
 using System;
 using System.Collections.Generic;
 using System.Configuration;
@@ -112,6 +113,7 @@ namespace Riss.Devices
         List<User> users;
         List<string[]> photos;   // {din, file}
         List<Record> logs;
+        List<string> others;     // lines of kinds this stand-in does not read
 
         DeviceConnection(Device device) { this.device = device; }
 
@@ -364,6 +366,7 @@ namespace Riss.Devices
             users = new List<User>();
             photos = new List<string[]>();
             logs = new List<Record>();
+            others = new List<string>();
             clockOffset = TimeSpan.Zero;
             door = DoorState.Closed;
             DateTime written = File.GetLastWriteTime(path);
@@ -399,6 +402,7 @@ namespace Riss.Devices
                 }
                 else if (kind == "photo") photos.Add(new[] { din.ToString(Inv), Get(f, "file") });
                 else if (kind == "log") logs.Add(new Record { DIN = din, Clock = Date(f["time"]), Verify = int.Parse(Get(f, "verify", "1"), Inv) });
+                else others.Add(line);
             }
         }
 
@@ -420,6 +424,7 @@ namespace Riss.Devices
                 }
             }
             foreach (var p in photos) sb.AppendLine(string.Join("\t", "photo", "din=" + p[0], "file=" + p[1]));
+            foreach (var l in others) sb.AppendLine(l);
             foreach (var r in logs) sb.AppendLine(string.Join("\t", "log", "din=" + r.DIN, "time=" + r.Clock.ToString(TimeFormat, Inv), "verify=" + r.Verify));
             File.WriteAllText(path, sb.ToString(), new UTF8Encoding(false));
         }

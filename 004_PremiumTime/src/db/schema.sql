@@ -228,12 +228,20 @@ CREATE TABLE ACTimeZones (
 
 CREATE TABLE ACUnlockComb (
     UnlockCombID INTEGER PRIMARY KEY,
-    Name TEXT COLLATE NOCASE
+    Name TEXT COLLATE NOCASE,
+    Group01 INT,
+    Group02 INT,
+    Group03 INT,
+    Group04 INT,
+    Group05 INT
 );
 
 CREATE TABLE ACGroup (
     GroupID INTEGER PRIMARY KEY,
-    Name TEXT COLLATE NOCASE
+    Name TEXT COLLATE NOCASE,
+    TimeZone1 INT,
+    TimeZone2 INT,
+    TimeZone3 INT
 );
 
 CREATE TABLE ACTimeZoneLog (
