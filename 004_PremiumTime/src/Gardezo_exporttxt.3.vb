@@ -97,12 +97,12 @@ Partial Public Class Gardezo_exporttxt
                                             Try
                                                 ' An empty format string gives the culture's general
                                                 ' date and time pattern.
-                                                strTemp = strTemp & Convert.ToDateTime(dgv.Rows(j).Cells(column.Index).Value).ToString(TextBox6.Text.Trim) & vbTab
+                                                strTemp = strTemp & GridDate(dgv.Rows(j).Cells(column.Index).Value).ToString(TextBox6.Text.Trim) & vbTab
                                             Catch ex As Exception
                                             End Try
                                         Else
                                             Try
-                                                strTemp = strTemp & Convert.ToDateTime(dgv.Rows(j).Cells(column.Index).Value).ToString(TextBox2.Text.Trim) & vbTab & Convert.ToDateTime(dgv.Rows(j).Cells(column.Index).Value).ToString(comboBox2.Text.Trim) & vbTab
+                                                strTemp = strTemp & GridDate(dgv.Rows(j).Cells(column.Index).Value).ToString(TextBox2.Text.Trim) & vbTab & GridDate(dgv.Rows(j).Cells(column.Index).Value).ToString(comboBox2.Text.Trim) & vbTab
                                             Catch ex As Exception
                                             End Try
                                         End If
@@ -110,12 +110,12 @@ Partial Public Class Gardezo_exporttxt
                                     If RadioButton6.Checked Then
                                         If CheckBox2.Checked = False Then
                                             Try
-                                                strTemp = strTemp & Convert.ToDateTime(dgv.Rows(j).Cells(column.Index).Value).ToString(TextBox6.Text.Trim) & ","
+                                                strTemp = strTemp & GridDate(dgv.Rows(j).Cells(column.Index).Value).ToString(TextBox6.Text.Trim) & ","
                                             Catch ex As Exception
                                             End Try
                                         Else
                                             Try
-                                                strTemp = strTemp & Convert.ToDateTime(dgv.Rows(j).Cells(column.Index).Value).ToString(TextBox2.Text.Trim) & "," & Convert.ToDateTime(dgv.Rows(j).Cells(column.Index).Value).ToString(comboBox2.Text.Trim) & ","
+                                                strTemp = strTemp & GridDate(dgv.Rows(j).Cells(column.Index).Value).ToString(TextBox2.Text.Trim) & "," & GridDate(dgv.Rows(j).Cells(column.Index).Value).ToString(comboBox2.Text.Trim) & ","
                                             Catch ex As Exception
                                             End Try
                                         End If
@@ -123,12 +123,12 @@ Partial Public Class Gardezo_exporttxt
                                     If RadioButton7.Checked Then
                                         If CheckBox2.Checked = False Then
                                             Try
-                                                strTemp = strTemp & Convert.ToDateTime(dgv.Rows(j).Cells(column.Index).Value).ToString(TextBox6.Text.Trim) & " "
+                                                strTemp = strTemp & GridDate(dgv.Rows(j).Cells(column.Index).Value).ToString(TextBox6.Text.Trim) & " "
                                             Catch ex As Exception
                                             End Try
                                         Else
                                             Try
-                                                strTemp = strTemp & Convert.ToDateTime(dgv.Rows(j).Cells(column.Index).Value).ToString(TextBox2.Text.Trim) & " " & Convert.ToDateTime(dgv.Rows(j).Cells(column.Index).Value).ToString(comboBox2.Text.Trim) & " "
+                                                strTemp = strTemp & GridDate(dgv.Rows(j).Cells(column.Index).Value).ToString(TextBox2.Text.Trim) & " " & GridDate(dgv.Rows(j).Cells(column.Index).Value).ToString(comboBox2.Text.Trim) & " "
                                             Catch ex As Exception
                                             End Try
                                         End If
@@ -235,8 +235,7 @@ Partial Public Class Gardezo_exporttxt
                     Catch ex As Exception
                     End Try
                 End If
-                ' The custom separator is not trimmed, so a line ends with it. Both the prefix and
-                ' the suffix depend only on txtChboxfont.
+                ' The custom separator is not trimmed, so a line ends with it.
                 If RadioButton8.Checked Then
                     If txtChboxfont.Checked Then
                         Try
@@ -244,7 +243,7 @@ Partial Public Class Gardezo_exporttxt
                         Catch ex As Exception
                         End Try
                     End If
-                    If txtChboxfont.Checked Then
+                    If txtChboxback.Checked Then
                         Try
                             strTemp = strTemp & txtaciiback.Text
                         Catch ex As Exception
@@ -311,7 +310,7 @@ Partial Public Class Gardezo_exporttxt
     ''' Enables the split date and time formats or the single date format, whichever StartExpCSVFile
     ''' will read for column 4 in its tab, comma and space branches.
     ''' </summary>
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         Try
             If CheckBox2.Checked = True Then
                 Label6.Enabled = True
@@ -340,7 +339,7 @@ Partial Public Class Gardezo_exporttxt
     ''' The prefix, suffix and middle-text settings are read only when RadioButton8 is checked, so
     ''' their groups are enabled only then.
     ''' </summary>
-    Private Sub RadioButton8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.CheckedChanged
         Try
             If RadioButton8.Checked Then
                 GroupBox3.Enabled = True
@@ -360,20 +359,20 @@ Partial Public Class Gardezo_exporttxt
         End Try
     End Sub
 
-    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
         Try
             SampleText(ListBox2)
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
         Try
             SampleText(ListBox2)
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.CheckedChanged
         Try
             SampleText(ListBox2)
         Catch ex As Exception

@@ -426,7 +426,7 @@ Partial Public Class Gardezo_exporttxt
     ''' Rebuilds the preview when the number padding text changes. Errors are swallowed so that
     ''' typing never raises one.
     ''' </summary>
-    Private Sub TextBox4_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox4_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4.TextChanged
         Try
             SampleText(Me.ListBox2)
         Catch ex As Exception
@@ -437,7 +437,7 @@ Partial Public Class Gardezo_exporttxt
     ''' <summary>
     ''' Rebuilds the preview when the combined date and time format changes.
     ''' </summary>
-    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox6.TextChanged
         Try
             SampleText(Me.ListBox2)
 
@@ -449,7 +449,7 @@ Partial Public Class Gardezo_exporttxt
     ''' <summary>
     ''' Rebuilds the preview when the date format used for split date and time changes.
     ''' </summary>
-    Private Sub TextBox2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
         Try
             SampleText(Me.ListBox2)
         Catch ex As Exception
@@ -460,7 +460,7 @@ Partial Public Class Gardezo_exporttxt
     ''' <summary>
     ''' Rebuilds the preview when the time format used for split date and time changes.
     ''' </summary>
-    Private Sub comboBox2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub comboBox2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboBox2.TextChanged
         Try
             SampleText(Me.ListBox2)
         Catch ex As Exception

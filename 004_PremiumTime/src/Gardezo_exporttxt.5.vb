@@ -18,7 +18,7 @@ Partial Public Class Gardezo_exporttxt
     ''' Restores every export setting to its default. Each control is set inside its own Try so one
     ''' failure does not stop the rest, and each Catch repeats the same assignment.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try      
             Try
                 CheckBox1.Checked = True
@@ -141,14 +141,14 @@ Partial Public Class Gardezo_exporttxt
     ''' The path is rewritten before the export type is applied. The same order is used by all four
     ''' export-type handlers.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) 
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         Try         
             ChkPath()
             ChkTypeExport(1)
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) 
+    Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
         Try            
             ChkPath()
             ChkTypeExport(2)
@@ -176,14 +176,14 @@ Partial Public Class Gardezo_exporttxt
 
         End Try
     End Sub
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) 
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         Try            
             ChkPath()
             ChkTypeExport(3)
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) 
+    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         Try          
             ChkPath()
             ChkTypeExport(4)
@@ -227,7 +227,7 @@ Partial Public Class Gardezo_exporttxt
         End Try
 xx:
     End Function
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim intNumLines As Integer = 0
         ' Txtdir must name a readable file. This handler has no Try, so a bad path raises out of
         ' the click.
@@ -236,9 +236,7 @@ xx:
             intNumLines = intNumLines + 1
         Loop
         objReader.Close()
-        ' The count shown is one less than the lines read, so an 11-line file reports 10 and an
-        ' empty file reports -1.
-        MessageBox.Show(intNumLines - 1)
+        MessageBox.Show(intNumLines)
     End Sub
     ''' <summary>
     ''' Returns False when Time falls inside any of the user's special-day periods, and True when

@@ -206,9 +206,7 @@ Partial Public Class frm_ExportText
 
                                 End Try
 
-                                ' Shows Count − 1. This equals the number of records only while
-                                ' the grid keeps its trailing new-row entry.
-                                SetLabelbox(DataGridView1.Rows.Count - 1, Label14)
+                                SetLabelbox(DataGridView1.Rows.Count, Label14)
 
                             End If
                             ' The cancel flag is checked once per row, so a cancel takes effect
@@ -275,7 +273,7 @@ Partial Public Class frm_ExportText
                         End Try
                         ' Label14 is shared with the realtime search and here counts DataGridView2
                         ' rows.
-                        SetLabelbox(DataGridView2.Rows.Count - 1, Label14)
+                        SetLabelbox(DataGridView2.Rows.Count, Label14)
                         If rset = True Then
 
                             Call SetPanelvisible(False, Panel3)
