@@ -50,10 +50,11 @@ Public Module Varmoduls
     End Function
 
     ''' <summary>
-    ''' The date a photo is stored under: the day it is taken from the terminal.
+    ''' The date a photo is stored under, as the photo log reads it (yyMMddHHmmss): the moment it
+    ''' is taken from the terminal.
     ''' </summary>
     Public Function cutstringSq1(ByVal s As String) As String
-        Return Format(Now, "yyyy-MM-dd HH:mm:ss")
+        Return Format(Now, "yyMMddHHmmss")
     End Function
 
     Public Sub DeleteFile(ByVal path As String)

@@ -65,7 +65,7 @@ Public Class frm_Newsystem
             Try
                 Dim cmd As New OleDbCommand
                 Dim chkStr As String = ""
-                chkStr = "Delete From SCHCASS"
+                chkStr = "Delete From SCHCLASS"
                 cmd = New OleDbCommand(chkStr, clsConn.DBConn)
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
@@ -213,18 +213,18 @@ Public Class frm_Newsystem
         Try
 
             If MsgBox("ต้องการเริ่มระบบใหม่หรือไม่" & Varmoduls.HeaderMsg, MsgBoxStyle.OkCancel, "") = MsgBoxResult.Ok Then
-                ' Clearing timetables also clears SHIFT and USER_OF_RUN. SCHCASS goes first, then
+                ' Clearing timetables also clears SHIFT and USER_OF_RUN. SCHCLASS goes first, then
                 ' shifts, then the user-to-run links.
                 Try
                     Dim cmd As New OleDbCommand
                     Dim chkStr As String = ""
-                    chkStr = "Delete From SCHCASS"
+                    chkStr = "Delete From SCHCLASS"
                     cmd = New OleDbCommand(chkStr, clsConn.DBConn)
                     cmd.ExecuteNonQuery()
                 Catch ex As Exception
 
                 End Try
-                ' This runs even if the SCHCASS delete failed.
+                ' This runs even if the SCHCLASS delete failed.
                 Try
                     Dim cmd As New OleDbCommand
                     Dim chkStr As String = ""
@@ -255,7 +255,7 @@ Public Class frm_Newsystem
         Try
 
             If MsgBox("ต้องการเริ่มระบบใหม่หรือไม่" & Varmoduls.HeaderMsg, MsgBoxStyle.OkCancel, "") = MsgBoxResult.Ok Then
-                ' Clearing shifts also clears USER_OF_RUN but leaves SCHCASS, so timetable rows
+                ' Clearing shifts also clears USER_OF_RUN but leaves SCHCLASS, so timetable rows
                 ' survive this button.
                 Try
                     Dim cmd As New OleDbCommand
