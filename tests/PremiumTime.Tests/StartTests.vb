@@ -33,6 +33,16 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub SettingsKeepTheirDefaultsWhenSaved()
+        Dim s = PremiumTime.My.MySettings.Default
+        s.DataPath = "x.mdb"
+        s.Save()
+        s.Reload()
+        Assert.Equal("0", s.SetImagebk)
+        Assert.Equal("O", s.sCOUT)
+    End Sub
+
+    <Fact>
     Public Sub TerminalModelRules()
         Assert.True(Module1.IsZd101("ZD2F2V03"))
         Assert.False(Module1.IsZd101("ZD2F2V02"))
