@@ -192,7 +192,7 @@ Partial Public Class MDIParentmain
                             ' anything other than OK, nothing further happens and the menu stays
                             ' as it was.
                             If Fenter.Pass = False Then
-
+                                OpenApplication = 9999999
                                 Application.Exit()
                             Else
                                 MenuStrip.Enabled = True

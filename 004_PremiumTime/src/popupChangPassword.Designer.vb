@@ -37,8 +37,9 @@ Partial Class popupChangPassword
         '
         Me.txtPnew.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.txtPnew.Location = New System.Drawing.Point(301, 72)
-        Me.txtPnew.MaxLength = 15
+        Me.txtPnew.MaxLength = 6
         Me.txtPnew.Name = "txtPnew"
+        Me.txtPnew.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtPnew.Size = New System.Drawing.Size(155, 23)
         Me.txtPnew.TabIndex = 0
         '
@@ -76,6 +77,7 @@ Partial Class popupChangPassword
         Me.txtpwold.Location = New System.Drawing.Point(301, 31)
         Me.txtpwold.MaxLength = 6
         Me.txtpwold.Name = "txtpwold"
+        Me.txtpwold.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtpwold.Size = New System.Drawing.Size(155, 23)
         Me.txtpwold.TabIndex = 4
         '
@@ -86,7 +88,7 @@ Partial Class popupChangPassword
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(58, 13)
         Me.Label1.TabIndex = 5
-        Me.Label1.Text = "Username:"
+        Me.Label1.Text = "Old Password"
         '
         'Label2
         '

@@ -45,6 +45,8 @@ Public Class popupChangPassword
                 MsgBox("Please input again !", , HeaderMsg)
             End If
 
+        Else
+            MsgBox("Please input again !", , HeaderMsg)
         End If
 
     End Sub
