@@ -85,11 +85,6 @@ Public Class Gardezo_employeeMove
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            ' Only a department node (below its company) names a DEFAULTDEPTID.
-            If TreeView1.SelectedNode Is Nothing OrElse TreeView1.SelectedNode.Level = 0 Then
-                MsgBox(mdtext.txtNonSuccess & ": " & mdtext.m221, MsgBoxStyle.Exclamation, Varmoduls.HeaderMsg)
-                Exit Sub
-            End If
             astrSplitItems = Split(sValue, ",")
             For i As Integer = 0 To UBound(astrSplitItems)
                 ' Empty entries are skipped; for example, "101,,102," updates only 101 and 102.

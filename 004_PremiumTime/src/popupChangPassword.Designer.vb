@@ -39,7 +39,6 @@ Partial Class popupChangPassword
         Me.txtPnew.Location = New System.Drawing.Point(301, 72)
         Me.txtPnew.MaxLength = 6
         Me.txtPnew.Name = "txtPnew"
-        Me.txtPnew.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtPnew.Size = New System.Drawing.Size(155, 23)
         Me.txtPnew.TabIndex = 0
         '
@@ -77,7 +76,6 @@ Partial Class popupChangPassword
         Me.txtpwold.Location = New System.Drawing.Point(301, 31)
         Me.txtpwold.MaxLength = 6
         Me.txtpwold.Name = "txtpwold"
-        Me.txtpwold.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtpwold.Size = New System.Drawing.Size(155, 23)
         Me.txtpwold.TabIndex = 4
         '

@@ -45,8 +45,6 @@ Public Class popupChangPassword
                 MsgBox("Please input again !", , HeaderMsg)
             End If
 
-        Else
-            MsgBox("Please input again !", , HeaderMsg)
         End If
 
     End Sub
