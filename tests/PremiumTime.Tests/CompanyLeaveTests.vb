@@ -14,10 +14,6 @@ Public Class CompanyLeaveTests
         Return New DataGridViewCellMouseEventArgs(0, i, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Function
 
-    Private Shared Sub Exec(ByVal sql As String)
-        Assert.NotNull(FunctionMain.GetData(sql))
-    End Sub
-
     Private Shared Function Count(ByVal sql As String) As Integer
         Return CInt(TestDb.Scalar("SELECT COUNT(*) " & sql))
     End Function
@@ -63,11 +59,11 @@ Public Class CompanyLeaveTests
             ' Refused: the main company, and a company that still has departments.
             PickCompany(f, "Our Company")
             f.btdelete.PerformClick()
-            Exec("INSERT INTO DEPARTMENTS(DEPTNAME,COMID) VALUES('Sales','" & sID & "')")
+            TestDb.Exec("INSERT INTO DEPARTMENTS(DEPTNAME,COMID) VALUES('Sales',?)", sID)
             PickCompany(f, "Acme")
             f.btdelete.PerformClick()
             Assert.Equal(2, Count("FROM COMPANY"))
-            Exec("DELETE FROM DEPARTMENTS WHERE COMID='" & sID & "'")
+            TestDb.Exec("DELETE FROM DEPARTMENTS WHERE COMID=?", sID)
             f.btdelete.PerformClick()
         End Using
         Assert.Equal(0, Count("FROM COMPANY WHERE COMNAMETH='Acme'"))
@@ -77,7 +73,7 @@ Public Class CompanyLeaveTests
     <Fact>
     Public Sub DepartmentsAddRenameMoveAndDeleteOnlyWhenUnused()
         TestDb.NewDatabase()
-        Exec("INSERT INTO USERINFO(Badgenumber,Name,DEFAULTDEPTID) VALUES('7','Ann',1)")
+        TestDb.Exec("INSERT INTO USERINFO(Badgenumber,Name,DEFAULTDEPTID) VALUES('7','Ann',1)")
         Dim f As New Gardezo_EmployeetoDept
         f.Show()
         Dim sID As String = ""
@@ -168,8 +164,8 @@ Public Class CompanyLeaveTests
     <Fact>
     Public Sub LeaveRecordedShowsInTheLeaveReportAndIsCancelled()
         TestDb.NewDatabase()
-        Exec("INSERT INTO USERINFO(Badgenumber,Name,DEFAULTDEPTID) VALUES('7','Ann',1)")
-        Exec("INSERT INTO LEAVECLASS(LEAVENAME,REPORTSYMBOL) VALUES('Sick','SL')")
+        TestDb.Exec("INSERT INTO USERINFO(Badgenumber,Name,DEFAULTDEPTID) VALUES('7','Ann',1)")
+        TestDb.Exec("INSERT INTO LEAVECLASS(LEAVENAME,REPORTSYMBOL) VALUES('Sick','SL')")
         Dim f As New frm_Vocation
         f.Show()
         Dim rpt As DataSet = Nothing
@@ -214,7 +210,7 @@ Public Class CompanyLeaveTests
     <Fact>
     Public Sub ForgottenClockOutIsStoredAsAHandEntry()
         TestDb.NewDatabase()
-        Exec("INSERT INTO USERINFO(Badgenumber,Name,DEFAULTDEPTID) VALUES('7','Ann',1)")
+        TestDb.Exec("INSERT INTO USERINFO(Badgenumber,Name,DEFAULTDEPTID) VALUES('7','Ann',1)")
         Dim f As New Gardezo_nonatt
         f.Show()
         Using d = DialogAnswer.Always(DialogResult.OK)

@@ -5,18 +5,9 @@ Imports PremiumTime
 ''' window's handlers, and the Jet rules of the OleDb stand-in those jobs rest on.
 ''' </summary>
 Public Class DatabaseTests
-    Private Shared Sub Exec(ByVal sql As String, ParamArray values() As Object)
-        ' The program's own OleDbCommand (the stand-in), which System.Data's would hide here.
-        Dim cmd As Object = Activator.CreateInstance(clsConn.DBConn.GetType().Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, clsConn.DBConn)
-        For Each v In values
-            cmd.Parameters.AddWithValue("?", v)
-        Next
-        cmd.ExecuteNonQuery()
-    End Sub
-
     Private Shared Sub SeedUserAndPunch()
-        Exec("INSERT INTO USERINFO(Badgenumber,Name) VALUES (?,?)", "7", "Seven")
-        Exec("INSERT INTO CHECKINOUT(Badgenumber,CHECKTIME,SN) VALUES (?,?,?)", "7", New DateTime(2024, 3, 5, 8, 0, 0), "S")
+        TestDb.Exec("INSERT INTO USERINFO(Badgenumber,Name) VALUES (?,?)", "7", "Seven")
+        TestDb.Exec("INSERT INTO CHECKINOUT(Badgenumber,CHECKTIME,SN) VALUES (?,?,?)", "7", New DateTime(2024, 3, 5, 8, 0, 0), "S")
     End Sub
 
     ' Answers a file dialog as a user does: types the path into its name box and presses its button.
@@ -122,25 +113,25 @@ Public Class DatabaseTests
     <Fact>
     Public Sub JetDateLiteralsOfEachFormReadAsOneDate()
         TestDb.NewDatabase()
-        Exec("INSERT INTO CHECKINOUT(Badgenumber,CHECKTIME) VALUES ('1', #03/05/2024 14:07:09#)")
-        Exec("INSERT INTO CHECKINOUT(Badgenumber,CHECKTIME) VALUES ('2', #05/Mar/2024 2:07 PM#)")
-        Exec("INSERT INTO CHECKINOUT(Badgenumber,CHECKTIME) VALUES ('3', #3/5/2024 2:07:09 PM#)")
-        Exec("INSERT INTO CHECKINOUT(Badgenumber,CHECKTIME) VALUES ('4', DateValue('05/03/2024') + TimeValue('14:07:09'))")
-        Exec("INSERT INTO CHECKINOUT(Badgenumber,CHECKTIME) VALUES ('5', #25/03/2024#)")
+        TestDb.Exec("INSERT INTO CHECKINOUT(Badgenumber,CHECKTIME) VALUES ('1', #03/05/2024 14:07:09#)")
+        TestDb.Exec("INSERT INTO CHECKINOUT(Badgenumber,CHECKTIME) VALUES ('2', #05/Mar/2024 2:07 PM#)")
+        TestDb.Exec("INSERT INTO CHECKINOUT(Badgenumber,CHECKTIME) VALUES ('3', #3/5/2024 2:07:09 PM#)")
+        TestDb.Exec("INSERT INTO CHECKINOUT(Badgenumber,CHECKTIME) VALUES ('4', DateValue('05/03/2024') + TimeValue('14:07:09'))")
+        TestDb.Exec("INSERT INTO CHECKINOUT(Badgenumber,CHECKTIME) VALUES ('5', #25/03/2024#)")
         Assert.Equal(4L, TestDb.Scalar("SELECT COUNT(*) FROM CHECKINOUT WHERE CHECKTIME BETWEEN #03/05/2024 14:07# AND #03/05/2024 14:08#"))
         Assert.Equal(New DateTime(2024, 3, 25), TestDb.Scalar("SELECT CHECKTIME FROM CHECKINOUT WHERE Badgenumber='5'"))
-        Assert.Throws(Of FormatException)(Sub() Exec("INSERT INTO CHECKINOUT(CHECKTIME) VALUES (#13/13/2024#)"))
+        Assert.Throws(Of FormatException)(Sub() TestDb.Exec("INSERT INTO CHECKINOUT(CHECKTIME) VALUES (#13/13/2024#)"))
     End Sub
 
     <Fact>
     Public Sub PlaceholdersBindByPositionAndDuplicateColumnsTakeTheirTable()
         TestDb.NewDatabase()
-        Exec("INSERT INTO USERINFO(Name,Badgenumber) VALUES (@b, @a)", "Ann", "12")
-        Exec("INSERT INTO IMGONLINE(Badgenumber,IMAGENAME) VALUES (?, ?)", "12", "x.jpg")
+        TestDb.Exec("INSERT INTO USERINFO(Name,Badgenumber) VALUES (@b, @a)", "Ann", "12")
+        TestDb.Exec("INSERT INTO IMGONLINE(Badgenumber,IMAGENAME) VALUES (?, ?)", "12", "x.jpg")
         Dim dt = FunctionMain.GetData("SELECT USERINFO.Badgenumber, USERINFO.Name, IMGONLINE.* FROM USERINFO INNER JOIN IMGONLINE ON USERINFO.Badgenumber = IMGONLINE.Badgenumber")
         Assert.Equal("Ann", dt.Rows(0)("Name"))
         Assert.Equal("12", dt.Rows(0)("USERINFO.Badgenumber"))
         Assert.Equal("x.jpg", dt.Rows(0)("IMAGENAME"))
-        Assert.Throws(Of Mono.Data.Sqlite.SqliteException)(Sub() Exec("INSERT INTO USERINFO(Badgenumber) VALUES (?)", "12"))
+        Assert.Throws(Of Mono.Data.Sqlite.SqliteException)(Sub() TestDb.Exec("INSERT INTO USERINFO(Badgenumber) VALUES (?)", "12"))
     End Sub
 End Class

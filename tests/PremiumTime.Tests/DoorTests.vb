@@ -16,23 +16,15 @@ Public Class DoorTests
         DeviceConnection.TerminalFolder = folder
         Environment.SetEnvironmentVariable("TERMINAL_FOLDER", folder)
         File.WriteAllText(Path.Combine(folder, "127.0.0.1_5.txt"), "door=closed" & vbLf)
-        Exec("INSERT INTO Menuview (MID, MName) VALUES (1, 'Site')")
-        Exec("INSERT INTO Menusubview (IDSUB, MID, Mnum, MType, MNameMachine, MIPaddress, MPort, MCon) VALUES (7, 1, 5, 2, 'Gate', '127.0.0.1', 5005, 0)")
-        Exec("INSERT INTO USERINFO (Badgenumber, Name) VALUES ('11', 'Anan')")
-    End Sub
-
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Dim cmd As Object = Activator.CreateInstance(clsConn.DBConn.GetType().Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, clsConn.DBConn)
-        For Each v In values
-            cmd.Parameters.AddWithValue("?", v)
-        Next
-        cmd.ExecuteNonQuery()
+        TestDb.Exec("INSERT INTO Menuview (MID, MName) VALUES (1, 'Site')")
+        TestDb.Exec("INSERT INTO Menusubview (IDSUB, MID, Mnum, MType, MNameMachine, MIPaddress, MPort, MCon) VALUES (7, 1, 5, 2, 'Gate', '127.0.0.1', 5005, 0)")
+        TestDb.Exec("INSERT INTO USERINFO (Badgenumber, Name) VALUES ('11', 'Anan')")
     End Sub
 
     ''' <summary>Time zone 3: Sunday 08:00-17:00, the other days 09:30-18:00.</summary>
     Private Shared Sub Zone3()
         Dim d As Date = Today.AddHours(9.5), e As Date = Today.AddHours(18)
-        Exec("INSERT INTO ACTimeZones VALUES (3, 'Office', ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", Today.AddHours(8), Today.AddHours(17), d, e, d, e, d, e, d, e, d, e, d, e)
+        TestDb.Exec("INSERT INTO ACTimeZones VALUES (3, 'Office', ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", Today.AddHours(8), Today.AddHours(17), d, e, d, e, d, e, d, e, d, e, d, e)
     End Sub
 
     <Fact>

@@ -29,11 +29,6 @@ Public Class EmployeeTests
         End Using
     End Sub
 
-    Private Shared Sub Exec(ByVal sql As String)
-        Dim cmd As Object = Activator.CreateInstance(GetType(clsConn).Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, clsConn.DBConn)
-        cmd.ExecuteNonQuery()
-    End Sub
-
     <Fact>
     Public Sub AddThenEditEmployee()
         TestDb.NewDatabase()
@@ -68,9 +63,9 @@ Public Class EmployeeTests
     <Fact>
     Public Sub DeleteRemovesEmployeeEverywhere()
         TestDb.NewDatabase()
-        Exec("INSERT INTO USERINFO(Badgenumber, Name) VALUES ('5', 'Bob')")
+        TestDb.Exec("INSERT INTO USERINFO(Badgenumber, Name) VALUES ('5', 'Bob')")
         For Each t In {"TEMPLATE", "USER_OF_RUN", "USER_SPEDAY", "IMGONLINE"}
-            Exec("INSERT INTO " & t & "(Badgenumber) VALUES ('5')")
+            TestDb.Exec("INSERT INTO " & t & "(Badgenumber) VALUES ('5')")
         Next
         Dim f = OpenForm()
         f.DataGridView2.Rows(0).Selected = True
@@ -87,9 +82,9 @@ Public Class EmployeeTests
     <Fact>
     Public Sub TreeFiltersByDepartmentOrCompany()
         TestDb.NewDatabase()
-        Exec("INSERT INTO DEPARTMENTS(DEPTID, DEPTNAME, COMID) VALUES (2, 'Sales', 'OUR')")
-        Exec("INSERT INTO USERINFO(Badgenumber, Name, DEFAULTDEPTID) VALUES ('1', 'A', 1)")
-        Exec("INSERT INTO USERINFO(Badgenumber, Name, DEFAULTDEPTID) VALUES ('2', 'B', 2)")
+        TestDb.Exec("INSERT INTO DEPARTMENTS(DEPTID, DEPTNAME, COMID) VALUES (2, 'Sales', 'OUR')")
+        TestDb.Exec("INSERT INTO USERINFO(Badgenumber, Name, DEFAULTDEPTID) VALUES ('1', 'A', 1)")
+        TestDb.Exec("INSERT INTO USERINFO(Badgenumber, Name, DEFAULTDEPTID) VALUES ('2', 'B', 2)")
         Dim f = OpenForm()
         Assert.Equal(2, f.DataGridView2.Rows.Count)
         f.TreeView1.SelectedNode = f.TreeView1.Nodes("OUR").Nodes("2")
@@ -130,7 +125,7 @@ Public Class EmployeeTests
             f.bteditdept.PerformClick()
         End Using
         Assert.StartsWith("11" & vbTab & vbTab & "Carol", IO.File.ReadAllLines(file)(1))
-        Exec("DELETE FROM USERINFO")
+        TestDb.Exec("DELETE FROM USERINFO")
         Using Answer(Sub(d)
                          CType(d, Gardezo_ImportOld).TextBox1.Text = file
                          d.BeginInvoke(New Action(AddressOf CType(d, Gardezo_ImportOld).Button1.PerformClick))
@@ -145,9 +140,9 @@ Public Class EmployeeTests
     <Fact>
     Public Sub MoveSelectedEmployeesToAnotherDepartment()
         TestDb.NewDatabase()
-        Exec("INSERT INTO DEPARTMENTS(DEPTID, DEPTNAME, COMID) VALUES (2, 'Sales', 'OUR')")
-        Exec("INSERT INTO USERINFO(Badgenumber, Name) VALUES ('1', 'A')")
-        Exec("INSERT INTO USERINFO(Badgenumber, Name) VALUES ('2', 'B')")
+        TestDb.Exec("INSERT INTO DEPARTMENTS(DEPTID, DEPTNAME, COMID) VALUES (2, 'Sales', 'OUR')")
+        TestDb.Exec("INSERT INTO USERINFO(Badgenumber, Name) VALUES ('1', 'A')")
+        TestDb.Exec("INSERT INTO USERINFO(Badgenumber, Name) VALUES ('2', 'B')")
         Dim f = OpenForm()
         f.DataGridView2.ClearSelection()
         f.DataGridView2.Rows(1).Selected = True

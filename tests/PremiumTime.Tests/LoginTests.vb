@@ -1,25 +1,17 @@
 Imports PremiumTime
 
 Public Class LoginTests
-    Private Shared Sub Exec(ByVal sql As String, ParamArray values() As Object)
-        Dim cmd As Object = Activator.CreateInstance(GetType(clsConn).Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, clsConn.DBConn)
-        For Each v In values
-            cmd.Parameters.AddWithValue("?", v)
-        Next
-        cmd.ExecuteNonQuery()
-    End Sub
-
     ''' <summary>A new database with employee 7 as an administrator whose password is 1234.</summary>
     Private Shared Sub NewAdmin()
         TestDb.NewDatabase()
-        Exec("INSERT INTO USERINFO (Badgenumber, Name, SECURITYFLAGS, [PASSWORD]) VALUES (?, ?, 1, ?)", "7", "Somchai", clsConn.Encrypassword("1234"))
-        Exec("INSERT INTO ULogin (Badgenumber) VALUES (?)", "7")
+        TestDb.Exec("INSERT INTO USERINFO (Badgenumber, Name, SECURITYFLAGS, [PASSWORD]) VALUES (?, ?, 1, ?)", "7", "Somchai", clsConn.Encrypassword("1234"))
+        TestDb.Exec("INSERT INTO ULogin (Badgenumber) VALUES (?)", "7")
     End Sub
 
     <Fact>
     Public Sub AdministratorIsAddedGivenAPasswordAndRemoved()
         TestDb.NewDatabase()
-        Exec("INSERT INTO USERINFO (Badgenumber, Name) VALUES (?, ?)", "7", "Somchai")
+        TestDb.Exec("INSERT INTO USERINFO (Badgenumber, Name) VALUES (?, ?)", "7", "Somchai")
         Dim f As New Gardezo_authen
         f.Show()
         ' Each answer is posted, so the message box it opens is answered in turn.

@@ -6,15 +6,6 @@ Public Class RecordsExportTests
     Private Shared ReadOnly S As PremiumTime.My.MySettings = PremiumTime.My.MySettings.Default
     Private Shared ReadOnly T As String = vbTab
 
-    Private Shared Sub Exec(ByVal sql As String, ParamArray values() As Object)
-        clsConn.ConnectDBsql(clsConn.DBConn)
-        Dim cmd As Object = Activator.CreateInstance(clsConn.DBConn.GetType().Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, clsConn.DBConn)
-        For Each v In values
-            cmd.Parameters.AddWithValue("?", v)
-        Next
-        cmd.ExecuteNonQuery()
-    End Sub
-
     ''' <summary>Two employees, punches over 4-6 March 2024 (one on the 7th, outside the range); the screen opened on them.</summary>
     Private Shared Function OpenRecords() As frm_ExportText
         ' The settings' defaults, whatever an earlier run saved.
@@ -23,11 +14,11 @@ Public Class RecordsExportTests
         TestDb.NewDatabase()
         mdtext.sLanguage()
         Varmoduls.DeleteFile(Application.StartupPath & "\ExportText.dat")
-        Exec("INSERT INTO USERINFO(Badgenumber,SSN,Name,DEFAULTDEPTID) VALUES (?,?,?,1)", "1", "E1", "Ann")
-        Exec("INSERT INTO USERINFO(Badgenumber,SSN,Name,DEFAULTDEPTID) VALUES (?,?,?,1)", "2", "E2", "Bob")
+        TestDb.Exec("INSERT INTO USERINFO(Badgenumber,SSN,Name,DEFAULTDEPTID) VALUES (?,?,?,1)", "1", "E1", "Ann")
+        TestDb.Exec("INSERT INTO USERINFO(Badgenumber,SSN,Name,DEFAULTDEPTID) VALUES (?,?,?,1)", "2", "E2", "Bob")
         For Each p In {"1 4 8:01", "1 4 17:05", "1 5 8:10", "1 5 12:30", "1 5 17:20", "1 6 7:59", "1 6 16:45", "1 7 8:00", "2 4 7:55", "2 4 18:10", "2 6 9:00"}
             Dim a = p.Split(" "c)
-            Exec("INSERT INTO CHECKINOUT(Badgenumber,CHECKTIME,VERIFYCODE,SENSORID,SN) VALUES (?,?,?,?,?)", a(0), New Date(2024, 3, CInt(a(1))).Add(TimeSpan.Parse(a(2))), 1, "1", "S")
+            TestDb.Exec("INSERT INTO CHECKINOUT(Badgenumber,CHECKTIME,VERIFYCODE,SENSORID,SN) VALUES (?,?,?,?,?)", a(0), New Date(2024, 3, CInt(a(1))).Add(TimeSpan.Parse(a(2))), 1, "1", "S")
         Next
         Return Open()
     End Function
@@ -83,7 +74,7 @@ Public Class RecordsExportTests
         Dim png As New MemoryStream()
         Call New Bitmap(4, 4).Save(png, Imaging.ImageFormat.Png)
         For Each d In {"240305081000", "240310081000"}
-            Exec("INSERT INTO IMGONLINE(Badgenumber,IMAGENAME,DATEIMG,IMAG1) VALUES (?,?,?,?)", "1", "p", d, png.ToArray())
+            TestDb.Exec("INSERT INTO IMGONLINE(Badgenumber,IMAGENAME,DATEIMG,IMAG1) VALUES (?,?,?,?)", "1", "p", d, png.ToArray())
         Next
         Dim g = Search(f, f.TabPage5)
         Assert.Equal(1, g.Rows.Count)

@@ -2,14 +2,6 @@ Imports PremiumTime
 Imports LV = PremiumTime.Calculetor.ListValue
 
 Public Class ReportTests
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Dim cmd As Object = Activator.CreateInstance(clsConn.DBConn.GetType().Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, clsConn.DBConn)
-        For Each v In values
-            cmd.Parameters.AddWithValue("?", v)
-        Next
-        cmd.ExecuteNonQuery()
-    End Sub
-
     Private Shared Function Row(ByVal ParamArray cells() As String) As String
         Return String.Join(vbTab, cells)
     End Function
@@ -20,13 +12,13 @@ Public Class ReportTests
         mdtext.sLanguage()
         For Each u In {"1:Ann:F", "2:Bob:M"}
             Dim c = u.Split(":"c)
-            Exec("INSERT INTO USERINFO (Badgenumber, Name, SSN, Gender, BIRTHDAY, HIREDDAY) VALUES (?, ?, ?, ?, ?, ?)", c(0), c(1), "E0" & c(0), c(2), #1/2/1990#, #5/6/2020#)
-            Exec("INSERT INTO USER_SPEDAY (Badgenumber, STARTSPECDAY, ENDSPECDAY, YUANYING, REPORTSYMBL) VALUES (?, ?, ?, ?, 'S')", c(0), #3/5/2024#, #3/5/2024#, "flu " & c(1))
+            TestDb.Exec("INSERT INTO USERINFO (Badgenumber, Name, SSN, Gender, BIRTHDAY, HIREDDAY) VALUES (?, ?, ?, ?, ?, ?)", c(0), c(1), "E0" & c(0), c(2), #1/2/1990#, #5/6/2020#)
+            TestDb.Exec("INSERT INTO USER_SPEDAY (Badgenumber, STARTSPECDAY, ENDSPECDAY, YUANYING, REPORTSYMBL) VALUES (?, ?, ?, ?, 'S')", c(0), #3/5/2024#, #3/5/2024#, "flu " & c(1))
         Next
-        Exec("INSERT INTO HOLIDAYS (HOLIDAYNAME, STARTTIME) VALUES (?, ?)", "Songkran", #4/13/2024#)
-        Exec("INSERT INTO LEAVECLASS (LEAVENAME, REPORTSYMBOL) VALUES (?, ?)", "Sick", "S")
+        TestDb.Exec("INSERT INTO HOLIDAYS (HOLIDAYNAME, STARTTIME) VALUES (?, ?)", "Songkran", #4/13/2024#)
+        TestDb.Exec("INSERT INTO LEAVECLASS (LEAVENAME, REPORTSYMBOL) VALUES (?, ?)", "Sick", "S")
         For Each t In {#3/4/2024 8:00:00 AM#, #3/11/2024 9:00:00 AM#}
-            Exec("INSERT INTO CHECKINOUT (Badgenumber, CHECKTIME, SN) VALUES ('1', ?, 'U')", t)
+            TestDb.Exec("INSERT INTO CHECKINOUT (Badgenumber, CHECKTIME, SN) VALUES ('1', ?, 'U')", t)
         Next
     End Sub
 
@@ -146,15 +138,15 @@ Public Class ReportTests
     Public Sub WorkTimeOfTwoEmployeesOverTwoDays()
         Employees()
         Dim T = Function(h As Integer, m As Integer) New Date(1899, 12, 30, h, m, 0)
-        Exec("INSERT INTO SCHCLASS (SCHCLASSID, STARTTIME, ENDTIME, CHECKINTIME1, CHECKINTIME2, CHECKOUTTIME1, CHECKOUTTIME2, LATEMINUTES, EARLYMINUTES, CBOT, CAOT, AOT1, AOT2) VALUES (7, ?, ?, ?, ?, ?, ?, 5, 10, 0, 1, ?, ?)", T(8, 0), T(17, 0), T(6, 0), T(10, 0), T(16, 0), T(20, 0), T(17, 30), T(20, 0))
-        Exec("INSERT INTO NUM_RUN (NUM_RUNID, NAME, CYLE, UNITS) VALUES (3, ?, 1, 1)", "Day")
+        TestDb.Exec("INSERT INTO SCHCLASS (SCHCLASSID, STARTTIME, ENDTIME, CHECKINTIME1, CHECKINTIME2, CHECKOUTTIME1, CHECKOUTTIME2, LATEMINUTES, EARLYMINUTES, CBOT, CAOT, AOT1, AOT2) VALUES (7, ?, ?, ?, ?, ?, ?, 5, 10, 0, 1, ?, ?)", T(8, 0), T(17, 0), T(6, 0), T(10, 0), T(16, 0), T(20, 0), T(17, 30), T(20, 0))
+        TestDb.Exec("INSERT INTO NUM_RUN (NUM_RUNID, NAME, CYLE, UNITS) VALUES (3, ?, 1, 1)", "Day")
         For wd As Integer = 1 To 5
-            Exec("INSERT INTO NUM_RUN_DEIL (NUM_RUNID, SCHCLASSID, SDAYS) VALUES (3, 7, ?)", wd)
+            TestDb.Exec("INSERT INTO NUM_RUN_DEIL (NUM_RUNID, SCHCLASSID, SDAYS) VALUES (3, 7, ?)", wd)
         Next
-        Exec("INSERT INTO USER_OF_RUN (USERID, NUM_OF_RUN_ID, STARTDATE, ENDDATE) SELECT USERID, 3, ?, ? FROM USERINFO", #1/1/2024#, #12/31/2024#)
-        Exec("DELETE FROM CHECKINOUT")
+        TestDb.Exec("INSERT INTO USER_OF_RUN (USERID, NUM_OF_RUN_ID, STARTDATE, ENDDATE) SELECT USERID, 3, ?, ? FROM USERINFO", #1/1/2024#, #12/31/2024#)
+        TestDb.Exec("DELETE FROM CHECKINOUT")
         For Each p In {"1 3/4/2024 8:12", "1 3/4/2024 18:45", "1 3/5/2024 7:55", "1 3/5/2024 17:05", "2 3/4/2024 7:50", "2 3/4/2024 17:00", "2 3/5/2024 8:00"}
-            Exec("INSERT INTO CHECKINOUT (Badgenumber, CHECKTIME, SN) VALUES (?, ?, 'U')", p.Split(" "c)(0), Date.Parse(p.Substring(2), Globalization.CultureInfo.InvariantCulture))
+            TestDb.Exec("INSERT INTO CHECKINOUT (Badgenumber, CHECKTIME, SN) VALUES (?, ?, 'U')", p.Split(" "c)(0), Date.Parse(p.Substring(2), Globalization.CultureInfo.InvariantCulture))
         Next
         Dim main As New MDIParentmain
         main.Show()

@@ -6,14 +6,6 @@ Imports PremiumTime
 ''' Gardezo_employeeOption), through the forms' own handlers on a new database.
 ''' </summary>
 Public Class ShiftTests
-    Private Shared Sub Exec(ByVal sql As String, ParamArray values() As Object)
-        Dim cmd As Object = Activator.CreateInstance(clsConn.DBConn.GetType().Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, clsConn.DBConn)
-        For Each v In values
-            cmd.Parameters.AddWithValue("?", v)
-        Next
-        cmd.ExecuteNonQuery()
-    End Sub
-
     ''' <summary>Fills the program's dialogs with fill; message boxes are answered OK.</summary>
     Private Shared Function Answer(ByVal fill As Action(Of Form)) As DialogAnswer
         Return New DialogAnswer(Sub(f)
@@ -37,9 +29,9 @@ Public Class ShiftTests
     End Sub
 
     Private Shared Sub NewShiftWithTimetable()
-        Exec("INSERT INTO SCHCLASS(SCHNAME,STARTTIME,ENDTIME) VALUES (?,?,?)", "Day", #8:00:00 AM#, #5:00:00 PM#)
-        Exec("INSERT INTO NUM_RUN(NAME,CYLE,UNITS) VALUES (?,?,?)", "Morning", 1, 1)
-        Exec("INSERT INTO NUM_RUN_DEIL(NUM_RUNID,SCHCLASSID,SDAYS) VALUES (?,?,?)", 1, 1, 1)
+        TestDb.Exec("INSERT INTO SCHCLASS(SCHNAME,STARTTIME,ENDTIME) VALUES (?,?,?)", "Day", #8:00:00 AM#, #5:00:00 PM#)
+        TestDb.Exec("INSERT INTO NUM_RUN(NAME,CYLE,UNITS) VALUES (?,?,?)", "Morning", 1, 1)
+        TestDb.Exec("INSERT INTO NUM_RUN_DEIL(NUM_RUNID,SCHCLASSID,SDAYS) VALUES (?,?,?)", 1, 1, 1)
     End Sub
 
     <Fact>
@@ -71,7 +63,7 @@ Public Class ShiftTests
     <Fact>
     Public Sub ShiftAddedRenamedWithTimetableOnMonday()
         TestDb.NewDatabase()
-        Exec("INSERT INTO SCHCLASS(SCHNAME,STARTTIME,ENDTIME) VALUES (?,?,?)", "Day", #8:00:00 AM#, #5:00:00 PM#)
+        TestDb.Exec("INSERT INTO SCHCLASS(SCHNAME,STARTTIME,ENDTIME) VALUES (?,?,?)", "Day", #8:00:00 AM#, #5:00:00 PM#)
         PremiumTime.My.MySettings.Default.NUMRUNID = ""
         Dim f As New frm_Table
         f.Show()
@@ -105,7 +97,7 @@ Public Class ShiftTests
     Public Sub ShiftInUseIsNotDeleted()
         TestDb.NewDatabase()
         NewShiftWithTimetable()
-        Exec("INSERT INTO USER_OF_RUN(USERID,NUM_OF_RUN_ID,STARTDATE,ENDDATE) VALUES (?,?,?,?)", 1, 1, #5/1/2024#, #5/31/2024#)
+        TestDb.Exec("INSERT INTO USER_OF_RUN(USERID,NUM_OF_RUN_ID,STARTDATE,ENDDATE) VALUES (?,?,?,?)", 1, 1, #5/1/2024#, #5/31/2024#)
         PremiumTime.My.MySettings.Default.NUMRUNID = "1"
         Dim f As New frm_Table
         f.Show()
@@ -115,7 +107,7 @@ Public Class ShiftTests
         End Using
         Assert.Equal(1L, TestDb.Scalar("SELECT COUNT(*) FROM NUM_RUN"))
         Assert.Equal(1L, TestDb.Scalar("SELECT COUNT(*) FROM NUM_RUN_DEIL"))
-        Exec("DELETE FROM USER_OF_RUN")
+        TestDb.Exec("DELETE FROM USER_OF_RUN")
         Using DialogAnswer.Always(DialogResult.OK)
             f.ToolStripButton3.PerformClick()
         End Using
@@ -128,8 +120,8 @@ Public Class ShiftTests
     Public Sub TwoEmployeesGivenTheShiftFromDateToDate()
         TestDb.NewDatabase()
         NewShiftWithTimetable()
-        Exec("INSERT INTO USERINFO(Badgenumber,Name,DEFAULTDEPTID) VALUES (?,?,?)", "1", "Ann", 1)
-        Exec("INSERT INTO USERINFO(Badgenumber,Name,DEFAULTDEPTID) VALUES (?,?,?)", "2", "Bob", 1)
+        TestDb.Exec("INSERT INTO USERINFO(Badgenumber,Name,DEFAULTDEPTID) VALUES (?,?,?)", "1", "Ann", 1)
+        TestDb.Exec("INSERT INTO USERINFO(Badgenumber,Name,DEFAULTDEPTID) VALUES (?,?,?)", "2", "Bob", 1)
         Dim f As New frm_employeeTable
         f.Show()
         f.TreeView1.SelectedNode = f.TreeView1.Nodes(0)

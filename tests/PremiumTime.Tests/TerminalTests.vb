@@ -33,11 +33,6 @@ Public Class TerminalTests
         Return File.ReadAllText(Path.Combine(folder, "127.0.0.1_" & number & ".txt"))
     End Function
 
-    Private Shared Sub Exec(ByVal sql As String)
-        Dim cmd As Object = Activator.CreateInstance(clsConn.DBConn.GetType().Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, clsConn.DBConn)
-        cmd.ExecuteNonQuery()
-    End Sub
-
     ''' <summary>Adds a terminal through Dia_fromnode as btAddmachine does.</summary>
     Private Shared Sub AddTerminal(ByVal name As String, ByVal number As Integer, ByVal model As String)
         Dim d As New Dia_fromnode
@@ -89,8 +84,8 @@ Public Class TerminalTests
 
     <Fact>
     Public Sub UploadEmployeeFingerprint()
-        Exec("INSERT INTO USERINFO (Badgenumber, Name) VALUES ('9', 'Nine')")
-        Exec("INSERT INTO TEMPLATE (Badgenumber, FINGERID, TEMPLATE) VALUES ('9', 3, '" & New String("1"c, 2808) & "')")
+        TestDb.Exec("INSERT INTO USERINFO (Badgenumber, Name) VALUES ('9', 'Nine')")
+        TestDb.Exec("INSERT INTO TEMPLATE (Badgenumber, FINGERID, TEMPLATE) VALUES ('9', 3, '" & New String("1"c, 2808) & "')")
         AddTerminal("Front", 1, "CM210")
         Dim f = Connected()
         f.TabControl1.SelectedIndex = 1
@@ -116,7 +111,7 @@ Public Class TerminalTests
 
     <Fact>
     Public Sub DownloadLogsFromCurrentAndAllTerminals()
-        Exec("INSERT INTO USERINFO (Badgenumber, Name) VALUES ('1', 'Anan')")
+        TestDb.Exec("INSERT INTO USERINFO (Badgenumber, Name) VALUES ('1', 'Anan')")
         Terminal(2, "log" & vbTab & "din=1" & vbTab & "time=2024-05-02 17:00:00")
         AddTerminal("Front", 1, "CM210")
         AddTerminal("Back", 2, "CM210")

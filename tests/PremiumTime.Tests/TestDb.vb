@@ -26,6 +26,17 @@ Public Module TestDb
         End Try
     End Function
 
+    ''' <summary>Runs a statement with ? parameters through the program's own OleDbCommand (the stand-in),
+    ''' which System.Data's would hide here.</summary>
+    Public Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
+        clsConn.ConnectDBsql(clsConn.DBConn)
+        Dim cmd As Object = Activator.CreateInstance(GetType(clsConn).Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, clsConn.DBConn)
+        For Each v In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        cmd.ExecuteNonQuery()
+    End Sub
+
     Public Function Scalar(ByVal sql As String) As Object
         Return FunctionMain.GetData(sql).Rows(0)(0)
     End Function
