@@ -40,6 +40,7 @@ Public Class StartTests
         s.Reload()
         Assert.Equal("0", s.SetImagebk)
         Assert.Equal("O", s.sCOUT)
+        Assert.Equal(s.Properties("DBConnect").DefaultValue, PremiumTime.My.Resources.DBConn)
     End Sub
 
     <Fact>
