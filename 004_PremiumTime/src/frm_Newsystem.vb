@@ -44,6 +44,9 @@ Public Class frm_Newsystem
                 chkStr = "Delete From USERINFO"
                 cmd = New OleDbCommand(chkStr, clsConn.DBConn)
                 cmd.ExecuteNonQuery()
+                ' The administrators who log in go with the employees they are.
+                cmd = New OleDbCommand("Delete From ULogin", clsConn.DBConn)
+                cmd.ExecuteNonQuery()
             Catch ex As Exception
             End Try
             Try
@@ -158,6 +161,8 @@ Public Class frm_Newsystem
                     Dim chkStr As String = ""
                     chkStr = "Delete From USERINFO"
                     cmd = New OleDbCommand(chkStr, clsConn.DBConn)
+                    cmd.ExecuteNonQuery()
+                    cmd = New OleDbCommand("Delete From ULogin", clsConn.DBConn)
                     cmd.ExecuteNonQuery()
                 Catch ex As Exception
 

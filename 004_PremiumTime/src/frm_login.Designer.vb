@@ -41,7 +41,7 @@ Partial Class frm_login
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(70, 13)
         Me.Label1.TabIndex = 4
-        Me.Label1.Text = "รหัสพนักงาน"
+        Me.Label1.Text = "รหัสที่เครื่อง"
         '
         'Label2
         '

@@ -7,7 +7,7 @@ Public Class frm_login
 
     Private Sub frm_login_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Label1.Text = m223
+            Label1.Text = m224
             btok.Text = m217
             btcancel.Text = m218
         Catch ex As Exception

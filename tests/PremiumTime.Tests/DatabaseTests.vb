@@ -22,6 +22,7 @@ Public Class DatabaseTests
         SeedUserAndPunch()
         Dim f As New MDIParentmain
         f.Show()
+        TestDb.Exec("INSERT INTO ULogin(Badgenumber) VALUES (?)", "7")
         Using d As New DialogAnswer(Sub(w)
                                         ' The form shows as modal while its Load asks; it is closed once shown.
                                         If TypeOf w Is frm_Newsystem Then AddHandler w.Shown, Sub() w.Close() Else w.DialogResult = DialogResult.OK : w.Close()
@@ -30,6 +31,7 @@ Public Class DatabaseTests
             Assert.Contains(d.Texts, Function(t) t.Contains(mdtext.m198))
         End Using
         Assert.Equal(0L, TestDb.Scalar("SELECT COUNT(*) FROM USERINFO"))
+        Assert.Equal(0L, TestDb.Scalar("SELECT COUNT(*) FROM ULogin"))
         Assert.Equal(0L, TestDb.Scalar("SELECT COUNT(*) FROM CHECKINOUT"))
         Assert.Equal(1L, TestDb.Scalar("SELECT COUNT(*) FROM DEPARTMENTS"))
         f.Dispose()
