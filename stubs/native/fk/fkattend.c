@@ -16,30 +16,13 @@
 #include <stdio.h>
 #include <stdlib.h>
 #include <string.h>
+#include "../terminal_folder.h"
 
 #define MAX_HANDLE 64
 #define MAX_LINES 4096
 #define LINE_LEN 8192
 
 static char paths[MAX_HANDLE + 1][4096];   /* the file of each handle index */
-
-static void folder(char *out, size_t size)
-{
-    const char *env = getenv("TERMINAL_FOLDER");
-    Dl_info info;
-    char *slash;
-    if (env && *env) {
-        snprintf(out, size, "%s", env);
-        return;
-    }
-    if (dladdr((void *)folder, &info) && info.dli_fname && strlen(info.dli_fname) < size - 16) {
-        strcpy(out, info.dli_fname);
-        slash = strrchr(out, '/');
-        strcpy(slash ? slash + 1 : out, "terminals");
-        return;
-    }
-    snprintf(out, size, "terminals");
-}
 
 static int valid(int handle) { return handle >= 1 && handle <= MAX_HANDLE && paths[handle][0]; }
 

@@ -13,6 +13,7 @@
 #include <stdio.h>
 #include <stdlib.h>
 #include <string.h>
+#include "../terminal_folder.h"
 #include <time.h>
 
 #define MAX_MACHINE 256
@@ -23,24 +24,6 @@ static char paths[MAX_MACHINE][4096];      /* the file of each opened machine nu
 static char *lines[MAX_LINES];
 static int nlines;
 static int cursor[MAX_MACHINE];            /* GetAllUserID's next line */
-
-static void folder(char *out, size_t size)
-{
-    const char *env = getenv("TERMINAL_FOLDER");
-    Dl_info info;
-    char *slash;
-    if (env && *env) {
-        snprintf(out, size, "%s", env);
-        return;
-    }
-    if (dladdr((void *)folder, &info) && info.dli_fname && strlen(info.dli_fname) < size - 16) {
-        strcpy(out, info.dli_fname);
-        slash = strrchr(out, '/');
-        strcpy(slash ? slash + 1 : out, "terminals");
-        return;
-    }
-    snprintf(out, size, "terminals");
-}
 
 static int load(int machine)
 {
