@@ -277,8 +277,8 @@ Public Class Gardezo_Company
                         Dim PhotoInPut() As Byte = If(Photopath = "", Nothing, GetPhoto(Photopath))
                         Dim com As OleDbCommand
                         Sqlstr = "INSERT INTO COMPANY(COMID,COMNAMETH,COMNAMEEN,ADDRESSTH1,ADDRESSTH2,PROVICETH,ZIPCODETH,PHONE,FAX,CODENUMBER,CODETAX"
-                        ' COMLOGO and its parameter are added only when a file was picked in this
-                        ' session. Otherwise the column is left out, which on edit keeps the logo
+                        ' COMLOGO and its parameter are added only when a file was picked for this
+                        ' save. Otherwise the column is left out, which on edit keeps the logo
                         ' already stored.
                         If Not Photopath = "" Then
                             Sqlstr &= ",COMLOGO"
@@ -492,6 +492,7 @@ Public Class Gardezo_Company
             txtcodesocial.Text = ""
             txtphone.Text = ""
             txtfax.Text = ""
+            Photopath = ""
         Catch ex As Exception
 
         End Try

@@ -19,10 +19,6 @@ Partial Public Class Gardezo_exporttxt
             Export_advance()
         Catch ex As Exception
         End Try
-        Try
-            Txtdir.Text = My.Settings.strex
-        Catch ex As Exception
-        End Try
         TestLoan = New Loan
         Try
             If File.Exists(Application.StartupPath & "\" & FileName) Then
@@ -54,6 +50,12 @@ Partial Public Class Gardezo_exporttxt
             End If
         Catch ex As Exception
             TestLoan = New Loan
+        End Try
+        ' The saved path is shown after the saved type: restoring the type runs ChkPath, which
+        ' would rewrite the path while no type is checked yet.
+        Try
+            Txtdir.Text = My.Settings.strex
+        Catch ex As Exception
         End Try
         Try
             Dim saved As List(Of String) = Nothing

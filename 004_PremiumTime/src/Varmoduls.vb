@@ -78,7 +78,11 @@ Public Module Varmoduls
         Return ""
     End Function
 
+    ''' <summary>
+    ''' A new COMID. It starts with a letter so that CInt never reads it: the company trees tell a
+    ''' company node (COMID) from a department node (DEPTID) by whether CInt reads its key.
+    ''' </summary>
     Public Function GetRandomPasswordUsingGUID(ByVal length As Integer) As String
-        Return Guid.NewGuid().ToString("N").Substring(0, length).ToUpper()
+        Return "C" & Guid.NewGuid().ToString("N").Substring(0, length - 1).ToUpper()
     End Function
 End Module

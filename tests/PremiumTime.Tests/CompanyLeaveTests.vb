@@ -55,7 +55,15 @@ Public Class CompanyLeaveTests
             f.btaccept.PerformClick()
             Assert.Equal("Acme Ltd", TestDb.Scalar("SELECT COMNAMEEN FROM COMPANY WHERE COMNAMETH='Acme'"))
             Assert.Equal(1, Count("FROM COMPANY WHERE COMNAMETH='Acme' AND COMLOGO IS NOT NULL"))
+            ' The logo goes with the save it was picked for, not into the next company saved.
+            PickCompany(f, "Our Company")
+            f.btedit.PerformClick()
+            f.txtfax.Text = "02"
+            f.btaccept.PerformClick()
+            Assert.Equal(1, Count("FROM COMPANY WHERE COMLOGO IS NOT NULL"))
             Dim sID As String = TestDb.Scalar("SELECT COMID FROM COMPANY WHERE COMNAMETH='Acme'")
+            ' The trees take a key that CInt reads for a department's, so a company's never reads.
+            Assert.Throws(Of InvalidCastException)(Function() CInt(sID))
             ' Refused: the main company, and a company that still has departments.
             PickCompany(f, "Our Company")
             f.btdelete.PerformClick()

@@ -44,6 +44,9 @@ Public Class DatabaseTests
         Dim f As New frm_Newsystem
         Using DialogAnswer.Always(DialogResult.Cancel)
             f.Show()
+            ' Its six buttons show in the window, which can be closed.
+            Assert.True(f.ControlBox)
+            Assert.All({f.btdeleteDept, f.btdeleteUser, f.btdeleteFinger, f.btdeleteAtt, f.btTimetable, f.btdeleteshiff}, Sub(b) Assert.True(f.ClientRectangle.Contains(b.Bounds)))
             f.btdeleteAtt.PerformClick()
         End Using
         Assert.Equal(1L, TestDb.Scalar("SELECT COUNT(*) FROM CHECKINOUT"))

@@ -40,11 +40,14 @@ Public Class ImportUsbTests
     Public Sub LinesThatDoNotReadAsARecordAreRefused()
         Dim dir = TestDb.NewDatabase()
         Dim refused As Integer
-        Dim stored = ImportUSB.ImportFile(WriteFile(dir, "00003" & vbTab & "31/12/2024 23:59", "",
-                                                    "00003 31/12/2024 23:59", "ABC" & vbTab & "31/12/2024 23:59",
-                                                    "00003" & vbTab & "12/31/2024 23:59", "00003" & vbTab & "31/12/2024 23:59" & vbTab & "FP"), refused)
-        Assert.Equal(1, stored)
+        Dim file = WriteFile(dir, "00003" & vbTab & "31/12/2024 23:59", "",
+                             "00003 31/12/2024 23:59", "ABC" & vbTab & "31/12/2024 23:59",
+                             "00003" & vbTab & "12/31/2024 23:59", "00003" & vbTab & "31/12/2024 23:59" & vbTab & "FP")
+        Assert.Equal(1, ImportUSB.ImportFile(file, refused))
         Assert.Equal(4, refused)
+        ' A second import stores no punch twice.
+        Assert.Equal(0, ImportUSB.ImportFile(file, refused))
+        Assert.Equal(5, refused)
         Assert.Equal(1L, TestDb.Scalar("SELECT COUNT(*) FROM CHECKINOUT"))
     End Sub
 End Class

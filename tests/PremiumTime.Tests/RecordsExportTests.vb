@@ -65,6 +65,8 @@ Public Class RecordsExportTests
         Assert.Equal("1,E1,Ann,Our Company,05/03/2024,08:10,17:20,3", Row(g, 1, 0, 1, 2, 3, 4, 5, 6, 7))
         Assert.Equal("2,05/03/2024,-------,-------,0", Row(g, 4, 0, 4, 5, 6, 7))
         Assert.Equal("2,06/03/2024,09:00,-------,1", Row(g, 5, 0, 4, 5, 6, 7))
+        f.CheckBox2.Checked = True
+        Assert.Equal("Finger", Row(Search(f, f.TabPage1), 0, 6))
         f.Dispose()
     End Sub
 
@@ -73,23 +75,26 @@ Public Class RecordsExportTests
         Dim f = OpenRecords()
         Dim png As New MemoryStream()
         Call New Bitmap(4, 4).Save(png, Imaging.ImageFormat.Png)
-        For Each d In {"240305081000", "240310081000"}
+        For Each d In {"240305081000", "240313081000", "240320081000"}
             TestDb.Exec("INSERT INTO IMGONLINE(Badgenumber,IMAGENAME,DATEIMG,IMAG1) VALUES (?,?,?,?)", "1", "p", d, png.ToArray())
         Next
+        f.DateTimePicker2.Value = New Date(2024, 3, 14)
         Dim g = Search(f, f.TabPage5)
-        Assert.Equal(1, g.Rows.Count)
+        Assert.Equal(2, g.Rows.Count)
         Assert.Equal("1,E1,Ann,Our Company,Our Company,05/03/2024 08:10:00", Row(g, 0, 0, 1, 2, 3, 4, 5))
+        Assert.Equal("13/03/2024 08:10:00", Row(g, 1, 5))
         Assert.IsAssignableFrom(Of Image)(g.Rows(0).Cells(6).Value)
         f.Dispose()
     End Sub
 
     ''' <summary>Opens the export dialog by the screen's Export button; setup fills it (no asserts there: the modal
-    ''' must close), then Export (or Save settings) is clicked. Returns the modal windows' texts.</summary>
+    ''' must close), then Export (or Save settings) is clicked. Returns the modal windows' texts. With no file the
+    ''' dialog keeps the path it shows.</summary>
     Private Shared Function Export(ByVal f As frm_ExportText, ByVal file As String, ByVal setup As Action(Of Gardezo_exporttxt), Optional ByVal save As Boolean = False) As List(Of String)
         Using d As New DialogAnswer(Sub(w)
                                         Dim x = TryCast(w, Gardezo_exporttxt)
                                         If x Is Nothing Then w.Close() : Exit Sub
-                                        x.Txtdir.Text = file
+                                        If file IsNot Nothing Then x.Txtdir.Text = file
                                         x.CheckBox1.Checked = False
                                         setup(x)
                                         x.BeginInvoke(New Action(Sub()
@@ -133,11 +138,12 @@ Public Class RecordsExportTests
     Public Sub SavedCustomSeparatorAndPadding()
         Dim f = OpenRecords()
         Search(f, f.TabPage1)
-        Dim target = Path.Combine(Path.GetTempPath(), "rec2.txt"), old = S.strex
+        Dim target = Path.Combine(Path.GetTempPath(), "rec2.doc"), old = S.strex
         Dim custom As Boolean
         Try
             ' Settings saved in one export dialog are what the next one exports with.
             Export(f, target, Sub(x)
+                                  x.RadioButton3.Checked = True
                                   x.TextBox4.Text = "000"
                                   x.RadioButton8.Checked = True
                                   x.txtChboxmidle.Checked = True
@@ -149,6 +155,11 @@ Public Class RecordsExportTests
                               End Sub, True)
             Export(f, target, Sub(x) custom = x.RadioButton8.Checked)
             Assert.True(custom)
+            ' The next dialog shows the path exported to and exports to it again.
+            Dim shown As String = Nothing
+            File.Delete(target)
+            Export(f, Nothing, Sub(x) shown = x.Txtdir.Text)
+            Assert.Equal(target, shown)
             Assert.Equal("001|Ann|Our Company|04/03/2024 08:01:00|1|1||S|Our Company|#", File.ReadAllLines(target)(0))
         Finally
             S.strex = old

@@ -121,9 +121,43 @@ Public Class TerminalTests
         Assert.Equal("7", TestDb.Scalar("SELECT Name FROM USERINFO WHERE Badgenumber='7'").ToString)
         Assert.Equal("Anan", TestDb.Scalar("SELECT Name FROM USERINFO WHERE Badgenumber='1'").ToString)
         f.AllMachineToolStripMenuItem.PerformClick()
-        Assert.Equal(5L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM CHECKINOUT")))
+        Assert.Equal(3L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM CHECKINOUT")))
+        Assert.Contains("Front : 0 ", String.Join("|", f.recordListBox.Items.Cast(Of String)))
         Assert.Contains("Back : 1 ", String.Join("|", f.recordListBox.Items.Cast(Of String)))
         Assert.Equal(1, Module1.DDN)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PhotosDownloadedToTheFolderBesideTheProgram()
+        Dim jpg As New MemoryStream()
+        Call New Bitmap(2, 2).Save(jpg, Imaging.ImageFormat.Jpeg)
+        File.WriteAllBytes(Path.Combine(folder, "1.jpg"), jpg.ToArray())
+        Terminal(1, "user" & vbTab & "din=1" & vbTab & "name=Anan", "enroll" & vbTab & "din=1" & vbTab & "type=0" & vbTab & "fp=0A", "photo" & vbTab & "din=1" & vbTab & "file=1.jpg")
+        AddTerminal("Front", 1, "CM210")
+        Dim f = Connected()
+        Dim S = PremiumTime.My.MySettings.Default, keep = S.SetImagebk, keepDir = S.ImageDri
+        ' The folder that ships beside the program (the test host's own folder is elsewhere).
+        S.ImageDri = Path.Combine(Path.GetDirectoryName(GetType(frm_realtime).Assembly.Location), "ImageEnroll")
+        S.SetImagebk = "0"
+        Try
+            f.Button19.PerformClick()
+            Finish(f)
+            f.btselects.PerformClick()
+            ' The first download shows the photo panel and its switch to the folder.
+            f.Button4.PerformClick()
+            Finish(f)
+            f.Button22.PerformClick()
+            f.Button4.PerformClick()
+            Finish(f)
+            Dim shot = Path.Combine(S.ImageDri, f.CheckedListBox1.Items(0).ToString & ".jpg")
+            Assert.Equal(jpg.ToArray(), File.ReadAllBytes(shot))
+            File.Delete(shot)
+        Finally
+            S.SetImagebk = keep
+            S.ImageDri = keepDir
+            S.Save()
+        End Try
         f.Close()
     End Sub
 

@@ -82,6 +82,8 @@ CREATE TABLE ULogin (
     Badgenumber TEXT COLLATE NOCASE
 );
 
+-- One punch of a badge at one time: the writers (Zkmodule.InsertDataCHEKINOUT, ...BURY) count a
+-- refused insert as a punch already stored, so downloading or importing again adds only new ones.
 CREATE TABLE CHECKINOUT (
     CHECKID INTEGER PRIMARY KEY AUTOINCREMENT,
     USERID INT,
@@ -91,7 +93,8 @@ CREATE TABLE CHECKINOUT (
     VERIFYCODE INT,
     SENSORID TEXT COLLATE NOCASE,
     WorkCode INT,
-    SN TEXT COLLATE NOCASE
+    SN TEXT COLLATE NOCASE,
+    UNIQUE (Badgenumber, CHECKTIME)
 );
 
 CREATE TABLE CODEJOB (
@@ -269,3 +272,9 @@ INSERT INTO DEPARTMENTS (DEPTID, DEPTNAME, SUPDEPTID, COMID) VALUES (1, 'Our Com
 INSERT INTO Groupmachine (GID, GName) VALUES (1, 'Standard Device');
 INSERT INTO Groupmachine (GID, GName) VALUES (2, 'G-Series (G6)');
 INSERT INTO Groupmachine (GID, GName) VALUES (3, 'G-Series (G8)');
+-- The verify codes of the terminals' logs (frm_ExportText's "Show Mode").
+INSERT INTO MODE (NUMBERMODE, VALUEMODE) VALUES (1, 'Finger');
+INSERT INTO MODE (NUMBERMODE, VALUEMODE) VALUES (2, 'Password');
+INSERT INTO MODE (NUMBERMODE, VALUEMODE) VALUES (3, 'Card');
+-- The group frm_realtime adds every terminal under (MID 0); the upload screen joins it.
+INSERT INTO Menuview (MID, MName) VALUES (0, 'Terminals');
