@@ -16,13 +16,7 @@ Public Class DoorTests
         DeviceConnection.TerminalFolder = folder
         Environment.SetEnvironmentVariable("TERMINAL_FOLDER", folder)
         File.WriteAllText(Path.Combine(folder, "127.0.0.1_5.txt"), "door=closed" & vbLf)
-        ' The G6 terminal, added as frm_realtime's btAddmachine adds it.
-        Dim t As New Dia_fromnode With {.ValueFromParent = "0"}
-        t.Show()
-        t.txtNewNodeName.Text = "Gate" : t.txtmachinenum.Value = 5 : t.txttypemodel.SelectedIndex = 1
-        t.txtIpaddress.Text = "127.0.0.1" : t.txtport.Text = "5005"
-        t.btnSubmit.PerformClick()
-        t.Dispose()
+        TestDb.AddTerminal("Gate", 5, "CM210", 1)
         TestDb.Exec("INSERT INTO USERINFO (Badgenumber, Name) VALUES ('11', 'Anan')")
     End Sub
 

@@ -33,18 +33,6 @@ Public Class TerminalTests
         Return File.ReadAllText(Path.Combine(folder, "127.0.0.1_" & number & ".txt"))
     End Function
 
-    ''' <summary>Adds a terminal through Dia_fromnode as btAddmachine does.</summary>
-    Private Shared Sub AddTerminal(ByVal name As String, ByVal number As Integer, ByVal model As String)
-        Dim d As New Dia_fromnode
-        d.Show()
-        d.txtNewNodeName.Text = name
-        d.txtmachinenum.Value = number
-        d.txtmodel.Text = model
-        d.txtIpaddress.Text = "127.0.0.1"
-        d.btnSubmit.PerformClick()
-        d.Dispose()
-    End Sub
-
     ''' <summary>Opens the terminal screen and connects to its first terminal.</summary>
     Private Shared Function Connected() As frm_realtime
         Dim f As New frm_realtime
@@ -65,7 +53,7 @@ Public Class TerminalTests
 
     <Fact>
     Public Sub AddConnectReadUsersAndDownloadEnrolments()
-        AddTerminal("Front", 1, "CM210")
+        TestDb.AddTerminal("Front", 1, "CM210")
         Dim f = Connected()
         Assert.Equal(1, f.ListView1.Items(0).ImageIndex)
         Assert.True(f.TabControl1.Enabled)
@@ -86,7 +74,7 @@ Public Class TerminalTests
     Public Sub UploadEmployeeFingerprint()
         TestDb.Exec("INSERT INTO USERINFO (Badgenumber, Name) VALUES ('9', 'Nine')")
         TestDb.Exec("INSERT INTO TEMPLATE (Badgenumber, FINGERID, TEMPLATE) VALUES ('9', 3, '" & New String("1"c, 2808) & "')")
-        AddTerminal("Front", 1, "CM210")
+        TestDb.AddTerminal("Front", 1, "CM210")
         Dim f = Connected()
         f.TabControl1.SelectedIndex = 1
         Assert.Equal("9:Nine", f.CheckedListBox2.Items(0).ToString)
@@ -99,7 +87,7 @@ Public Class TerminalTests
 
     <Fact>
     Public Sub ReadAndSetClock()
-        AddTerminal("Front", 1, "CM210")
+        TestDb.AddTerminal("Front", 1, "CM210")
         Dim f = Connected()
         f.TabControl1.SelectedIndex = 2
         f.Button12.PerformClick()
@@ -113,8 +101,8 @@ Public Class TerminalTests
     Public Sub DownloadLogsFromCurrentAndAllTerminals()
         TestDb.Exec("INSERT INTO USERINFO (Badgenumber, Name) VALUES ('1', 'Anan')")
         Terminal(2, "log" & vbTab & "din=1" & vbTab & "time=2024-05-02 17:00:00")
-        AddTerminal("Front", 1, "CM210")
-        AddTerminal("Back", 2, "CM210")
+        TestDb.AddTerminal("Front", 1, "CM210")
+        TestDb.AddTerminal("Back", 2, "CM210")
         Dim f = Connected()
         f.CurrentMachineToolStripMenuItem.PerformClick()
         Assert.Equal(2L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM CHECKINOUT WHERE SN='S'")))
@@ -134,7 +122,7 @@ Public Class TerminalTests
         Call New Bitmap(2, 2).Save(jpg, Imaging.ImageFormat.Jpeg)
         File.WriteAllBytes(Path.Combine(folder, "1.jpg"), jpg.ToArray())
         Terminal(1, "user" & vbTab & "din=1" & vbTab & "name=Anan", "enroll" & vbTab & "din=1" & vbTab & "type=0" & vbTab & "fp=0A", "photo" & vbTab & "din=1" & vbTab & "file=1.jpg")
-        AddTerminal("Front", 1, "CM210")
+        TestDb.AddTerminal("Front", 1, "CM210")
         Dim f = Connected()
         Dim S = PremiumTime.My.MySettings.Default, keep = S.SetImagebk, keepDir = S.ImageDri
         ' The folder that ships beside the program (the test host's own folder is elsewhere).
@@ -163,7 +151,7 @@ Public Class TerminalTests
 
     <Fact>
     Public Sub NoTerminalSelectedIsRefused()
-        AddTerminal("Front", 1, "CM210")
+        TestDb.AddTerminal("Front", 1, "CM210")
         Dim f As New frm_realtime
         f.Show()
         Using d = DialogAnswer.Always(DialogResult.OK)
@@ -176,7 +164,7 @@ Public Class TerminalTests
 
     <Fact>
     Public Sub MissingTerminalDoesNotConnect()
-        AddTerminal("Front", 4, "CM210")
+        TestDb.AddTerminal("Front", 4, "CM210")
         Using d = DialogAnswer.Always(DialogResult.OK)
             Dim f = Connected()
             Assert.Contains(d.Texts, Function(t) t.Contains("Can not find"))
@@ -187,7 +175,7 @@ Public Class TerminalTests
 
     <Fact>
     Public Sub ClearAdminsOnG8Terminal()
-        AddTerminal("Gate", 1, "C806")
+        TestDb.AddTerminal("Gate", 1, "C806")
         Dim f = Connected()
         f.TabControl1.SelectedIndex = 2
         f.Button14.PerformClick()

@@ -37,6 +37,20 @@ Public Module TestDb
         cmd.ExecuteNonQuery()
     End Sub
 
+    ''' <summary>Adds a terminal at 127.0.0.1 through Dia_fromnode as frm_realtime's btAddmachine does; family is
+    ''' the index of its Groupmachine row (1 = G6).</summary>
+    Public Sub AddTerminal(ByVal name As String, ByVal number As Integer, ByVal model As String, Optional ByVal family As Integer = 0)
+        Dim d As New Dia_fromnode With {.ValueFromParent = "0"}
+        d.Show()
+        d.txtNewNodeName.Text = name
+        d.txtmachinenum.Value = number
+        d.txtmodel.Text = model
+        d.txttypemodel.SelectedIndex = family
+        d.txtIpaddress.Text = "127.0.0.1"
+        d.btnSubmit.PerformClick()
+        d.Dispose()
+    End Sub
+
     Public Function Scalar(ByVal sql As String) As Object
         Return FunctionMain.GetData(sql).Rows(0)(0)
     End Function
