@@ -381,22 +381,21 @@ Partial Public Class frm_ExportText
                                 Dim BinHours As String = BinTime.Substring(0, 2)
                                 Dim BinMinutes As String = BinTime.Substring(2, 2)
                                 Dim BinSeconds As String = BinTime.Substring(4, 2)
-                                ' The text is built as day/month/year. CDate reads it with the
-                                ' current culture, so that culture must read dates day-first. If
-                                ' it does not, the parse fails for any day above 12 and the row is
-                                ' skipped.
+                                ' The text is built as day/month/year, so it is read day-first
+                                ' (en-GB) whatever the thread's culture is.
+                                Dim dayFirst As New System.Globalization.CultureInfo("en-GB")
                                 Dim strdt As String = BinDay & "/" & BinMonth & "/" & BinYear & " " & BinHours & ":" & BinMinutes & ":" & BinSeconds
-                                Dim mydate As DateTime = CDate(strdt)
+                                Dim mydate As DateTime = Date.Parse(strdt, dayFirst)
 
                                 ' The start of the range takes its date from DateTimePicker1 and
                                 ' its time from DateTimePicker3. The end takes its date from
                                 ' DateTimePicker2 and its time from DateTimePicker4. Both go
-                                ' through the same day-first text and CDate as the row date.
+                                ' through the same day-first text and reading as the row date.
                                 Dim MyStrdateBD As String = DateTimePicker1.Value.ToString("dd/MM/yyyy") & " " & DateTimePicker3.Value.ToString("H:mm:ss")
                                 Dim MyStrdateKT As String = DateTimePicker2.Value.ToString("dd/MM/yyyy") & " " & DateTimePicker4.Value.ToString("H:mm:ss")
                                 ' Both ends are inclusive. A photo taken exactly at the start or
                                 ' end time is shown.
-                                If CDate(MyStrdateBD) <= mydate And mydate <= CDate(MyStrdateKT) Then
+                                If Date.Parse(MyStrdateBD, dayFirst) <= mydate And mydate <= Date.Parse(MyStrdateKT, dayFirst) Then
                                     ' The panel is shown and the buttons disabled once per
                                     ' matching row. They are only restored after every checked
                                     ' employee has been processed.

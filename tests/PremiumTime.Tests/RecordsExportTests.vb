@@ -79,6 +79,8 @@ Public Class RecordsExportTests
             TestDb.Exec("INSERT INTO IMGONLINE(Badgenumber,IMAGENAME,DATEIMG,IMAG1) VALUES (?,?,?,?)", "1", "p", d, png.ToArray())
         Next
         f.DateTimePicker2.Value = New Date(2024, 3, 14)
+        ' The search runs on a thread that takes the culture the program gives its UI thread (MDIParentmain_Load).
+        Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
         Dim g = Search(f, f.TabPage5)
         Assert.Equal(2, g.Rows.Count)
         Assert.Equal("1,E1,Ann,Our Company,Our Company,05/03/2024 08:10:00", Row(g, 0, 0, 1, 2, 3, 4, 5))
