@@ -334,6 +334,8 @@ Partial Public Class frm_ExportText
         Try
             Dim mStr As String = ""
             Dim objIndex As Object
+            ' The day/month/year texts below are read day-first (en-GB) whatever the thread's culture is.
+            Dim dayFirst As New System.Globalization.CultureInfo("en-GB")
             ' CheckedIndices also lists indeterminate items. The state test below keeps only fully
             ' checked ones.
             For Each objIndex In CheckedListBox1.CheckedIndices
@@ -381,9 +383,7 @@ Partial Public Class frm_ExportText
                                 Dim BinHours As String = BinTime.Substring(0, 2)
                                 Dim BinMinutes As String = BinTime.Substring(2, 2)
                                 Dim BinSeconds As String = BinTime.Substring(4, 2)
-                                ' The text is built as day/month/year, so it is read day-first
-                                ' (en-GB) whatever the thread's culture is.
-                                Dim dayFirst As New System.Globalization.CultureInfo("en-GB")
+                                ' The text is built as day/month/year and read with dayFirst.
                                 Dim strdt As String = BinDay & "/" & BinMonth & "/" & BinYear & " " & BinHours & ":" & BinMinutes & ":" & BinSeconds
                                 Dim mydate As DateTime = Date.Parse(strdt, dayFirst)
 
