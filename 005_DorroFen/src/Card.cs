@@ -10,8 +10,7 @@ namespace DorroFen
     public class Card : Device, IDisposable
     {
         /// <summary>
-        /// This is set only by OpenCom on a 105 result and cleared by CloseCom; Dispose reads it
-        /// but leaves it unchanged.
+        /// This is set only by OpenCom on a 105 result and cleared by CloseCom and Dispose.
         /// </summary>
         private bool m_bComOpen;
         /// <summary>
@@ -26,8 +25,7 @@ namespace DorroFen
         /// </summary>
         private short m_nDeviceType;
         /// <summary>
-        /// This is set only by ConnectTcp on a 105 result and cleared by DisConnectTcp; Dispose
-        /// reads it but leaves it unchanged.
+        /// This is set only by ConnectTcp on a 105 result and cleared by DisConnectTcp and Dispose.
         /// </summary>
         private bool m_bTcpConnected;
         /// <summary>
@@ -948,9 +946,9 @@ namespace DorroFen
 
         /// <summary>
         /// When the serial flag is set, the method returns right after CloseComm, so the TCP branch
-        /// runs only when no serial link is flagged open. Neither flag is cleared here, so a second
-        /// call, for example from the finalizer after an explicit Dispose, repeats the same native
-        /// close.
+        /// runs only when no serial link is flagged open. The flag of the closed link is cleared,
+        /// so a second call, for example from the finalizer after an explicit Dispose, closes
+        /// nothing.
         /// </summary>
         public void Dispose()
         {
@@ -962,6 +960,7 @@ namespace DorroFen
                 // with "03" is closed with "3".
                 card.ComPort = m_nComPort.ToString().ToCharArray();
                 CloseComm(ref card, m_nDeviceType);
+                m_bComOpen = false;
                 return;
             }
 
@@ -973,6 +972,7 @@ namespace DorroFen
                 card.IpAddress = m_strTcpAddr.ToCharArray();
                 card.IpPort = m_strPort.ToCharArray();
                 DisConnectEx(ref card, m_nDeviceType);
+                m_bTcpConnected = false;
             }
         }
 

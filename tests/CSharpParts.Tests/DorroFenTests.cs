@@ -122,5 +122,15 @@ namespace CSharpParts.Tests
             Assert.False(card.ComIsOpen);
             Assert.Equal(new[] { "OpenComm 1 105", "CloseComm 1 105" }, Calls());
         }
+
+        [Fact]
+        public void Dispose_twice_closes_the_open_link_once()
+        {
+            Card.CardParameter p = Com("1");
+            card.OpenCom(ref p, 0);
+            card.Dispose();
+            card.Dispose();
+            Assert.Equal(new[] { "OpenComm 1 105", "CloseComm 1 105" }, Calls());
+        }
     }
 }
