@@ -1,4 +1,4 @@
-// J32-J34: the C# device parts used as libraries, each against its stand-in in stubs/
+// The C# device parts used as libraries, each against its stand-in in stubs/
 // (terminals and controller at 127.0.0.1). The stand-ins print what they were asked and answered.
 using System;
 using System.IO;
@@ -11,9 +11,9 @@ namespace DeviceExamples
     {
         static void Main()
         {
-            J32();
-            J33();
-            J34();
+            AxSBXPCWrapper();
+            SB100PCInterface();
+            DorroFenCard();
         }
 
         static Terminal NewTerminal()
@@ -25,10 +25,10 @@ namespace DeviceExamples
             return terminal;
         }
 
-        // J32: open a link, read the clock, the users and the new logs through the AxSBXPC wrapper.
-        static void J32()
+        // Open a link, read the clock, the users and the new logs through the AxSBXPC wrapper.
+        static void AxSBXPCWrapper()
         {
-            Console.WriteLine("J32 AxSBXPC over the SBXPC stand-in");
+            Console.WriteLine("AxSBXPC over the SBXPC stand-in");
             using (AxSBXPCLib.AxSBXPC ax = new AxSBXPCStandIn(new SBXPCStandIn.SBXPCStandIn(NewTerminal())))
             {
                 string ip = "127.0.0.1";
@@ -47,10 +47,10 @@ namespace DeviceExamples
             }
         }
 
-        // J33: the same through 003's SB100PC interface (no wrapper).
-        static void J33()
+        // The same through 003's SB100PC interface (no wrapper).
+        static void SB100PCInterface()
         {
-            Console.WriteLine("J33 SB100PCLib._DSB100PC over the SB100PC stand-in");
+            Console.WriteLine("SB100PCLib._DSB100PC over the SB100PC stand-in");
             SB100PCLib._DSB100PC sb = new SB100PCStandIn(NewTerminal());
             string ip = "127.0.0.1";
             sb.SetIPAddress(ref ip, 5005, 0);
@@ -65,10 +65,10 @@ namespace DeviceExamples
             sb.CloseCommPort();
         }
 
-        // J34: Card over TCP to the CM60 stand-in: set and read the controller clock, collect records.
-        static void J34()
+        // Card over TCP to the CM60 stand-in: set and read the controller clock, collect records.
+        static void DorroFenCard()
         {
-            Console.WriteLine("J34 DorroFen Card over the CM60 stand-in");
+            Console.WriteLine("DorroFen Card over the CM60 stand-in");
             // The stand-in controller: clock 90 minutes behind, two records not yet collected.
             File.WriteAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "cm60.state"),
                 "offset=-5400\nrec=0001234567 " + DateTime.Today.AddHours(8).ToString("yyyy-MM-dd HH:mm:ss") +

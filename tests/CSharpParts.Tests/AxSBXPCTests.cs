@@ -8,7 +8,7 @@ namespace CSharpParts.Tests
     public class AxSBXPCTests
     {
         [Fact]
-        public void J32_reads_the_clock_and_the_users_through_the_wrapper()
+        public void Reads_the_clock_and_the_users_through_the_wrapper()
         {
             Terminal terminal = new Terminal();
             terminal.Users.Add(new TerminalUser { EnrollNumber = 7, Privilege = 1 });

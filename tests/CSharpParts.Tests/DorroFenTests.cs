@@ -68,7 +68,7 @@ namespace CSharpParts.Tests
         }
 
         [Fact]
-        public void J34_sets_and_reads_the_clock_and_collects_records()
+        public void Sets_and_reads_the_clock_and_collects_records()
         {
             File.WriteAllText(state, "offset=-5400\nrec=0001234567 2024-05-02 08:00:00\n");
             Card.CardParameter p = Tcp("127.0.0.1", "5005");

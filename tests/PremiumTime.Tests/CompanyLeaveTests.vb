@@ -2,7 +2,7 @@ Imports PremiumTime
 Imports System.Reflection
 
 ''' <summary>
-''' Company, departments, leave types, holidays, leave records and forgotten punches (J11-J16),
+''' Company, departments, leave types, holidays, leave records and forgotten punches,
 ''' through the forms' own handlers on a new database.
 ''' </summary>
 Public Class CompanyLeaveTests

@@ -1,7 +1,7 @@
 Imports PremiumTime
 
 ''' <summary>
-''' The Data menu's database jobs (J5 new system, J6 backup, J8 database link) through the main
+''' The Data menu's database jobs (new system, backup, database link) through the main
 ''' window's handlers, and the Jet rules of the OleDb stand-in those jobs rest on.
 ''' </summary>
 Public Class DatabaseTests

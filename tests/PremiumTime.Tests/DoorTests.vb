@@ -2,7 +2,7 @@ Imports PremiumTime
 Imports Riss.Devices
 
 ''' <summary>
-''' J30-J31: door time zones, groups, users' time zones, the pass-time upload to a G6 terminal (the
+''' Door time zones, groups, users' time zones, the pass-time upload to a G6 terminal (the
 ''' FKAttend stand-in) and the door-open command (the Riss.Devices stand-in), on terminal files in a
 ''' temporary folder.
 ''' </summary>

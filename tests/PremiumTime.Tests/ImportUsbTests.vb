@@ -1,7 +1,7 @@
 Imports PremiumTime
 
 ''' <summary>
-''' J23: attendance imported from a USB disk file (the layout of the program's own text export).
+''' Attendance imported from a USB disk file (the layout of the program's own text export).
 ''' </summary>
 Public Class ImportUsbTests
     Private Shared Function WriteFile(ByVal dir As String, ParamArray lines() As String) As String

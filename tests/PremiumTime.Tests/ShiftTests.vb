@@ -1,8 +1,8 @@
 Imports PremiumTime
 
 ''' <summary>
-''' Timetables (J17, Gardezo_Table), shifts (J18, frm_Table with Gardezo_TableEdit and
-''' Gardezo_Tableshift) and the shifts of employees (J19, frm_employeeTable with
+''' Timetables (Gardezo_Table), shifts (frm_Table with Gardezo_TableEdit and
+''' Gardezo_Tableshift) and the shifts of employees (frm_employeeTable with
 ''' Gardezo_employeeOption), through the forms' own handlers on a new database.
 ''' </summary>
 Public Class ShiftTests

@@ -2,7 +2,7 @@ Imports PremiumTime
 Imports Riss.Devices
 
 ''' <summary>
-''' J20-J22: terminals in the list, their commands and the attendance-log download, against terminal
+''' Terminals in the list, their commands and the attendance-log download, against terminal
 ''' files written in a temporary folder (the Riss.Devices and RIMSDAPI stand-ins read them).
 ''' </summary>
 Public Class TerminalTests
