@@ -47,7 +47,7 @@ namespace DeviceExamples
             }
         }
 
-        // The same through 003's SB100PC interface (no wrapper).
+        // The same through SB100PCLib's SB100PC interface (no wrapper).
         static void SB100PCInterface()
         {
             Console.WriteLine("SB100PCLib._DSB100PC over the SB100PC stand-in");

@@ -1,5 +1,5 @@
 /*
- * Stand-in for CM60.DLL, the card-controller library that 005_DorroFen's Card calls.
+ * Stand-in for CM60.DLL, the card-controller library that DorroFen's Card calls.
  * Only the exports the example and tests use are here: OpenComm/CloseComm (serial link),
  * ConnectEx/DisConnectEx (TCP link), SetCtrlDatetime/GetCtrlDatetime (controller clock) and
  * Collect (new records). The controller is a small text state file:
