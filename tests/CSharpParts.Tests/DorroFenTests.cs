@@ -36,6 +36,7 @@ namespace CSharpParts.Tests
     {
         private readonly string state = Path.Combine(Path.GetTempPath(), "cm60-" + Guid.NewGuid().ToString("N") + ".state");
         private readonly Card card = new Card();
+        private const short Success = (short)Card.Result.Success;
 
         public CardLinkTests()
         {
@@ -72,21 +73,21 @@ namespace CSharpParts.Tests
         {
             File.WriteAllText(state, "offset=-5400\nrec=0001234567 2024-05-02 08:00:00\n");
             Card.CardParameter p = Tcp("127.0.0.1", "5005");
-            Assert.Equal(105, card.ConnectTcp(ref p, 0));
-            Assert.Equal(105, Card.SetCtrlDatetime(ref p, 0));
-            Assert.Equal(105, Card.GetCtrlDatetime(ref p, 0));
+            Assert.Equal(Success, card.ConnectTcp(ref p, 0));
+            Assert.Equal(Success, Card.SetCtrlDatetime(ref p, 0));
+            Assert.Equal(Success, Card.GetCtrlDatetime(ref p, 0));
             Assert.InRange(DateTime.Parse(Card.ToString(p.Baudrate)), DateTime.Now.AddMinutes(-1), DateTime.Now.AddMinutes(1));
-            Assert.Equal(105, Card.Collect(ref p, 0));
+            Assert.Equal(Success, Card.Collect(ref p, 0));
             Assert.Equal("0001234567 2024-05-02 08:00:00\n", Card.ToString(p.Baudrate));
-            Assert.Equal(105, card.DisConnectTcp(ref p, 0));
+            Assert.Equal(Success, card.DisConnectTcp(ref p, 0));
         }
 
         [Fact]
         public void ConnectTcp_to_the_same_address_twice_connects_once()
         {
             Card.CardParameter p = Tcp("127.0.0.1", "5005");
-            Assert.Equal(105, card.ConnectTcp(ref p, 0));
-            Assert.Equal(105, card.ConnectTcp(ref p, 0));
+            Assert.Equal(Success, card.ConnectTcp(ref p, 0));
+            Assert.Equal(Success, card.ConnectTcp(ref p, 0));
             card.DisConnectTcp(ref p, 0);
             Assert.Equal(new[] { "ConnectEx 127.0.0.1:5005 105", "DisConnectEx 127.0.0.1:5005 105" }, Calls());
         }
@@ -96,7 +97,7 @@ namespace CSharpParts.Tests
         {
             Card.CardParameter a = Tcp("127.0.0.1", "5005"), b = Tcp("127.0.0.2", "5006");
             card.ConnectTcp(ref a, 0);
-            Assert.Equal(105, card.ConnectTcp(ref b, 0));
+            Assert.Equal(Success, card.ConnectTcp(ref b, 0));
             card.DisConnectTcp(ref b, 0);
             Assert.Equal(new[] { "ConnectEx 127.0.0.1:5005 105", "DisConnectEx 127.0.0.1:5005 105", "ConnectEx 127.0.0.2:5006 105", "DisConnectEx 127.0.0.2:5006 105" }, Calls());
         }
@@ -107,7 +108,7 @@ namespace CSharpParts.Tests
             Card.CardParameter p = Tcp("127.0.0.1", "0");
             short result = card.ConnectTcp(ref p, 0);
             Assert.Equal("參數錯誤", card.GetErrMessage(result));
-            Assert.Equal(105, card.DisConnectTcp(ref p, 0));
+            Assert.Equal(Success, card.DisConnectTcp(ref p, 0));
             Assert.Single(Calls());
         }
 
@@ -115,10 +116,10 @@ namespace CSharpParts.Tests
         public void OpenCom_and_CloseCom_keep_the_open_flag()
         {
             Card.CardParameter p = Com("1");
-            Assert.Equal(105, card.OpenCom(ref p, 0));
+            Assert.Equal(Success, card.OpenCom(ref p, 0));
             Assert.True(card.ComIsOpen);
-            Assert.Equal(105, card.OpenCom(ref p, 0));
-            Assert.Equal(105, card.CloseCom(ref p, 0));
+            Assert.Equal(Success, card.OpenCom(ref p, 0));
+            Assert.Equal(Success, card.CloseCom(ref p, 0));
             Assert.False(card.ComIsOpen);
             Assert.Equal(new[] { "OpenComm 1 105", "CloseComm 1 105" }, Calls());
         }
