@@ -15,9 +15,9 @@ Public Class Dia_frmDBseting
         Try
             ' The form closes only if WriteLinkConDb returns; if it throws, the Catch shows a
             ' message and the dialog stays open.
-            If vstFilename = "" Then MsgBox("กรุณาเลือก Database ให้ถูกต้อง" & Txtdir.Text, MsgBoxStyle.OkOnly, "HIP Device Management") Else clsConn.WriteLinkConDb(vstFilename) : MsgBox("บันทึกเรียบร้อยแล้ว Databas:" & Txtdir.Text, MsgBoxStyle.OkOnly, "HIP Device Management") : Me.Close()
+            If vstFilename = "" Then MsgBox("กรุณาเลือก Database ให้ถูกต้อง" & Txtdir.Text, MsgBoxStyle.OkOnly, "HIP Device Management") Else clsConn.WriteLinkConDb(vstFilename) : MsgBox("บันทึกเรียบร้อยแล้ว Databas:" & vstFilename, MsgBoxStyle.OkOnly, "HIP Device Management") : Me.Close()
         Catch ex As Exception
-            MsgBox("Save File")
+            MsgBox("Save File failed: " & ex.Message, MsgBoxStyle.OkOnly, "HIP Device Management")
         End Try
     End Sub
 
