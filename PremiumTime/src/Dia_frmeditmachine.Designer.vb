@@ -203,7 +203,7 @@ Partial Class Dia_frmeditmachine
         'txturl
         '
         Me.txturl.Location = New System.Drawing.Point(101, 98)
-        Me.txturl.MaxLength = 15
+        Me.txturl.MaxLength = 32767
         Me.txturl.Name = "txturl"
         Me.txturl.Size = New System.Drawing.Size(227, 21)
         Me.txturl.TabIndex = 39
