@@ -229,10 +229,13 @@ Public Class Dia_frmeditmachine
                 Try
 
 
-                    ' Only "USB" stores MCon '1'. Every other choice stores '0'.
+                    ' "USB" stores MCon '1', the URL choice (index 2) stores '2', and every other
+                    ' choice stores '0'.
                     Dim strComName As String = ComboBox2.SelectedItem.ToString
                     If strComName = "USB" Then
                         strUpdate &= " [MCon]='1' "
+                    ElseIf ComboBox2.SelectedIndex = 2 Then
+                        strUpdate &= " [MCon]='2' "
                     Else
                         strUpdate &= " [MCon]='0' "
                     End If
