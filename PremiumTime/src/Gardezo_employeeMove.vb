@@ -75,22 +75,29 @@ Public Class Gardezo_employeeMove
                             Next
                         End If
                     Catch ex As Exception
+                        MsgBox(ex.Message, MsgBoxStyle.Critical, Varmoduls.HeaderMsg)
                     End Try
                 Next
                 Me.TreeView1.ExpandAll()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Varmoduls.HeaderMsg)
         End Try
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
+            If Me.TreeView1.SelectedNode Is Nothing OrElse Me.TreeView1.SelectedNode.Level = 0 Then
+                MsgBox("Please select a department.", MsgBoxStyle.Exclamation, Varmoduls.HeaderMsg)
+                Exit Sub
+            End If
+            Dim sErr As String = ""
             astrSplitItems = Split(sValue, ",")
             For i As Integer = 0 To UBound(astrSplitItems)
                 ' Empty entries are skipped; for example, "101,,102," updates only 101 and 102.
                 If astrSplitItems(i) <> "" Then
-                    ' Each badge updates in its own Try, so one failing row does not stop the rest
-                    ' or the success message.
+                    ' Each badge updates in its own Try, so one failing row does not stop the rest;
+                    ' any failure is reported instead of the success message.
                     Try
                         Dim cmd As New OleDbCommand
                         Dim strCmd As String = ""
@@ -106,13 +113,18 @@ Public Class Gardezo_employeeMove
                         cmd.ExecuteNonQuery()
 
                     Catch ex As Exception
+                        sErr = ex.Message
                     End Try
                 End If
 
 
             Next
-            MsgBox(mdtext.txtSaveok, MsgBoxStyle.OkOnly, Varmoduls.HeaderMsg)
-            Me.Close()
+            If sErr <> "" Then
+                MsgBox(sErr, MsgBoxStyle.Critical, Varmoduls.HeaderMsg)
+            Else
+                MsgBox(mdtext.txtSaveok, MsgBoxStyle.OkOnly, Varmoduls.HeaderMsg)
+                Me.Close()
+            End If
         Catch ex As Exception
         End Try
     End Sub

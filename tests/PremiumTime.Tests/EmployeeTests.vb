@@ -148,8 +148,13 @@ Public Class EmployeeTests
         f.DataGridView2.Rows(1).Selected = True
         Using Answer(Sub(d)
                          Dim m = CType(d, Gardezo_employeeMove)
-                         m.TreeView1.SelectedNode = m.TreeView1.Nodes("OUR").Nodes("2")
-                         d.BeginInvoke(New Action(AddressOf m.Button1.PerformClick))
+                         ' A company is refused and the dialog stays for a department.
+                         m.TreeView1.SelectedNode = m.TreeView1.Nodes("OUR")
+                         d.BeginInvoke(New Action(Sub()
+                                                      m.Button1.PerformClick()
+                                                      m.TreeView1.SelectedNode = m.TreeView1.Nodes("OUR").Nodes("2")
+                                                      m.Button1.PerformClick()
+                                                  End Sub))
                      End Sub)
             f.ToolStripButton2.PerformClick()
         End Using
