@@ -112,6 +112,7 @@ Public Class Gardezo_employeeOption
         Dim strcut As String = ""
         strcut = "  SELECT NUM_RUN.NUM_RUNID, NUM_RUN.NAME, SCHCLASS.STARTTIME, SCHCLASS.ENDTIME, NUM_RUN_DEIL.SDAYS"
         strcut = strcut & " FROM (NUM_RUN_DEIL INNER JOIN SCHCLASS ON NUM_RUN_DEIL.SCHCLASSID = SCHCLASS.SCHCLASSID) INNER JOIN NUM_RUN ON NUM_RUN_DEIL.NUM_RUNID = NUM_RUN.NUM_RUNID"
+        strcut = strcut & " ORDER BY NUM_RUN.NUM_RUNID"
         Dim Obconn As New OleDb.OleDbDataAdapter(strcut, clsConn.DBConn)
         Dim Dt As New DataSet
         Obconn.Fill(Dt, "bd")
@@ -200,7 +201,7 @@ Public Class Gardezo_employeeOption
 
 
                 Catch ex As Exception
-
+                    MsgBox(ex.Message, MsgBoxStyle.OkOnly, HeaderMsg)
                 End Try
 
             Next
@@ -236,7 +237,7 @@ Public Class Gardezo_employeeOption
 
 
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, HeaderMsg)
             End Try
             VUserOfRun()
 
@@ -313,7 +314,11 @@ Public Class Gardezo_employeeOption
         End Try
 
         Try
-            VUserOfRun()
+            If vSallval = "allUser" Then
+                VUserOfRunAll()
+            Else
+                VUserOfRun()
+            End If
         Catch ex As Exception
         End Try
 
@@ -325,8 +330,12 @@ Public Class Gardezo_employeeOption
     ''' </summary>
     Private Sub ButonDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButonDel.Click
         Try
+            IDNumRun = Timeview.CurrentRow.Cells(0).Value
+            IDUSER = Timeview.CurrentRow.Cells(3).Value
             Timeview.Rows.Remove(Timeview.CurrentRow)
         Catch ex As Exception
+            IDNumRun = 0
+            IDUSER = 0
         End Try
 
         Try
@@ -352,8 +361,8 @@ Public Class Gardezo_employeeOption
 
 
 
-                        ' IDNumRun and IDUSER come from the last clicked Timeview row, which is
-                        ' not necessarily the current row. Both are 0 until a row is clicked.
+                        ' IDNumRun and IDUSER come from the current Timeview row, read just
+                        ' before it is removed. Both are 0 when no row could be removed.
                         ' Every assignment of that shift for that user is deleted, not only the
                         ' selected date range.
                         StrSQL = "Delete From USER_OF_RUN Where NUM_OF_RUN_ID=" & IDNumRun & " and USERID=" & IDUSER & ""
@@ -458,6 +467,7 @@ Public Class Gardezo_employeeOption
 
     Private Sub DataGridView1_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseClick
         ' Stores the chosen shift ID for the next save.
+        If e.RowIndex < 0 Then Exit Sub
         My.Settings.NUMRUNIDEMPLO = DataGridView1.Rows(e.RowIndex).Cells(3).Value
 
         Try

@@ -145,6 +145,17 @@ Public Class ShiftTests
             Assert.Equal("1 2024-05-01 2024-05-31", r("NUM_OF_RUN_ID") & " " & Format(r("STARTDATE"), "yyyy-MM-dd") & " " & Format(r("ENDDATE"), "yyyy-MM-dd"))
         Next
         Assert.Equal("Morning", f.DataGridView2(3, 1).Value)
+        ' Delete takes the assignment of the row moved to, clicked or not.
+        Click(f, "DataGridView2_CellMouseClick", f.DataGridView2, 1)
+        Using Answer(Sub(d)
+                         Dim o = CType(d, Gardezo_employeeOption)
+                         o.Timeview.CurrentCell = o.Timeview(1, 0)
+                         o.ButonDel.PerformClick()
+                         o.Close()
+                     End Sub)
+            f.ToolbtSearch.PerformClick()
+        End Using
+        Assert.Equal("1", FunctionMain.GetData("SELECT USERID FROM USER_OF_RUN").Rows.Cast(Of DataRow)().Single()(0).ToString)
         f.Dispose()
     End Sub
 End Class
