@@ -68,9 +68,9 @@ Partial Public Class Gardezo_exporttxt
                                                 dateFormat = TextBox6.Text
                                                 ' The date part is the TextBox6 format up to its
                                                 ' first "h" or "H", trimmed: "dd/MM/yyyy HH:mm"
-                                                ' gives "dd/MM/yyyy". With no "h", InStr returns 0,
-                                                ' Substring throws, and the Catch below swallows it.
-                                                dateFormat = Trim(dateFormat.Substring(0, InStr(TextBox6.Text, "h", CompareMethod.Text) - 1))
+                                                ' gives "dd/MM/yyyy". With no "h", InStr returns 0
+                                                ' and the whole format is kept.
+                                                If InStr(TextBox6.Text, "h", CompareMethod.Text) > 0 Then dateFormat = Trim(dateFormat.Substring(0, InStr(TextBox6.Text, "h", CompareMethod.Text) - 1))
                                                 Try
                                                     ' The value is read as a bare date first, then as a
                                                     ' date with a 24-hour time.
@@ -112,7 +112,8 @@ Partial Public Class Gardezo_exporttxt
                                         End If
 
                                     Catch ex As Exception
-
+                                        strDateExport = ""
+                                        strTimeExport = ""
                                     End Try
 
                                     If CheckBox2.Checked = False Then
@@ -162,24 +163,27 @@ Partial Public Class Gardezo_exporttxt
 
             objExcel.Visible = True
 
+        Catch ex As Exception
+            'excel ถูกยกเลิก
+        Finally
             releaseObject(objExcel)
             releaseObject(oBook)
             releaseObject(oSheet)
-
-        Catch ex As Exception
-            'excel ถูกยกเลิก
         End Try
 
     End Function
     ''' <summary>
-    ''' These fields are shared by all rows. When parsing throws, they keep the previous row's
-    ''' values, and those values are what gets written.
+    ''' These fields are shared by all rows. When parsing throws, the date and time strings are
+    ''' cleared, so that row's date cell is written empty.
     ''' </summary>
     Dim dateExport As DateTime
     Dim strTimeExport As String
     Dim strDateExport As String
     Dim dateFormat As String
     Private Function ExportToExcel(ByVal path As String) As Boolean
+        Dim objExcel As Excel.Application = Nothing
+        Dim oBook As Excel.Workbook = Nothing
+        Dim oSheet As Excel.Worksheet = Nothing
 
         Try
             If dgv.Columns.Count = 0 Or dgv.Rows.Count = 0 Then Exit Function
@@ -208,7 +212,7 @@ Partial Public Class Gardezo_exporttxt
                 ds.Tables(0).Rows.Add(mydr)
             Next
 
-            Dim objExcel As New Excel.Application
+            objExcel = New Excel.Application
 
             Dim backthread As System.Threading.Thread
 
@@ -217,8 +221,8 @@ Partial Public Class Gardezo_exporttxt
             'แก้ไข Thread 
             backthread.CurrentCulture = New System.Globalization.CultureInfo("en-US")
 
-            Dim oBook As Excel.Workbook = objExcel.Workbooks.Add
-            Dim oSheet As Excel.Worksheet = oBook.ActiveSheet
+            oBook = objExcel.Workbooks.Add
+            oSheet = oBook.ActiveSheet
             Dim xlsheet As Excel.Worksheet = oSheet
             'Loop Data เข้า Excel
 
@@ -231,7 +235,7 @@ Partial Public Class Gardezo_exporttxt
                 Dim zrow As Integer = 0
                 For Each dcol In dt.Columns ' วน column ให้เต็ม
                     zcol += 1
-                    objExcel.Cells(1, zcol) = "อิอิ"
+                    objExcel.Cells(1, zcol) = dgv.Columns(zcol - 1).HeaderText
                 Next
                 For Each _ds In dt.Rows ' วน row ให้เต็ม
                     zrow += 1
@@ -267,6 +271,10 @@ Partial Public Class Gardezo_exporttxt
             objExcel.Visible = True
         Catch ex As Exception
             'excel ถูกยกเลิก
+        Finally
+            releaseObject(oSheet)
+            releaseObject(oBook)
+            releaseObject(objExcel)
         End Try
 
     End Function
