@@ -139,13 +139,13 @@ Partial Public Class Gardezo_exporttxt
                                         If txtChboxmidle.Checked = True Then
                                             If txtRdascii.Checked = True Then
                                                 Try
-                                                    strTemp = strTemp & dgv.Rows(j).Cells(column.Index).Value.ToString & txtaciimidle.Text
+                                                    strTemp = strTemp & Convert.ToString(dgv.Rows(j).Cells(column.Index).Value) & txtaciimidle.Text
                                                 Catch ex As Exception
                                                 End Try
                                             End If
                                             If txtsingle.Checked = True Then
                                                 Try
-                                                    strTemp = strTemp & dgv.Rows(j).Cells(column.Index).Value.ToString & ckstr(txtaciimidle.Text, "")
+                                                    strTemp = strTemp & Convert.ToString(dgv.Rows(j).Cells(column.Index).Value) & ckstr(txtaciimidle.Text, "")
                                                 Catch ex As Exception
                                                 End Try
                                             End If
@@ -164,21 +164,21 @@ Partial Public Class Gardezo_exporttxt
 
                                     If RadioButton5.Checked Then
                                         Try
-                                            ' A cell whose Value is Nothing throws here, and the
-                                            ' field is skipped along with its separator.
-                                            strTemp = strTemp & dgv.Rows(j).Cells(column.Index).Value.ToString & vbTab
+                                            ' A cell whose Value is Nothing gives an empty field,
+                                            ' and its separator is still written.
+                                            strTemp = strTemp & Convert.ToString(dgv.Rows(j).Cells(column.Index).Value) & vbTab
                                         Catch ex As Exception
                                         End Try
                                     End If
                                     If RadioButton6.Checked Then
                                         Try
-                                            strTemp = strTemp & dgv.Rows(j).Cells(column.Index).Value.ToString & ","
+                                            strTemp = strTemp & Convert.ToString(dgv.Rows(j).Cells(column.Index).Value) & ","
                                         Catch ex As Exception
                                         End Try
                                     End If
                                     If RadioButton7.Checked Then
                                         Try
-                                            strTemp = strTemp & dgv.Rows(j).Cells(column.Index).Value.ToString & " "
+                                            strTemp = strTemp & Convert.ToString(dgv.Rows(j).Cells(column.Index).Value) & " "
                                         Catch ex As Exception
                                         End Try
                                     End If
@@ -186,13 +186,13 @@ Partial Public Class Gardezo_exporttxt
                                         If txtChboxmidle.Checked Then
                                             If txtRdascii.Checked Then
                                                 Try
-                                                    strTemp = strTemp & dgv.Rows(j).Cells(column.Index).Value.ToString & txtaciimidle.Text
+                                                    strTemp = strTemp & Convert.ToString(dgv.Rows(j).Cells(column.Index).Value) & txtaciimidle.Text
                                                 Catch ex As Exception
                                                 End Try
                                             End If
                                             If txtsingle.Checked Then
                                                 Try
-                                                    strTemp = strTemp & dgv.Rows(j).Cells(column.Index).Value.ToString & ckstr(txtaciimidle.Text, "")
+                                                    strTemp = strTemp & Convert.ToString(dgv.Rows(j).Cells(column.Index).Value) & ckstr(txtaciimidle.Text, "")
                                                 Catch ex As Exception
                                                 End Try
                                             End If
