@@ -121,9 +121,8 @@ Partial Public Class Gardezo_exporttxt
                                                 ' example, in "dd/MM/yyyy HH:mm" the first H is at
                                                 ' 12, so Substring(0, 11) gives "dd/MM/yyyy " and
                                                 ' Trim leaves "dd/MM/yyyy". With no "h", InStr
-                                                ' returns 0, Substring(0, -1) throws, and the outer
-                                                ' catch leaves strDateExport as it was.
-                                                dateFormat = Trim(dateFormat.Substring(0, InStr(TextBox6.Text, "h", CompareMethod.Text) - 1))
+                                                ' returns 0 and the whole format is kept.
+                                                If InStr(TextBox6.Text, "h", CompareMethod.Text) > 0 Then dateFormat = Trim(dateFormat.Substring(0, InStr(TextBox6.Text, "h", CompareMethod.Text) - 1))
                                                 Try
                                                     ' The cell text must be day/month/year with seconds,
                                                     ' and passing Nothing as the provider means the
@@ -175,7 +174,8 @@ Partial Public Class Gardezo_exporttxt
                                         End If
 
                                     Catch ex As Exception
-
+                                        strDateExport = ""
+                                        strTimeExport = ""
                                     End Try
                                     If RadioButton5.Checked Then
                                         If Not CheckBox2.Checked Then
@@ -299,21 +299,21 @@ Partial Public Class Gardezo_exporttxt
                                 Case Else
                                     If RadioButton5.Checked Then
                                         Try
-                                            strResult = strResult + dgv.Rows(i).Cells(element.Index).Value.ToString + vbTab
+                                            strResult = strResult + Convert.ToString(dgv.Rows(i).Cells(element.Index).Value) + vbTab
                                         Catch ex As Exception
 
                                         End Try
                                     End If
                                     If RadioButton6.Checked Then
                                         Try
-                                            strResult = strResult + dgv.Rows(i).Cells(element.Index).Value.ToString + ","
+                                            strResult = strResult + Convert.ToString(dgv.Rows(i).Cells(element.Index).Value) + ","
                                         Catch ex As Exception
 
                                         End Try
                                     End If
                                     If RadioButton7.Checked Then
                                         Try
-                                            strResult = strResult + dgv.Rows(i).Cells(element.Index).Value.ToString + " "
+                                            strResult = strResult + Convert.ToString(dgv.Rows(i).Cells(element.Index).Value) + " "
                                         Catch ex As Exception
 
                                         End Try
@@ -324,7 +324,7 @@ Partial Public Class Gardezo_exporttxt
                                         If txtChboxmidle.Checked Then
                                             If txtRdascii.Checked Then
                                                 Try
-                                                    strResult = strResult + dgv.Rows(i).Cells(element.Index).Value.ToString + txtaciimidle.Text
+                                                    strResult = strResult + Convert.ToString(dgv.Rows(i).Cells(element.Index).Value) + txtaciimidle.Text
                                                 Catch ex As Exception
 
                                                 End Try
@@ -332,7 +332,7 @@ Partial Public Class Gardezo_exporttxt
 
                                             If txtsingle.Checked Then
                                                 Try
-                                                    strResult = strResult + dgv.Rows(i).Cells(element.Index).Value.ToString + ckstr(txtaciimidle.Text, "")
+                                                    strResult = strResult + Convert.ToString(dgv.Rows(i).Cells(element.Index).Value) + ckstr(txtaciimidle.Text, "")
                                                 Catch ex As Exception
 
                                                 End Try
@@ -381,11 +381,13 @@ Partial Public Class Gardezo_exporttxt
                     End Try
                 End If
                 If RadioButton8.Checked Then
-                    ' The length check keeps an empty line from throwing here. Only one character
-                    ' is removed, whatever the length of the custom separator and even when no
-                    ' separator was appended.
-                    If strResult.Length > 0 Then
-                        strResult = strResult.Substring(0, strResult.Length - 1)
+                    ' The middle separator is removed only when it is in use and the line ends
+                    ' with it.
+                    If txtChboxmidle.Checked Then
+                        Dim sep As String = If(txtsingle.Checked, CStr(ckstr(txtaciimidle.Text, "")), txtaciimidle.Text)
+                        If sep.Length > 0 AndAlso strResult.EndsWith(sep, StringComparison.Ordinal) Then
+                            strResult = strResult.Substring(0, strResult.Length - sep.Length)
+                        End If
                     End If
                     ' Prefix and suffix are added after the trim, so the trim never shortens them.
                     If txtChboxfont.Checked Then
