@@ -205,9 +205,9 @@ Partial Public Class Gardezo_exporttxt
             ReDim s(1)
             If t = String.Empty Then GoTo xx
 
-            ' Only the text before the first dot is kept. With CSV selected, "C:\data.v2\out.txt"
-            ' becomes "C:\data.csv".
-            s = Split(t, ".")
+            ' Only the extension of the file name is replaced. With CSV selected, "C:\data.v2\out.txt"
+            ' becomes "C:\data.v2\out.csv".
+            s(0) = IO.Path.ChangeExtension(t, Nothing)
             If RadioButton1.Checked = True Then
                 SplitText = s(0) & ".txt".Trim
             End If
@@ -295,7 +295,7 @@ xx:
             ' Access date literals between # signs are read in month/day order, which is why the
             ' date is written as MM/dd/yyyy whatever the locale. st and sp are pasted in as text
             ' and must be times Access can parse, such as "08:00". BETWEEN includes both ends.
-            strSQLx = strSQLx & " And (CHECKINOUT.CHECKTIME  between #" + sDate.ToString("MM/dd/yyyy") + " " + st + "# And #" + sDate.ToString("MM/dd/yyyy") + " " + sp + "#) ORDER BY CHECKTIME ASC"
+            strSQLx = strSQLx & " And (CHECKINOUT.CHECKTIME  between #" + sDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) + " " + st + "# And #" + sDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) + " " + sp + "#) ORDER BY CHECKTIME ASC"
             Dim cmd As New OleDbDataAdapter(strSQLx, DBConn)
             cmd.SelectCommand.Parameters.AddWithValue("?", sBnum)
             Dim ds As New DataSet
