@@ -219,6 +219,7 @@ Partial Public Class MDIParentmain
                 Case "C9"
                     Try
                         Dim ConSQL As ADODB._Connection
+                        Dim blnNewLink As Boolean = False
                         Dim data As New MSDASC.DataLinks
                         ' An empty setting means no connection has been configured, so a new link
                         ' is prompted instead of an edit.
@@ -230,6 +231,7 @@ Partial Public Class MDIParentmain
                                 ConSQL = data.PromptNew
                                 My.Settings.DBConnect = ConSQL.ConnectionString.ToString() 'Link den SQL
                                 My.Settings.Save() 'Ghi lại se dung
+                                blnNewLink = True
                                 ' Settings are saved before this call, so a failed link-file write
                                 ' is ignored without losing the new connection string.
                                 Try
@@ -249,26 +251,21 @@ Partial Public Class MDIParentmain
                             ' The main window is hidden while the Data Link dialog is up.
                             Me.Visible = False
                             If data.PromptEdit(ConSQL) Then
-                                ' Settings are rewritten only when the edited string differs, but
-                                ' the link file below is written on every confirmed edit.
-                                If My.Settings.DBConnect <> ConSQL.ConnectionString Then
+                                ' Settings are rewritten only when the edited string differs or a
+                                ' new link was just created, but the link file below is written on
+                                ' every confirmed edit.
+                                If blnNewLink OrElse My.Settings.DBConnect <> ConSQL.ConnectionString Then
                                     My.Settings.DBConnect = ConSQL.ConnectionString
-                                    Dim Words() As String
-                                    Dim strSource As String
-                                    Dim strdelim As String
-                                    strdelim = "="
-                                    strSource = ConSQL.ConnectionString
-                                    ' DataPath takes the third "=" piece up to its ";", so it
-                                    ' depends on key order: "Provider=P;Data Source=C:\db.mdb;X=Y"
-                                    ' gives "C:\db.mdb". With fewer than two "=" this throws and
-                                    ' the catch below shows it.
-                                    Words = strSource.Split(strdelim)
-                                    Dim strwords As String
-                                    strwords = Words(2)
-                                    strSource = strwords
-                                    strdelim = ";"
-                                    Words = strSource.Split(strdelim)
-                                    My.Settings.DataPath = Words(0)
+                                    ' DataPath is the value of the Data Source key, wherever it
+                                    ' stands: "Provider=P;Data Source=C:\db.mdb;X=Y" gives
+                                    ' "C:\db.mdb". With no such key DataPath stays as it was; a
+                                    ' string that cannot be parsed throws and the catch below
+                                    ' shows it.
+                                    Dim csb As New System.Data.Common.DbConnectionStringBuilder()
+                                    csb.ConnectionString = ConSQL.ConnectionString
+                                    If csb.ContainsKey("Data Source") Then
+                                        My.Settings.DataPath = csb("Data Source").ToString()
+                                    End If
                                     My.Settings.Save()
                                 End If
                                 Try
@@ -276,9 +273,10 @@ Partial Public Class MDIParentmain
                                 Catch ex As Exception
                                 End Try
                             End If
-                            Me.Visible = True
                         Catch ex As Exception
                             MessageBox.Show(ex.ToString)
+                        Finally
+                            Me.Visible = True
                         End Try
                         ' Reconnects with the current settings after every C9 visit, including a
                         ' cancelled edit, because this call sits outside the inner Try.
