@@ -242,6 +242,7 @@ Partial Public Class MDIParentmain
                 MessageBox.Show("Progarm is running.Can not open again !!!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 OpenApplication = 9999999
                 Application.Exit()
+                Exit Sub
             End If
         Catch ex As Exception
 
@@ -609,6 +610,7 @@ Partial Public Class MDIParentmain
 
                 Try
                     rsocn = DLinks.PromptNew()
+                    If rsocn Is Nothing Then Exit Try
                     My.Settings.DBConnect = rsocn.ConnectionString.ToString
                     My.Settings.Save()
 
@@ -635,18 +637,17 @@ Partial Public Class MDIParentmain
                         If (My.Settings.DBConnect <> rsocn.ConnectionString) Then
                             My.Settings.DBConnect = rsocn.ConnectionString
 
-                            ' DataPath is the text after the second "=" up to the next ";". For
-                            ' "Provider=P;Data Source=C:\a.mdb;Persist Security Info=False" the
-                            ' split gives "C:\a.mdb;Persist Security Info", and then "C:\a.mdb".
-                            ' This only works when the data source is the second key. With fewer
-                            ' than two "=" signs the index throws; the Catch below shows it, and
+                            ' DataPath is the value of the Data Source key, wherever it stands in
+                            ' the string. For "Provider=P;Data Source=C:\a.mdb;Persist Security
+                            ' Info=False" it is "C:\a.mdb". With no such key DataPath stays as it
+                            ' was. If the string cannot be parsed the Catch below shows it, and
                             ' DBConnect is then changed in memory but not saved.
-                            Dim result() As String = (rsocn.ConnectionString).Split(New [Char]() {"="c})
-                            Dim datapath As String = result(2)
+                            Dim csb As New System.Data.Common.DbConnectionStringBuilder()
+                            csb.ConnectionString = rsocn.ConnectionString
 
-                            Dim result1() As String = (datapath).Split(New [Char]() {";"c})
-
-                            My.Settings.DataPath = result1(0)
+                            If csb.ContainsKey("Data Source") Then
+                                My.Settings.DataPath = csb("Data Source").ToString()
+                            End If
 
                             My.Settings.Save()
                         End If
@@ -686,7 +687,7 @@ Partial Public Class MDIParentmain
             fs.Close()
             WriteLinkConDb = True
         Catch ex As Exception
-            fs.Close()
+            If fs IsNot Nothing Then fs.Close()
             WriteLinkConDb = False
         End Try
 
