@@ -49,7 +49,7 @@ Partial Public Class MDIParentmain
                         DbComMst.Parameters.AddWithValue("@MID", TreeView1.SelectedNode.Name)
                         DbComMst.ExecuteNonQuery()
                     Catch ex As Exception
-
+                        MsgBox(ex.Message)
                     End Try
                 Else
                     MsgBox("Please Delete Fingerprint...")
@@ -87,7 +87,7 @@ Partial Public Class MDIParentmain
             Return rscount
 
         Catch ex As Exception
-            Return False
+            Throw
         End Try
         Return False
 
@@ -218,8 +218,8 @@ Partial Public Class MDIParentmain
     End Sub
 
     ''' <summary>
-    ''' Removes the machine row first and then its fingerprint templates by the same IDSUB. Separate
-    ''' Try blocks let the template delete run even if the first delete throws.
+    ''' Removes the machine row first and then its fingerprint templates by the same IDSUB. If the
+    ''' first delete throws, the template delete is skipped.
     ''' </summary>
     Private Sub btDeletemachine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
@@ -234,7 +234,8 @@ Partial Public Class MDIParentmain
                     DbComMst.Parameters.AddWithValue("@IDSUB", sIDsub_)
                     DbComMst.ExecuteNonQuery()
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
+                    Exit Sub
                 End Try
                 Try
                     Dim DbComMst As New OleDbCommand
