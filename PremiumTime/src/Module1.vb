@@ -151,7 +151,7 @@ falsevalue:
         Dim result As Boolean = False
         ' Matching here ignores case, unlike the other model checks. Every "ZDC" model listed in
         ' IsZd2910 also passes this check.
-        Dim model As String = mode.ToUpper
+        Dim model As String = If(mode, String.Empty).ToUpper
         If Not String.IsNullOrEmpty(model) Then
             If model.Contains("ZDC") OrElse model.Contains("CMI800") OrElse
                 model.Contains("CMI820") OrElse model.Contains("CMI825") Then
