@@ -53,8 +53,10 @@ Public Class Zkmodule
                     Dim SubKey_check As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\\CurrentControlSet\\Enum\\USB\\VID_1B55&PID_B400\\" + m.ToString + "\\Device Parameters")
                     If SubKey_check IsNot Nothing Then
                         sCom_Check = SubKey_check.GetValue("PortName").ToString()
+                        SubKey_check.Close()
                         If sSort = sCom_Check Then
                             sCom = sCom_Check
+                            sort.Close()
                             Return True
                         End If
 
@@ -62,6 +64,7 @@ Public Class Zkmodule
                 Next
             End If
         Next
+        sort.Close()
         Return False
     End Function
     Public Function INserUserINFO(ByVal Badgen As String, ByVal sVerify As String, ByVal sSensor As String, ByVal Checktime As DateTime, ByVal sName As String) As Boolean
@@ -204,11 +207,10 @@ Public Class Zkmodule
             strcmd = "INSERT INTO CHECKINOUT([Badgenumber],[CHECKTIME],[VERIFYCODE]"
             strcmd &= "  ,[SENSORID],[SN])Values("
             strcmd = strcmd & "?,"
-            ' The check time is built inside the SQL from text, day first. For example, 5 March
-            ' 2024 14:07:09 gives DateValue('05/03/2024') + TimeValue('14:07:09'). ToString uses
-            ' the current culture's calendar and separators, so the text depends on the thread
-            ' culture when this runs.
-            strcmd = strcmd & "DateValue('" & Checktime.ToString("dd/MM/yyyy") & "') + TimeValue('" & Checktime.ToString("H:mm:ss") & "'),"
+            ' The check time is built inside the SQL as a year-first date literal. For example, 5
+            ' March 2024 14:07:09 gives #2024-03-05 14:07:09#. ToString uses the en-US culture, so
+            ' the text does not depend on the thread culture when this runs.
+            strcmd = strcmd & "#" & Checktime.ToString("yyyy-MM-dd HH:mm:ss", cc) & "#,"
             strcmd = strcmd & "?,"
             strcmd = strcmd & "?,"
             strcmd = strcmd & "?)"
@@ -252,6 +254,9 @@ Public Class Zkmodule
             Dim cmd As New OleDbCommand
             Dim strcmd As String = ""
             Try
+                If Conn_n.State = ConnectionState.Closed Then
+                    clsConn.ConnectDBsql(Conn_n)
+                End If
             Catch ex As Exception
 
             End Try
@@ -284,7 +289,11 @@ Public Class Zkmodule
         End If
         Try
             Try
-                sID = CheckUserID(Badgen)
+                If CheckUserID(Badgen) = False Then
+                    sID = "9999999"
+                Else
+                    sID = ""
+                End If
             Catch
                 sID = "9999999"
             End Try
@@ -302,19 +311,30 @@ Public Class Zkmodule
                         strcmd = strcmd & " Badgenumber=?,"
                         strcmd = strcmd & " Name=?"
                     End If
-                    strcmd = strcmd & " Where USERID=" & CInt(sID) & " "
+                    strcmd = strcmd & " Where Badgenumber=?"
             End Select
+            Try
+                If Conn_n.State = ConnectionState.Closed Then
+                    clsConn.ConnectDBsql(Conn_n)
+                End If
+            Catch ex As Exception
+
+            End Try
             cmd = New OleDbCommand(strcmd, Conn_n)
             cmd.Parameters.Add("@param1", SqlDbType.Text).Value = Badgen
             If sID = "9999999" OrElse sName <> "" Then
                 cmd.Parameters.Add("@param2", SqlDbType.Text).Value = sName
             End If
+            If sID <> "9999999" Then
+                cmd.Parameters.Add("@param3", SqlDbType.Text).Value = Badgen
+            End If
             cmd.ExecuteNonQuery()
-            Conn_n.Dispose()
-            Conn_n = Nothing
+            If Conn_n.State = ConnectionState.Open Then
+                Conn_n.Close()
+            End If
 
         Catch ex As Exception
-
+            Return False
         End Try
         Return True
     End Function
@@ -496,7 +516,11 @@ Public Class Zkmodule
             Return False
         End If
         Try
-            sID = CheckUserID(Badgen)
+            If CheckUserID(Badgen) = False Then
+                sID = "9999999"
+            Else
+                sID = ""
+            End If
         Catch
             sID = "9999999"
         End Try
@@ -513,16 +537,19 @@ Public Class Zkmodule
                     strcmd = "Update USERINFO SET" 'Update ใส่ pin เพื่อเอา userid
                     strcmd = strcmd & " Badgenumber=?,"
                     strcmd = strcmd & " privilege='" & ePivilage & "'"
-                    strcmd = strcmd & " Where USERID=" & sID & " "
+                    strcmd = strcmd & " Where Badgenumber=?"
             End Select
+            Try
+                If Conn_n.State = ConnectionState.Closed Then
+                    clsConn.ConnectDBsql(Conn_n)
+                End If
+            Catch ex As Exception
+
+            End Try
             cmd = New OleDbCommand(strcmd, Conn_n)
             cmd.Parameters.Add("@param1", SqlDbType.Text).Value = Badgen
-            If sID = "9999999" Then
-                cmd.Parameters.Add("@param2", SqlDbType.Text).Value = Badgen
-            End If
+            cmd.Parameters.Add("@param2", SqlDbType.Text).Value = Badgen
             cmd.ExecuteNonQuery()
-            Conn_n.Dispose()
-            Conn_n = Nothing
             Try
                 If ITemPWandCard(Badgen, Mtype, FingerID, Tmpdata, idsub) = False Then
                     Return False
@@ -595,10 +622,9 @@ Public Class Zkmodule
             strcmd &= "  VERIFYCODE, SENSORID,Sn)Values("
             strcmd = strcmd & "?,"
             ' Jet date literals between # signs are read month first. For example, 5 March 2024
-            ' 14:07:09 becomes #03/05/2024 14:07:09#. In a .NET format string the "/" is replaced
-            ' by the current culture's date separator, and the year comes from the current
-            ' culture's calendar.
-            strcmd = strcmd & "#" & Format(Checktime, "MM/dd/yyyy HH:mm:ss") & "#,"
+            ' 14:07:09 becomes #03/05/2024 14:07:09#. The invariant culture is used, so the "/"
+            ' stays as written and the year comes from the Gregorian calendar.
+            strcmd = strcmd & "#" & Checktime.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#,"
             strcmd = strcmd & "?,"
             ' VERIFY is written as quoted text, while the other values go through positional
             ' parameters.
@@ -633,8 +659,9 @@ Public Class Zkmodule
 
             myDataAdapter.Fill(myDataSet, "Tdp")
             Dim tv1 As New TreeNode
-            Conn_n.Dispose()
-            Conn_n = Nothing
+            If Conn_n.State = ConnectionState.Open Then
+                Conn_n.Close()
+            End If
             If myDataSet.Tables(0).Rows.Count <> 0 Then
                 CheckBadNumber = myDataSet.Tables(0).Rows(0).Item("Badgenumber")
             End If
