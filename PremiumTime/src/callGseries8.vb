@@ -25,7 +25,7 @@ Module callGseries8
     '// Close Communication Port support serial/modem/TCP
     '// parameters: None
     '// return: None
-    Public Declare Function CloseCommPort Lib "Data\\RIMSDAPI.dll" () As Object
+    Public Declare Sub CloseCommPort Lib "Data\\RIMSDAPI.dll" ()
 
     '// Enable or Disable Device
     '// parameters: dwMachineNumber integer, current machine number [1..99]
@@ -107,12 +107,12 @@ Module callGseries8
     ''' record has no seconds field, unlike GetGeneralLogData. The DLL matches arguments by
     ''' position, not by name, so the order must stay exactly as declared.
     ''' </summary>
-    Public Declare Function GetSuperLogData Lib "Data\\RIMSDAPI.dll" (ByVal dwMachineNumber As Integer, ByVal dwTMachineNumber As Integer, _
-                                                    ByVal dwSEnrollNumber As Integer, ByVal dwSMachineNumber As Integer, _
-                                                    ByVal dwGEnrollNumber As Integer, ByVal dwGMachineNumber As Integer, _
-                                                    ByVal dwManipulation As Integer, ByVal dwBackupNumber As Integer, _
-                                                    ByVal dwYear As Integer, ByVal dwMonth As Integer, ByVal dwDay As Integer, _
-                                                    ByVal dwHour As Integer, ByVal dwMinute As Integer) As Boolean
+    Public Declare Function GetSuperLogData Lib "Data\\RIMSDAPI.dll" (ByVal dwMachineNumber As Integer, ByRef dwTMachineNumber As Integer, _
+                                                    ByRef dwSEnrollNumber As Integer, ByRef dwSMachineNumber As Integer, _
+                                                    ByRef dwGEnrollNumber As Integer, ByRef dwGMachineNumber As Integer, _
+                                                    ByRef dwManipulation As Integer, ByRef dwBackupNumber As Integer, _
+                                                    ByRef dwYear As Integer, ByRef dwMonth As Integer, ByRef dwDay As Integer, _
+                                                    ByRef dwHour As Integer, ByRef dwMinute As Integer) As Boolean
 
     '// Read all super log data to memory
     '// parameters: dwMachineNumber integer, current machine number [1..99]
@@ -124,12 +124,12 @@ Module callGseries8
     ''' GetSuperLogData pairs with ReadSuperLogData. If one of the two declarations changes, change
     ''' the other to match.
     ''' </summary>
-    Public Declare Function GetAllSLogData Lib "Data\\RIMSDAPI.dll" (ByVal dwMachineNumber As Integer, ByVal dwTMachineNumber As Integer, _
-                                                      ByVal dwSEnrollNumber As Integer, ByVal dwSMachineNumber As Integer, _
-                                                      ByVal dwGEnrollNumber As Integer, ByVal dwGMachineNumber As Integer, _
-                                                      ByVal dwManipulation As Integer, ByVal dwBackupNumber As Integer, _
-                                                      ByVal dwYear As Integer, ByVal dwMonth As Integer, ByVal dwDay As Integer, _
-                                                      ByVal dwHour As Integer, ByVal dwMinute As Integer) As Boolean
+    Public Declare Function GetAllSLogData Lib "Data\\RIMSDAPI.dll" (ByVal dwMachineNumber As Integer, ByRef dwTMachineNumber As Integer, _
+                                                      ByRef dwSEnrollNumber As Integer, ByRef dwSMachineNumber As Integer, _
+                                                      ByRef dwGEnrollNumber As Integer, ByRef dwGMachineNumber As Integer, _
+                                                      ByRef dwManipulation As Integer, ByRef dwBackupNumber As Integer, _
+                                                      ByRef dwYear As Integer, ByRef dwMonth As Integer, ByRef dwDay As Integer, _
+                                                      ByRef dwHour As Integer, ByRef dwMinute As Integer) As Boolean
 
     '// Empty general log
     '// parameters: dwMachineNumber integer, current machine number [1..99]
@@ -301,7 +301,7 @@ Module callGseries8
     '// userPeriod Reserved
     '// weigand The format of weigand
     '// return true success, false fail
-    Public Declare Function GetDoorKey Lib "Data\\RIMSDAPI.dll" (ByVal dn As Integer, ByVal openDoorTime As Integer, ByVal openAlarmTime As Integer, ByVal forceOpenTime As Integer, ByVal inputAlarm1 As Integer, ByVal inputAlarm2 As Integer, ByVal forceAlarmFlag As Integer, ByVal forceAlarmAct As Integer, ByVal vrefyMode As Integer, ByVal userPeriod As Integer, ByVal weigand As Integer) As Boolean
+    Public Declare Function GetDoorKey Lib "Data\\RIMSDAPI.dll" (ByVal dn As Integer, ByRef openDoorTime As Integer, ByRef openAlarmTime As Integer, ByRef forceOpenTime As Integer, ByRef inputAlarm1 As Integer, ByRef inputAlarm2 As Integer, ByRef forceAlarmFlag As Integer, ByRef forceAlarmAct As Integer, ByRef vrefyMode As Integer, ByRef userPeriod As Integer, ByRef weigand As Integer) As Boolean
 
     ''' <summary>
     ''' Arguments reach the DLL by position in this order: openDoorTime, openAlarmTime,
@@ -350,7 +350,7 @@ Module callGseries8
     '// represent this open. The low to high is the represent of the group and
     '// the high will be valid.
     '// return true success, false fail
-    Public Declare Function GetUserCtrl Lib "Data\\RIMSDAPI.dll" (ByVal dn As Integer, ByVal din As Integer, ByVal zone As Integer, ByVal stYear As Integer, ByVal stMonth As Integer, ByVal stDay As Integer, ByVal endYear As Integer, ByVal endMonth As Integer, ByVal endDay As Integer, ByVal ctrl As Integer) As Boolean
+    Public Declare Function GetUserCtrl Lib "Data\\RIMSDAPI.dll" (ByVal dn As Integer, ByVal din As Integer, ByRef zone As Integer, ByRef stYear As Integer, ByRef stMonth As Integer, ByRef stDay As Integer, ByRef endYear As Integer, ByRef endMonth As Integer, ByRef endDay As Integer, ByRef ctrl As Integer) As Boolean
 
     '// To Set the control of someone within a time period.
     '// Parameters same as GetUserCtrl
@@ -382,12 +382,12 @@ Module callGseries8
     '//              minute Time point at the minute of Operation
     '//              second Time point at the second of Operation
     '// return true success, false fail
-    Public Declare Function LogWatchGet Lib "Data\\RIMSDAPI.dll" (ByVal dn As Integer, ByVal din As Integer, ByVal year As Integer, ByVal month As Integer, ByVal day As Integer, ByVal hour As Integer, ByVal minute As Integer, ByVal second As Integer, ByVal verifyMode As Integer, ByVal doorEvent As Integer, ByVal doorStatus As Integer) As Boolean
+    Public Declare Function LogWatchGet Lib "Data\\RIMSDAPI.dll" (ByVal dn As Integer, ByRef din As Integer, ByRef year As Integer, ByRef month As Integer, ByRef day As Integer, ByRef hour As Integer, ByRef minute As Integer, ByRef second As Integer, ByRef verifyMode As Integer, ByRef doorEvent As Integer, ByRef doorStatus As Integer) As Boolean
 
     '// To get and set a status of the Door
-    Public Declare Function GetDoorStatus Lib "Data\\RIMSDAPI.dll" (ByVal dn As Integer, ByVal dwValue As Integer) As Boolean
+    Public Declare Function GetDoorStatus Lib "Data\\RIMSDAPI.dll" (ByVal dn As Integer, ByRef dwValue As Integer) As Boolean
     ''' <summary>
-    ''' Takes the same two ByVal Integers as GetDoorStatus: the device number, then the status
+    ''' Takes two ByVal Integers: the device number, then the status
     ''' value. The value is passed through unchanged, with no range check on this side.
     ''' </summary>
     Public Declare Function SetDoorStatus Lib "Data\\RIMSDAPI.dll" (ByVal dn As Integer, ByVal dwValue As Integer) As Boolean
