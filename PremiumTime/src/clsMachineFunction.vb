@@ -40,6 +40,11 @@ Public Class clsMachineFunction
         Try
             Dim iIdx, j As Integer
             Try
+                iIdx = FK_ConnectNet(sMachine, sIP, sPort, 500, 0, 0, 1261)
+            Catch ex As Exception
+            End Try
+            If iIdx <> 1 Then Return False
+            Try
                 FK_EnableDevice(iIdx, 1)
             Catch ex As Exception
             End Try
