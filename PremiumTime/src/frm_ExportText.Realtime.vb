@@ -222,14 +222,14 @@ Partial Public Class frm_ExportText
                     End If
                 Next
             End If
-            Try
-                Call SetPanelvisible(False, Panel2)
-                Call SetButtonEnable(True, btsearh)
-                Call SetButtonEnable(True, ToolStripButton10)
-            Catch ex As Exception
-            End Try
         Catch ex As Exception
 
+        End Try
+        Try
+            Call SetPanelvisible(False, Panel2)
+            Call SetButtonEnable(True, btsearh)
+            Call SetButtonEnable(True, ToolStripButton10)
+        Catch ex As Exception
         End Try
 
 
