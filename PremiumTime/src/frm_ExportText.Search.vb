@@ -190,8 +190,8 @@ Partial Public Class frm_ExportText
             strExc = strExc & " FROM CHECKINOUT INNER JOIN USERINFO ON CHECKINOUT.Badgenumber = USERINFO.Badgenumber"
             strExc = strExc & " WHERE (USERINFO.Badgenumber=?)"
             ' Access date literals between # marks read as month/day/year, whatever the system
-            ' culture. The window runs from 00:00 to 23:59 of that day.
-            strExc = strExc & " And (CHECKINOUT.CHECKTIME  between #" & Format(CDate(sDate), "MM/dd/yyyy") & " 00:00#" & " And #" & Format(CDate(sDate), "MM/dd/yyyy") & " 23:59#) ORDER BY CHECKTIME ASC"
+            ' culture. The window runs from 00:00 to 23:59:59 of that day.
+            strExc = strExc & " And (CHECKINOUT.CHECKTIME  between #" & Format(CDate(sDate), "MM/dd/yyyy") & " 00:00#" & " And #" & Format(CDate(sDate), "MM/dd/yyyy") & " 23:59:59#) ORDER BY CHECKTIME ASC"
 
             Dim adap As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(strExc, clsConn.DBConn)
             ' OleDb binds "?" by position, not by name. A missing badge is sent as an empty
@@ -260,7 +260,7 @@ Partial Public Class frm_ExportText
             ' quoted values, kept in Varmoduls.sqlval for building the report.
             strExc = " SELECT USERINFO.Badgenumber, USERINFO.Name, USERINFO.SSN, CHECKINOUT.SENSORID,USERINFO.CardNo, USERINFO.DEFAULTDEPTID,DEPARTMENTS.DEPTNAME, CHECKINOUT.CHECKTIME"
             strExc = strExc & " FROM CHECKINOUT INNER JOIN (USERINFO INNER JOIN DEPARTMENTS ON USERINFO.DEFAULTDEPTID = DEPARTMENTS.DEPTID) ON CHECKINOUT.USERID = USERINFO.USERID"
-            strExc = strExc & "  Where (format(CHECKINOUT.CHECKTIME,'dd/MM/yyyy')  between #" & Format(DateTimePicker1.Value, "dd/MM/yyyy") & "# And #" & Format(DateTimePicker2.Value.Date.AddDays(2), "dd/MM/yyyy") & "#)"
+            strExc = strExc & "  Where (CHECKINOUT.CHECKTIME >= #" & DateTimePicker1.Value.Date.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# And CHECKINOUT.CHECKTIME < #" & DateTimePicker2.Value.Date.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#)"
 
 
             Dim strVal As String = strExc
@@ -286,8 +286,8 @@ Partial Public Class frm_ExportText
 
                 End If
             Next
-            strExc = strExc & ")  ORDER by USERINFO.Badgenumber ASC"
-            strVal = strVal & ")  ORDER by USERINFO.Badgenumber ASC"
+            strExc = strExc & If(i = 1, ")", "") & "  ORDER by USERINFO.Badgenumber ASC"
+            strVal = strVal & If(i = 1, ")", "") & "  ORDER by USERINFO.Badgenumber ASC"
             clsConn.ConnectDBsql(clsConn.DBConn)
 
             Dim adap As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(strExc, clsConn.DBConn)
@@ -413,7 +413,7 @@ Partial Public Class frm_ExportText
             sSQL = sSQL & " Where USERINFO.DEFAULTDEPTID=" & TreeView1.SelectedNode.Name
             ' Ends at midnight after the end date, so punches on the whole last day are included:
             ' 01/03 to 05/03 runs up to 06/03 00:00.
-            sSQL = sSQL & "  AND CHECKINOUT.CHECKTIME  between #" & FormatDateTime(DateTimePicker1.Value, DateFormat.ShortDate) & "# And #" & FormatDateTime(DateTimePicker2.Value.Date.AddDays(1), DateFormat.ShortDate) & "#"
+            sSQL = sSQL & "  AND CHECKINOUT.CHECKTIME  between #" & DateTimePicker1.Value.Date.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# And #" & DateTimePicker2.Value.Date.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
 
 
             For Each ichck In CheckedListBox1.CheckedIndices
@@ -442,8 +442,9 @@ Partial Public Class frm_ExportText
 
 
     Public Sub Exportsend()
+        Dim oExcel As Excel.Application = Nothing
         Try
-            Dim oExcel As New Excel.Application
+            oExcel = New Excel.Application
             Dim oBook As Excel.Workbook
             Dim oSheet As Excel.Worksheet
             Dim oRng As Excel.Range
@@ -471,6 +472,10 @@ Partial Public Class frm_ExportText
             oRng = Nothing
         Catch ex As Exception
             ex.Message.ToString()
+            Try
+                If oExcel IsNot Nothing Then oExcel.Quit()
+            Catch
+            End Try
         End Try
     End Sub
     ''' <summary>
@@ -478,7 +483,7 @@ Partial Public Class frm_ExportText
     ''' </summary>
     Function SaveTextToFile(ByVal strData As String, ByVal FullPath As String, Optional ByVal ErrInfo As String = "") As Boolean
         Dim bAns As Boolean = False
-        Dim objReader As StreamWriter
+        Dim objReader As StreamWriter = Nothing
         Try
             objReader = New StreamWriter(FullPath)
             objReader.WriteLine(strData)
@@ -487,6 +492,11 @@ Partial Public Class frm_ExportText
         Catch Ex As Exception
             ErrInfo = Ex.Message
 
+        Finally
+            Try
+                If objReader IsNot Nothing Then objReader.Close()
+            Catch
+            End Try
         End Try
         Return bAns
     End Function
