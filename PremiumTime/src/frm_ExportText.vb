@@ -279,8 +279,11 @@ Partial Public Class frm_ExportText
 
             If DBConn.State = ConnectionState.Open Then DBConn.Close()
             ' When the company has no departments, this returns before any row is added, so
-            ' ComboBox2 is not rebound and gets no DEPTALL entry.
-            If ds.Tables(0).Rows.Count = 0 Then Exit Function
+            ' ComboBox2 is left unbound and empty, with no DEPTALL entry.
+            If ds.Tables(0).Rows.Count = 0 Then
+                Me.ComboBox2.DataSource = Nothing
+                Exit Function
+            End If
             Try
 
                 ' The DEPTALL row is added first, so index 0 and the default selection after
