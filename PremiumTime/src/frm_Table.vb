@@ -252,6 +252,7 @@ Partial Public Class frm_Table
             End If
 
         Catch ex As Exception
+            CHECKUSEROF_RUN = True
 
         End Try
     End Function
