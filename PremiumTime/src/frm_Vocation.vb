@@ -238,7 +238,7 @@ Public Class frm_Vocation
             Catch ex As Exception
             End Try
 
-            tsql = "  SELECT USERINFO.USERID,USERINFO.Badgenumber,USERINFO.Name, DEPARTMENTS.DEPTNAME, COMPANY.COMNAMETH"
+            tsql = "  SELECT USERINFO.USERID,USERINFO.Badgenumber,USERINFO.SSN,USERINFO.Name,USERINFO.HIREDDAY, DEPARTMENTS.DEPTNAME, COMPANY.COMNAMETH"
             tsql += " FROM (USERINFO INNER JOIN DEPARTMENTS ON USERINFO.DEFAULTDEPTID = DEPARTMENTS.DEPTID) INNER JOIN COMPANY ON DEPARTMENTS.COMID = COMPANY.COMID"
             Dim sComID As String = Nothing
             Try
@@ -263,6 +263,8 @@ Public Class frm_Vocation
             da.Fill(ds, "Tdp")
             If ds.Tables(0).Rows.Count <> 0 Then
 
+                ' The tree stays disabled while rows are added, so no other department starts loading.
+                TreeView1.Enabled = False
                 For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
                     DataGridView2.Rows.Add()
 
@@ -310,6 +312,7 @@ Public Class frm_Vocation
         Catch ex As Exception
 
         End Try
+        TreeView1.Enabled = True
 
     End Function
 
@@ -790,7 +793,8 @@ Public Class frm_Vocation
     Private Sub btdelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btdelete.Click
 
         Try
-            For i As Integer = 0 To DataGridView2.SelectedRows.Count - 1
+            ida = ""
+            For i As Integer = 0 To DataGridView1.SelectedRows.Count - 1
                 ida = ida + DataGridView1.SelectedRows(i).Cells(0).Value & ","
             Next
         Catch ex As Exception
@@ -812,9 +816,9 @@ Public Class frm_Vocation
                         Dim com As New OleDbCommand
                         Dim ssql As String = ""
 
-                        ' While Idspaday is still empty, CInt throws and the catch skips the
-                        ' delete for that pass.
-                        ssql = "Delete From USER_SPEDAY  Where ID=" & CInt(Idspaday)
+                        ' For an empty item, such as the one after the last comma, CInt throws
+                        ' and the catch skips the delete for that pass.
+                        ssql = "Delete From USER_SPEDAY  Where ID=" & CInt(astrSplitItems(iRows))
                         com = New OleDbCommand(ssql, clsConn.DBConn)
                         com.ExecuteNonQuery()
                     Catch ex As Exception
