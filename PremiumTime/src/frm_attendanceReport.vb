@@ -51,7 +51,7 @@ Public Class frm_attendanceReport
         ' OLE DB binds "?" markers by position, not name, so the two dates must be added before
         ' the code parameters to match the order of markers in the SQL.
         oCmdChk.Parameters.Add("@start", OleDbType.Date).Value = dStart
-        oCmdChk.Parameters.Add("@end", OleDbType.Date).Value = dEnd.AddHours(23).AddMinutes(59)
+        oCmdChk.Parameters.Add("@end", OleDbType.Date).Value = dEnd.AddHours(23).AddMinutes(59).AddSeconds(59)
         SQL = "SELECT * FROM CHECKINOUT WHERE CHECKTIME BETWEEN ? AND ? AND Badgenumber in (" & AddCodeParameters(oCmdChk) & ")"
         oCmdChk.CommandText = SQL
         oCmdChk.Connection = clsConn.DBConn
@@ -61,13 +61,11 @@ Public Class frm_attendanceReport
         '* 1.3. Llenado del dataset con las vacaciones de cada uno de los empleados.
 
         Dim oCmdScs As New OleDbCommand()
-        ' The four dates are added in the order of the four markers, ahead of the employee codes.
+        ' The two dates are added in the order of the two markers, ahead of the employee codes.
         oCmdScs.Parameters.Add("@start1", OleDbType.Date).Value = dStart
         oCmdScs.Parameters.Add("@end1", OleDbType.Date).Value = dEnd
-        oCmdScs.Parameters.Add("@start2", OleDbType.Date).Value = dStart
-        oCmdScs.Parameters.Add("@end2", OleDbType.Date).Value = dEnd
-        ' A leave record is kept when its start or its end falls inside the range.
-        SQL = "SELECT * FROM USER_SPEDAY WHERE (STARTSPECDAY >= ? AND STARTSPECDAY <= ? OR ENDSPECDAY >= ? AND ENDSPECDAY <= ?) AND Badgenumber in (" & AddCodeParameters(oCmdScs) & ")"
+        ' A leave record is kept when any part of it overlaps the range.
+        SQL = "SELECT * FROM USER_SPEDAY WHERE (ENDSPECDAY >= ? AND STARTSPECDAY <= ?) AND Badgenumber in (" & AddCodeParameters(oCmdScs) & ")"
         oCmdScs.CommandText = SQL
         oCmdScs.Connection = clsConn.DBConn
         oDataAdapterScs = New OleDbDataAdapter(oCmdScs)
@@ -131,10 +129,10 @@ Public Class frm_attendanceReport
             dtDiferencia = DateTime.ParseExact(DayEnd, "MM/dd/yyyy", enUS).DayOfYear - DateTime.ParseExact(DayEnd, "MM/dd/yyyy", enUS).DayOfYear
 
             For Each sDia As String In asRange.Split(",")
-                ' The day's window runs from 00:00:00 to 23:59:00, and the date literals use the
-                ' en-US form that DataTable.Select expects between # signs.
-                Dim dtFiltrado() As DataRow = oDatasetRep.Tables.Item("CHECKINOUT").Select(" CHECKTIME >= #" & DateTime.ParseExact(sDia, "MM/dd/yyyy", enUS).ToString("MM/dd/yyyy HH:mm:ss", enUS) & "# AND CHECKTIME <= #" & DateTime.ParseExact(sDia & " 23:59:00", "MM/dd/yyyy HH:mm:ss", enUS).ToString("MM/dd/yyyy HH:mm:ss", enUS) & "# AND Badgenumber = '" & row("Badgenumber") & "' ")
-                Dim dtFiltrado2() As DataRow = oDatasetRep.Tables.Item("USER_SPEDAY").Select(String.Format(" (STARTSPECDAY >= #{0}# AND STARTSPECDAY <= #{1}# OR ENDSPECDAY >= #{0}# AND ENDSPECDAY <= #{1}#) AND Badgenumber = '" & row("Badgenumber") & "' ", DateTime.ParseExact(sDia, "MM/dd/yyyy", enUS).ToString("MM/dd/yyyy HH:mm:ss", enUS), DateTime.ParseExact(sDia & " 23:59:00", "MM/dd/yyyy HH:mm:ss", enUS).ToString("MM/dd/yyyy HH:mm:ss", enUS)))
+                ' The day's window runs from 00:00:00 up to the next midnight, and the date
+                ' literals use the en-US form that DataTable.Select expects between # signs.
+                Dim dtFiltrado() As DataRow = oDatasetRep.Tables.Item("CHECKINOUT").Select(" CHECKTIME >= #" & DateTime.ParseExact(sDia, "MM/dd/yyyy", enUS).ToString("MM/dd/yyyy HH:mm:ss", enUS) & "# AND CHECKTIME < #" & DateTime.ParseExact(sDia, "MM/dd/yyyy", enUS).AddDays(1).ToString("MM/dd/yyyy HH:mm:ss", enUS) & "# AND Badgenumber = '" & row("Badgenumber") & "' ")
+                Dim dtFiltrado2() As DataRow = oDatasetRep.Tables.Item("USER_SPEDAY").Select(String.Format(" (STARTSPECDAY < #{1}# AND ENDSPECDAY >= #{0}#) AND Badgenumber = '" & row("Badgenumber") & "' ", DateTime.ParseExact(sDia, "MM/dd/yyyy", enUS).ToString("MM/dd/yyyy HH:mm:ss", enUS), DateTime.ParseExact(sDia, "MM/dd/yyyy", enUS).AddDays(1).ToString("MM/dd/yyyy HH:mm:ss", enUS)))
                 If Not dtFiltrado Is Nothing Then
                     If dtFiltrado.Length > 0 Then
                         dtRow("Day" & DateTime.ParseExact(sDia, "MM/dd/yyyy", enUS).ToString("dd", enUS)) = "1"

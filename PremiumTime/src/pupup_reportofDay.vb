@@ -879,10 +879,9 @@ Public Class pupup_reportofDay
             ' OLE DB binds ? placeholders by position, so these two Adds must stay in the same
             ' order as the BETWEEN bounds.
             da.SelectCommand.Parameters.Add("?", OleDbType.Date).Value = DateTimePicker1.Value.Date
-            ' The range runs from midnight of the first picker's date to 23:59:00 of the second
-            ' picker's date, with both ends inclusive under BETWEEN. For example, a record at
-            ' 23:59:30 on the last day falls outside it.
-            da.SelectCommand.Parameters.Add("?", OleDbType.Date).Value = DateTimePicker2.Value.Date.AddHours(23).AddMinutes(59)
+            ' The range runs from midnight of the first picker's date to 23:59:59 of the second
+            ' picker's date, with both ends inclusive under BETWEEN.
+            da.SelectCommand.Parameters.Add("?", OleDbType.Date).Value = DateTimePicker2.Value.Date.AddHours(23).AddMinutes(59).AddSeconds(59)
             Dim ds As DataSet = New DataSet
             da.Fill(ds, "Tdp")
             If ds.Tables(0).Rows.Count <> 0 Then

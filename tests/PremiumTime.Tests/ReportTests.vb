@@ -65,6 +65,12 @@ Public Class ReportTests
         Dim cells = lines.Single(Function(l) l.StartsWith(Row("1", "Ann"))).Split(vbTab)
         Assert.Equal({"2", "1", "5", "", "", "", "1", "S", "0x", "0x", "0x", "0x", "0x", "1", ""}, cells.Skip(5).Take(15))
         Assert.DoesNotContain(lines, Function(l) l.Contains("Bob"))
+        ' A leave begun before the range marks each of its days; a punch at 23:59:30 counts.
+        TestDb.Exec("UPDATE USER_SPEDAY SET STARTSPECDAY = ?, ENDSPECDAY = ? WHERE Badgenumber = '1'", #3/2/2024#, #3/6/2024#)
+        TestDb.Exec("INSERT INTO CHECKINOUT (Badgenumber, CHECKTIME, SN) VALUES ('1', ?, 'U')", #3/8/2024 11:59:30 PM#)
+        lines = RunReport("A5", #3/4/2024#, #3/11/2024#).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        cells = lines.Single(Function(l) l.StartsWith(Row("1", "Ann"))).Split(vbTab)
+        Assert.Equal({"S", "S", "S", "0x", "1", "0x", "0x", "1"}, cells.Skip(11).Take(8))
     End Sub
 
     <Fact>
