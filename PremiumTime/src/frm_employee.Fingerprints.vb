@@ -82,6 +82,7 @@ Partial Public Class frm_employee
                             CNCMD.Parameters.AddWithValue("@Badgenumber", txtidmachine.Text.Trim)
                             CNCMD.ExecuteNonQuery()
                         Catch ex As Exception
+                            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
                         End Try
                     End If
 
@@ -155,6 +156,7 @@ Partial Public Class frm_employee
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Function
 
