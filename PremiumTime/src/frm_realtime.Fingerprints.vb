@@ -47,6 +47,7 @@ Partial Public Class frm_realtime
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
+            If newThread IsNot Nothing AndAlso newThread.IsAlive Then Exit Sub
             If RadioButton1.Checked = True Then
 
                 Try
@@ -138,9 +139,9 @@ Partial Public Class frm_realtime
                                     ' Enroll types below 10 are fingerprints, 10 is the password,
                                     ' and anything higher is the card number. The same split is
                                     ' used in the other download paths.
-                                    If tsint < 10 Then
+                                    If i < 10 Then
                                         fpstring = ConvertByteToStr(zmm.Fingerprint)
-                                    ElseIf tsint = 10 Then
+                                    ElseIf i = 10 Then
                                         fpstring = zmm.Password
                                     Else
                                         fpstring = zmm.CardID
@@ -224,77 +225,79 @@ Partial Public Class frm_realtime
                     ' rows accepted by INserUserINFOFB and is shown in Label11.
                     Dim yy As Integer
                     yy = 1
-                    For Each item As Object In CheckedListBox1.CheckedIndices
+                    Try
+                        For Each item As Object In CheckedListBox1.CheckedIndices
 
-                        If CheckedListBox1.GetItemCheckState(item) = CheckState.Checked Then
-                            ' Each user has its own Try, so one failed read or insert does not
-                            ' stop the rest of the list.
-                            Try
-                                CurrentUser = New Riss.Devices.User
-                                CurrentUser.DIN = Convert.ToUInt64(cutstring(CheckedListBox1.Items(item)).ToString)
-                                CurrentUser.UserName = nameTextBox.Text
-                                CurrentUser.Privilege = CInt(0)
+                            If CheckedListBox1.GetItemCheckState(item) = CheckState.Checked Then
+                                ' Each user has its own Try, so one failed read or insert does not
+                                ' stop the rest of the list.
+                                Try
+                                    CurrentUser = New Riss.Devices.User
+                                    CurrentUser.DIN = Convert.ToUInt64(cutstring(CheckedListBox1.Items(item)).ToString)
+                                    CurrentUser.UserName = nameTextBox.Text
+                                    CurrentUser.Privilege = CInt(0)
 
-                                ' The finger value from the list item is used directly as the
-                                ' single enroll type to read for this user.
-                                Dim tsint As Object = CInt(cutstringFinger(CheckedListBox1.Items(item)))
-                                Dim enroll As New Enroll
-                                enroll.DIN = CurrentUser.DIN
-                                enroll.EnrollType = tsint
-                                CurrentUser.Enrolls.Add(enroll)
-                                extraData = Nothing
+                                    ' The finger value from the list item is used directly as the
+                                    ' single enroll type to read for this user.
+                                    Dim tsint As Object = CInt(cutstringFinger(CheckedListBox1.Items(item)))
+                                    Dim enroll As New Enroll
+                                    enroll.DIN = CurrentUser.DIN
+                                    enroll.EnrollType = tsint
+                                    CurrentUser.Enrolls.Add(enroll)
+                                    extraData = Nothing
 
-                                If Connection.GetProperty(UserProperty.Enroll, Nothing, CurrentUser, extraData) = True Then
-                                    Dim zmm As Riss.Devices.Enroll
-                                    zmm = CurrentUser.Enrolls(0)
-                                    Dim fpstring As String = String.Empty
-                                    If tsint < 10 Then
-                                        fpstring = GetFingerprintString(zmm.Fingerprint)
-                                    ElseIf tsint = 10 Then
-                                        fpstring = zmm.Password
-                                    Else
-                                        fpstring = zmm.CardID
-                                    End If
-                                    Dim len = fpstring.Length
-                                    Dim NewStr = fpstring
-                                    For z = 0 To NewStr.Length - 1
-                                        If z Mod 24 = 0 Then
-                                            NewStr = NewStr.Insert(z, vbCrLf)
+                                    If Connection.GetProperty(UserProperty.Enroll, Nothing, CurrentUser, extraData) = True Then
+                                        Dim zmm As Riss.Devices.Enroll
+                                        zmm = CurrentUser.Enrolls(0)
+                                        Dim fpstring As String = String.Empty
+                                        If tsint < 10 Then
+                                            fpstring = GetFingerprintString(zmm.Fingerprint)
+                                        ElseIf tsint = 10 Then
+                                            fpstring = zmm.Password
+                                        Else
+                                            fpstring = zmm.CardID
                                         End If
-                                    Next
-                                    If fpstring <> "" Then
-                                        Call SetLisboxText(yy & " " & mdtext.m159 & " :" & CStr(CurrentUser.DIN) & " " & mdtext.m303 & " :" & tsint, recordListBox)
-                                        yy = yy + 1
-                                        Dim ll As String = ""
-                                        If ll <> CurrentUser.DIN.ToString Then
-                                            ll = CurrentUser.DIN.ToString
-                                        End If
-
-                                        Dim USER_NAME As String = ""
-                                        ' When CheckBox1 is unchecked, the name stored is empty
-                                        ' rather than nameTextBox.Text.
-                                        If CheckBox1.CheckState = CheckState.Checked Then
-                                            USER_NAME = cutstringName(CheckedListBox1.Items(item))
-                                        End If
-
-                                        Try
-                                            If zmd.INserUserINFOFB(CStr(CurrentUser.DIN), USER_NAME, CStr(tsint), DDN, CStr(tsint), CStr(CurrentUser.Privilege), fpstring, DDN, True) = True Then
-                                                i = i + 1
-                                                Call SetLabelbox(i.ToString, Label11)
+                                        Dim len = fpstring.Length
+                                        Dim NewStr = fpstring
+                                        For z = 0 To NewStr.Length - 1
+                                            If z Mod 24 = 0 Then
+                                                NewStr = NewStr.Insert(z, vbCrLf)
                                             End If
-                                        Catch ex As Exception
-                                        End Try
-                                    End If
-                                Else
-                                End If
-                            Catch ex As Exception
+                                        Next
+                                        If fpstring <> "" Then
+                                            Call SetLisboxText(yy & " " & mdtext.m159 & " :" & CStr(CurrentUser.DIN) & " " & mdtext.m303 & " :" & tsint, recordListBox)
+                                            yy = yy + 1
+                                            Dim ll As String = ""
+                                            If ll <> CurrentUser.DIN.ToString Then
+                                                ll = CurrentUser.DIN.ToString
+                                            End If
 
-                            End Try
-                        End If
-                    Next
-                    ' Reached after the loop; the per-item Catch keeps exceptions from skipping
-                    ' it.
-                    CloseDevice()
+                                            Dim USER_NAME As String = ""
+                                            ' When CheckBox1 is unchecked, the name stored is empty
+                                            ' rather than nameTextBox.Text.
+                                            If CheckBox1.CheckState = CheckState.Checked Then
+                                                USER_NAME = cutstringName(CheckedListBox1.Items(item))
+                                            End If
+
+                                            Try
+                                                If zmd.INserUserINFOFB(CStr(CurrentUser.DIN), USER_NAME, CStr(tsint), DDN, CStr(tsint), CStr(CurrentUser.Privilege), fpstring, DDN, True) = True Then
+                                                    i = i + 1
+                                                    Call SetLabelbox(i.ToString, Label11)
+                                                End If
+                                            Catch ex As Exception
+                                            End Try
+                                        End If
+                                    Else
+                                    End If
+                                Catch ex As Exception
+
+                                End Try
+                            End If
+                        Next
+                    Finally
+                        ' Runs in Finally, so an exception while walking the list does not skip it.
+                        CloseDevice()
+                    End Try
                 End If
             End If
         Catch ex As Exception
@@ -333,7 +336,7 @@ Partial Public Class frm_realtime
                         If Connection.GetProperty(UserProperty.Enroll, Nothing, CurrentUser, extraData) = True Then
                             ' The name returned by the terminal replaces the typed one and is what
                             ' gets stored below.
-                            nameTextBox.Text = CurrentUser.UserName
+                            Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() nameTextBox.Text = CurrentUser.UserName))
                             Dim zmm As Riss.Devices.Enroll
                             zmm = CurrentUser.Enrolls(0)
                             Dim fpstring As String = String.Empty
