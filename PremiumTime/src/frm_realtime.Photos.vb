@@ -68,7 +68,10 @@ Partial Public Class frm_realtime
                     ' The measured time covers opening the device and every page read, not just
                     ' the last request.
                     Dim Timediv = (DateTime.Now - timeMesure).TotalMilliseconds
-                    File.AppendAllText(Timx, Timediv.ToString())
+                    Try
+                        File.AppendAllText(Timx, Timediv.ToString())
+                    Catch ex As Exception
+                    End Try
                 Else
 
                 End If
@@ -96,9 +99,12 @@ Partial Public Class frm_realtime
 
 
     Public Sub DownloadImag()
+        Dim allSaved As Boolean = True
         Try
-            SplitContainer7.Panel2Collapsed = False
-            gridLogView.Items.Clear()
+            Me.Invoke(New MethodInvoker(Sub()
+                                            SplitContainer7.Panel2Collapsed = False
+                                            gridLogView.Items.Clear()
+                                        End Sub))
         Catch ex As Exception
 
         End Try
@@ -111,7 +117,13 @@ Partial Public Class frm_realtime
             If OpenDevice() = True Then
                 ' CheckedIndices also includes Indeterminate items, so the state is tested again
                 ' to take only fully checked entries.
-                For Each Itm In CheckedListBox1.CheckedIndices
+                Dim checkedIdx As New List(Of Integer)()
+                Me.Invoke(New MethodInvoker(Sub()
+                                                For Each idx As Integer In CheckedListBox1.CheckedIndices
+                                                    checkedIdx.Add(idx)
+                                                Next
+                                            End Sub))
+                For Each Itm In checkedIdx
                     If CheckedListBox1.GetItemCheckState(Itm) = CheckState.Checked Then
                         ' The request string is "5;" followed by the list item text exactly as
                         ' displayed.
@@ -130,7 +142,7 @@ Partial Public Class frm_realtime
                                 Try
                                     zmd.InsertPhotoLog(cutstringSq(CheckedListBox1.Items(Itm).ToString()), CheckedListBox1.Items(Itm).ToString(), CurrentDevice.DN, imageBinary)
                                 Catch ex As Exception
-
+                                    allSaved = False
                                 End Try
 
 
@@ -146,12 +158,16 @@ Partial Public Class frm_realtime
                                 Catch ex As Exception
                                     ' If writing to the configured folder throws, the photo goes
                                     ' to ImageEnroll under the startup path instead.
-                                    File.WriteAllBytes(Application.StartupPath + "\ImageEnroll\" + CheckedListBox1.Items(Itm).ToString() + ".jpg", imageBinary)
+                                    Try
+                                        File.WriteAllBytes(Application.StartupPath + "\ImageEnroll\" + CheckedListBox1.Items(Itm).ToString() + ".jpg", imageBinary)
+                                    Catch ex2 As Exception
+                                        allSaved = False
+                                    End Try
                                 End Try
                             End If
 
                         Else
-
+                            allSaved = False
                         End If
                     End If
                 Next
@@ -163,9 +179,12 @@ Partial Public Class frm_realtime
                 CloseDevice()
             End If
         Catch ex As Exception
+            allSaved = False
         End Try
         Try
-            SetLisboxText(txtSuccess, Me.recordListBox)
+            If allSaved Then
+                SetLisboxText(txtSuccess, Me.recordListBox)
+            End If
         Catch ex As Exception
 
         End Try
