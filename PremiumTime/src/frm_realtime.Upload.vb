@@ -138,10 +138,9 @@ Partial Public Class frm_realtime
                                             Dim PasswordEnroll As New Enroll
 
                                             PasswordEnroll.DIN = CurrentUser.DIN
-                                            ' Converting through CInt drops leading zeros, so
-                                            ' "0123" is sent as "123". A non-numeric PIN throws
-                                            ' and is shown in a message box.
-                                            PasswordEnroll.Password = CStr(CInt(Ds.Tables(0).Rows(Index)("Pin1").ToString))
+                                            ' The PIN is sent as stored, so leading zeros are
+                                            ' kept.
+                                            PasswordEnroll.Password = Ds.Tables(0).Rows(Index)("Pin1").ToString
                                             CurrentUser.Enrolls.Add(PasswordEnroll)
 
                                             If deviceConnectionG2.SetProperty(UserProperty.CommandEnroll, extraProperty6, CurrentUser, extraData6) Then
@@ -168,11 +167,9 @@ Partial Public Class frm_realtime
                                             CurrentUser.Privilege = 1
                                             Dim CardNoEnroll As New Enroll
                                             CardNoEnroll.DIN = CurrentUser.DIN
-                                            ' Converting through CInt drops leading zeros. A card
-                                            ' number above 2147483647, or one that is not numeric,
-                                            ' throws an OverflowException or a format error, and
-                                            ' that card is not sent.
-                                            CardNoEnroll.CardID = CStr(CInt(Ds.Tables(0).Rows(Index)("CardNo").ToString))
+                                            ' The card number is sent as stored, with no numeric
+                                            ' conversion.
+                                            CardNoEnroll.CardID = Ds.Tables(0).Rows(Index)("CardNo").ToString
                                             CurrentUser.Enrolls.Add(CardNoEnroll)
 
                                             If deviceConnectionG2.SetProperty(UserProperty.CommandEnroll, extraProperty8, CurrentUser, extraData8) Then
