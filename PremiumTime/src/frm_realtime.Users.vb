@@ -47,12 +47,15 @@ Partial Public Class frm_realtime
                     If OpenDevice() Then
                         ' These are the class fields extraProperty and extraData. The locals with
                         ' the same names exist only inside the "U" branch.
-                        Connection.SetProperty(Riss.Devices.DeviceProperty.DeleteAllTransaction, extraProperty, CurrentDevice, extraData)
-                        CloseDevice()
+                        Try
+                            Connection.SetProperty(Riss.Devices.DeviceProperty.DeleteAllTransaction, extraProperty, CurrentDevice, extraData)
+                        Finally
+                            CloseDevice()
+                        End Try
                     End If
                 End If
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
@@ -436,7 +439,7 @@ Partial Public Class frm_realtime
                             Dim extraData As New Object
                             Dim Result As Boolean
                             Dim readuser As New Riss.Devices.User
-                            readuser.DIN = cutstring(CheckedListBox2.Items(index).ToString)
+                            readuser.DIN = cutstring(CheckedListBox1.Items(index).ToString)
                             readuser.Privilege = 1
                             Result = deviceConnectionG2.SetProperty(Riss.Devices.UserProperty.UserPrivilege, extraProperty, readuser, extraData)
                             If Result Then
@@ -484,6 +487,7 @@ Partial Public Class frm_realtime
                                 ' The first exception ends the whole pass, so users after it are
                                 ' left unchanged.
                                 SetLisboxText("Fail !!", recordListBox)
+                                CloseDevice()
                                 Exit Sub
                             End Try
                         Next
