@@ -62,7 +62,7 @@ Partial Class frm_login
         'txtPassword
         '
         Me.txtPassword.Location = New System.Drawing.Point(110, 52)
-        Me.txtPassword.MaxLength = 6
+        Me.txtPassword.MaxLength = 15
         Me.txtPassword.Name = "txtPassword"
         Me.txtPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtPassword.Size = New System.Drawing.Size(155, 23)

@@ -37,7 +37,7 @@ Partial Class popupChangPassword
         '
         Me.txtPnew.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.txtPnew.Location = New System.Drawing.Point(301, 72)
-        Me.txtPnew.MaxLength = 6
+        Me.txtPnew.MaxLength = 15
         Me.txtPnew.Name = "txtPnew"
         Me.txtPnew.Size = New System.Drawing.Size(155, 23)
         Me.txtPnew.TabIndex = 0
@@ -46,7 +46,7 @@ Partial Class popupChangPassword
         '
         Me.txtPnew1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.txtPnew1.Location = New System.Drawing.Point(301, 96)
-        Me.txtPnew1.MaxLength = 6
+        Me.txtPnew1.MaxLength = 15
         Me.txtPnew1.Name = "txtPnew1"
         Me.txtPnew1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtPnew1.Size = New System.Drawing.Size(155, 23)
@@ -74,7 +74,7 @@ Partial Class popupChangPassword
         '
         Me.txtpwold.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.txtpwold.Location = New System.Drawing.Point(301, 31)
-        Me.txtpwold.MaxLength = 6
+        Me.txtpwold.MaxLength = 15
         Me.txtpwold.Name = "txtpwold"
         Me.txtpwold.Size = New System.Drawing.Size(155, 23)
         Me.txtpwold.TabIndex = 4
