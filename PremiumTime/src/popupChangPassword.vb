@@ -39,12 +39,13 @@ Public Class popupChangPassword
                     MsgBox("Success....", , HeaderMsg)
                     Me.Close()
                 Catch ex As Exception
-
+                    MsgBox(ex.Message, , HeaderMsg)
                 End Try
             Else
                 MsgBox("Please input again !", , HeaderMsg)
             End If
-
+        Else
+            MsgBox("Please input again !", , HeaderMsg)
         End If
 
     End Sub
@@ -77,7 +78,8 @@ Public Class popupChangPassword
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, , HeaderMsg)
+            Return False
         End Try
     End Function
 
