@@ -76,18 +76,20 @@ Public Class popupUser
                 End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, HeaderMsg)
         End Try
     End Sub
 
 
     ''' <summary>
-    ''' Double-clicking the header row gives RowIndex -1, so Rows(-1) throws and the empty catch
-    ''' leaves the window open with nothing saved.
+    ''' Double-clicking the header row gives RowIndex -1 and is ignored. A failed update shows
+    ''' the error and leaves the window open with nothing saved.
     ''' </summary>
     Private Sub DataGridView1_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseDoubleClick
         Try
             Try
                
+                If e.RowIndex < 0 Then Exit Sub
                 Dim cmd As New OleDb.OleDbCommand
                 Dim strsql As String = ""
                 strsql = ""
@@ -103,7 +105,7 @@ Public Class popupUser
                 Me.Close()
 
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Critical, HeaderMsg)
             End Try
         Catch ex As Exception
 
