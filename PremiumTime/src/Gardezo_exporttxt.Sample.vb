@@ -384,7 +384,7 @@ Partial Public Class Gardezo_exporttxt
                     ' The middle separator is removed only when it is in use and the line ends
                     ' with it.
                     If txtChboxmidle.Checked Then
-                        Dim sep As String = If(txtsingle.Checked, CStr(ckstr(txtaciimidle.Text, "")), txtaciimidle.Text)
+                        Dim sep As String = If(txtsingle.Checked, ckstr(txtaciimidle.Text, ""), txtaciimidle.Text)
                         If sep.Length > 0 AndAlso strResult.EndsWith(sep, StringComparison.Ordinal) Then
                             strResult = strResult.Substring(0, strResult.Length - sep.Length)
                         End If

@@ -336,7 +336,7 @@ Partial Public Class frm_realtime
                         If Connection.GetProperty(UserProperty.Enroll, Nothing, CurrentUser, extraData) = True Then
                             ' The name returned by the terminal replaces the typed one and is what
                             ' gets stored below.
-                            Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() nameTextBox.Text = CurrentUser.UserName))
+                            Me.Invoke(New MethodInvoker(Sub() nameTextBox.Text = CurrentUser.UserName))
                             Dim zmm As Riss.Devices.Enroll
                             zmm = CurrentUser.Enrolls(0)
                             Dim fpstring As String = String.Empty
