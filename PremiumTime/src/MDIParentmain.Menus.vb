@@ -637,17 +637,9 @@ Partial Public Class MDIParentmain
                         If (My.Settings.DBConnect <> rsocn.ConnectionString) Then
                             My.Settings.DBConnect = rsocn.ConnectionString
 
-                            ' DataPath is the value of the Data Source key, wherever it stands in
-                            ' the string. For "Provider=P;Data Source=C:\a.mdb;Persist Security
-                            ' Info=False" it is "C:\a.mdb". With no such key DataPath stays as it
-                            ' was. If the string cannot be parsed the Catch below shows it, and
+                            ' If the string cannot be parsed the Catch below shows it, and
                             ' DBConnect is then changed in memory but not saved.
-                            Dim csb As New System.Data.Common.DbConnectionStringBuilder()
-                            csb.ConnectionString = rsocn.ConnectionString
-
-                            If csb.ContainsKey("Data Source") Then
-                                My.Settings.DataPath = csb("Data Source").ToString()
-                            End If
+                            SetDataPath(rsocn.ConnectionString)
 
                             My.Settings.Save()
                         End If
@@ -676,6 +668,19 @@ Partial Public Class MDIParentmain
 
         End Try
 
+    End Sub
+
+    ''' <summary>
+    ''' DataPath takes the value of the Data Source key, wherever it stands in the string: for
+    ''' "Provider=P;Data Source=C:\a.mdb;Persist Security Info=False" it is "C:\a.mdb". With no
+    ''' such key DataPath stays as it was; a string that cannot be parsed throws.
+    ''' </summary>
+    Private Sub SetDataPath(ByVal connectionString As String)
+        Dim csb As New System.Data.Common.DbConnectionStringBuilder()
+        csb.ConnectionString = connectionString
+        If csb.ContainsKey("Data Source") Then
+            My.Settings.DataPath = csb("Data Source").ToString()
+        End If
     End Sub
 
     Function WriteLinkConDb(ByVal s As String) As Boolean

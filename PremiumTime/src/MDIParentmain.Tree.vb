@@ -256,16 +256,9 @@ Partial Public Class MDIParentmain
                                 ' every confirmed edit.
                                 If blnNewLink OrElse My.Settings.DBConnect <> ConSQL.ConnectionString Then
                                     My.Settings.DBConnect = ConSQL.ConnectionString
-                                    ' DataPath is the value of the Data Source key, wherever it
-                                    ' stands: "Provider=P;Data Source=C:\db.mdb;X=Y" gives
-                                    ' "C:\db.mdb". With no such key DataPath stays as it was; a
-                                    ' string that cannot be parsed throws and the catch below
+                                    ' A string that cannot be parsed throws and the catch below
                                     ' shows it.
-                                    Dim csb As New System.Data.Common.DbConnectionStringBuilder()
-                                    csb.ConnectionString = ConSQL.ConnectionString
-                                    If csb.ContainsKey("Data Source") Then
-                                        My.Settings.DataPath = csb("Data Source").ToString()
-                                    End If
+                                    SetDataPath(ConSQL.ConnectionString)
                                     My.Settings.Save()
                                 End If
                                 Try
