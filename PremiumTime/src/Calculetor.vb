@@ -21,18 +21,22 @@ Module Calculetor
         End If
     End Sub
     ''' <summary>
-    ''' Windows are dated from TimeEnd; _date is unused. Past AOT2 the whole window counts, and
-    ''' 22:00–02:00 moves AOT1 back a day, giving 240. Otherwise AOT1 to TimeEnd counts: 17:30 to
-    ''' 18:45 adds 75.
+    ''' Windows are dated from TimeEnd; _date is unused. A window crossing midnight, 22:00–02:00,
+    ''' ends the next day for a punch from 02:00 on (23:00 adds 60) and begins the day before for
+    ''' an earlier one (01:00 adds 180). Past AOT2 the whole window counts; otherwise AOT1 to
+    ''' TimeEnd counts: 17:30 to 18:45 adds 75.
     ''' </summary>
     Public Sub CheckOT2(ByRef OT2 As Integer, ByRef CountOT2 As Integer, ByVal TimeEnd As String, ByVal AOT1 As String, ByVal AOT2 As String, ByVal _date As Date)
         Dim _AOT1 As Date = Date.ParseExact(CDate(TimeEnd).ToString("MM/dd/yyyy") & " " & AOT1, "MM/dd/yyyy HH:mm", enUS)
         Dim _AOT2 As Date = Date.ParseExact(CDate(TimeEnd).ToString("MM/dd/yyyy") & " " & AOT2, "MM/dd/yyyy HH:mm", enUS)
         Dim plusdate As Int16 = 0
+        If _AOT1 > _AOT2 Then
+            If TimeEnd < _AOT2 Then _AOT1 = _AOT1.AddDays(-1) Else _AOT2 = _AOT2.AddDays(1)
+        End If
         If TimeEnd > _AOT1 Then
             CountOT2 = CountOT2 + 1
             If TimeEnd > _AOT2 Then
-                If _AOT1.Hour < _AOT2.Hour Then
+                If _AOT1 < _AOT2 Then
                     plusdate = 0
                 Else
                     plusdate = -24

@@ -127,7 +127,7 @@ Public Class pupup_reportofDay
             ' ComboBox2 carries names rather than ids, so the department is looked up by name.
             ' Index 0 ("all") looks up the company by its displayed name instead.
             If ComboBox2.SelectedIndex <> 0 Then
-                Sql += " WHERE DEPARTMENTS.DEPTNAME =?"
+                Sql += " WHERE DEPARTMENTS.DEPTNAME =? AND DEPARTMENTS.COMID =?"
                 filterValue = ComboBox2.Text
             Else
                 Sql += " WHERE COMPANY.COMNAMETH =?"
@@ -135,13 +135,14 @@ Public Class pupup_reportofDay
             End If
             Dim da As New OleDbDataAdapter(Sql, DBConn)
             da.SelectCommand.Parameters.AddWithValue("?", If(filterValue, ""))
+            If ComboBox2.SelectedIndex <> 0 Then da.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(ComboBox1.SelectedValue))
             Dim ds As New DataSet
             da.Fill(ds, "Tdp")
             If ds.Tables(0).Rows.Count <> 0 Then
                 Try
                     If ComboBox2.SelectedIndex <> 0 Then
-                        ' When several departments share a name, the first returned row decides
-                        ' both ids.
+                        ' When several departments of the company share a name, the first
+                        ' returned row decides both ids.
                         comID = ds.Tables(0).Rows(0)("COMID")
                         depID = ds.Tables(0).Rows(0)("DEPTID")
 
@@ -985,16 +986,17 @@ Public Class pupup_reportofDay
 
         Else
             ' Within one month the day difference must be at least 6, so the 1st to the 7th is
-            ' accepted and the 1st to the 6th is rejected.
-            If DateTimePicker2.Value.Month = DateTimePicker1.Value.Month Then
+            ' accepted and the 1st to the 6th is rejected. Months are counted across years.
+            If DateDiff(DateInterval.Month, DateTimePicker1.Value, DateTimePicker2.Value) = 0 Then
                 If DateTimePicker2.Value.Day - DateTimePicker1.Value.Day < 6 Then
                     MsgBox("ช่วงเวลาอย่างน้อย 1 สัปดาห์")
                     Exit Sub
                 End If
-            ElseIf DateTimePicker2.Value.Month > DateTimePicker1.Value.Month Then
-                ' In a later month the end day must be below the start day, so the 15th to the
-                ' 14th of the next month is accepted and the 15th to the 15th is rejected.
-                If DateTimePicker2.Value.Day >= DateTimePicker1.Value.Day Then
+            ElseIf DateDiff(DateInterval.Month, DateTimePicker1.Value, DateTimePicker2.Value) > 0 Then
+                ' In the next month the end day must be below the start day, so the 15th to the
+                ' 14th of the next month is accepted and the 15th to the 15th is rejected; a
+                ' later month is always rejected.
+                If DateDiff(DateInterval.Month, DateTimePicker1.Value, DateTimePicker2.Value) > 1 OrElse DateTimePicker2.Value.Day >= DateTimePicker1.Value.Day Then
                     MsgBox("สามารถกำหมดช่วงได้ไม่เกิน 1 รอบเดือน")
                     Exit Sub
                 End If

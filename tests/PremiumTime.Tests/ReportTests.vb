@@ -74,9 +74,23 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub DepartmentListsItsCompanysEmployees()
+        Employees()
+        TestDb.Exec("INSERT INTO COMPANY (COMID, COMNAMETH) VALUES ('B', 'Branch')")
+        TestDb.Exec("INSERT INTO DEPARTMENTS (DEPTID, DEPTNAME, COMID) VALUES (2, 'Sales', 'OUR'), (3, 'Sales', 'B')")
+        TestDb.Exec("UPDATE USERINFO SET DEFAULTDEPTID = CASE Badgenumber WHEN '1' THEN 2 ELSE 3 END")
+        Dim p As New pupup_reportofDay
+        p.Show()
+        p.ComboBox1.SelectedValue = "B"
+        p.ComboBox2.SelectedItem = "Sales"
+        Assert.Equal({"2:Bob"}, p.CheckedListBox1.Items.Cast(Of String)())
+        p.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub MonthlyAttendanceRefusesBadRanges()
         Employees()
-        For Each r In {({#3/11/2024#, #3/4/2024#, "เวลาเริ่มต้นต้องมากกว่าช่วงเวลาสิ้นสุด"}), ({#3/4/2024#, #3/9/2024#, "ช่วงเวลาอย่างน้อย 1 สัปดาห์"}), ({#3/4/2024#, #4/4/2024#, "สามารถกำหมดช่วงได้ไม่เกิน 1 รอบเดือน"})}
+        For Each r In {({#3/11/2024#, #3/4/2024#, "เวลาเริ่มต้นต้องมากกว่าช่วงเวลาสิ้นสุด"}), ({#3/4/2024#, #3/9/2024#, "ช่วงเวลาอย่างน้อย 1 สัปดาห์"}), ({#3/4/2024#, #4/4/2024#, "สามารถกำหมดช่วงได้ไม่เกิน 1 รอบเดือน"}), ({#3/4/2023#, #3/20/2024#, "สามารถกำหมดช่วงได้ไม่เกิน 1 รอบเดือน"}), ({#12/20/2023#, #1/25/2024#, "สามารถกำหมดช่วงได้ไม่เกิน 1 รอบเดือน"})}
             Dim msgs As New List(Of String)
             Assert.Equal("", RunReport("A5", r(0), r(1), msgs))
             Assert.Contains(CStr(r(2)), msgs.Single())
@@ -138,6 +152,14 @@ Public Class ReportTests
         LV.CheckINTime1 = "20:00" : LV.CheckINTime2 = "02:00"
         LV.CheckOUTTime1 = "04:00" : LV.CheckOUTTime2 = "10:00"
         Assert.Equal({"22:10", "06:05", "07:55", "00:05", ""}, Calc("", #3/4/2024 6:30:00 AM#, #3/4/2024 10:10:00 PM#, #3/5/2024 6:05:00 AM#).Take(5))
+        ' Overtime after work from 22:00 to 02:00: one hour to 23:00, three to 01:00 the next day.
+        DayTable("1")
+        LV.StartTime = "14:00" : LV.EndTime = "22:00"
+        LV.CheckINTime1 = "12:00" : LV.CheckINTime2 = "16:00"
+        LV.CheckOUTTime1 = "21:00" : LV.CheckOUTTime2 = "03:00"
+        LV.AOT1 = "22:00" : LV.AOT2 = "02:00"
+        Assert.Equal("01:00", Calc("", #3/4/2024 2:00:00 PM#, #3/4/2024 11:00:00 PM#)(6))
+        Assert.Equal("03:00", Calc("", #3/4/2024 2:00:00 PM#, #3/5/2024 1:00:00 AM#)(6))
     End Sub
 
     <Fact>
