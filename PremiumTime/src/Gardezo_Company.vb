@@ -184,9 +184,9 @@ Public Class Gardezo_Company
                         MyID = listAuthors.Items(i).SubItems(1).Text
                         Exit For
                     Next
-                    ' A company whose COMID is "OUR" is never deleted here. The warning m409 is
-                    ' shown instead.
-                    If MyID = "OUR" Then
+                    ' A company whose COMID is "OUR" is never deleted here, whether it is selected
+                    ' or loaded in txtCOMID. The warning m409 is shown instead.
+                    If MyID = "OUR" Or txtCOMID.Text.Trim() = "OUR" Then
                         MsgBox(m409, MsgBoxStyle.Exclamation)
                         Exit Sub
                     End If

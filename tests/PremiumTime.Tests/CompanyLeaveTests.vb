@@ -67,6 +67,10 @@ Public Class CompanyLeaveTests
             ' Refused: the main company, and a company that still has departments.
             PickCompany(f, "Our Company")
             f.btdelete.PerformClick()
+            ' Still refused with no item selected any more and no department left.
+            TestDb.Exec("DELETE FROM DEPARTMENTS WHERE COMID='OUR'")
+            f.listAuthors.SelectedItems.Clear()
+            f.btdelete.PerformClick()
             TestDb.Exec("INSERT INTO DEPARTMENTS(DEPTNAME,COMID) VALUES('Sales',?)", sID)
             PickCompany(f, "Acme")
             f.btdelete.PerformClick()
