@@ -268,11 +268,13 @@ Partial Public Class Gardezo_exporttxt
                 Next
                 thisWriter.Close()
             Catch ex As Exception
+                Throw
             End Try
         Catch ex As Exception
+            Throw
         End Try
-        ' Notepad opens after the write even if building or writing the file failed, because those
-        ' errors are caught above without any message.
+        ' A failure to build or write the file is passed on to the caller, so Notepad opens only
+        ' after a written file.
         If CheckBox1.Checked Then
             If RadioButton1.Checked Then
                 Try

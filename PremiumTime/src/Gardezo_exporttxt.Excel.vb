@@ -165,6 +165,7 @@ Partial Public Class Gardezo_exporttxt
 
         Catch ex As Exception
             'excel ถูกยกเลิก
+            Throw
         Finally
             releaseObject(objExcel)
             releaseObject(oBook)

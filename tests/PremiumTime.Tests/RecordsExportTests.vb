@@ -128,6 +128,10 @@ Public Class RecordsExportTests
             Assert.Equal(11, lines.Length)
             Assert.Equal(String.Join(T, g.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText)), lines(0))
             Assert.StartsWith(String.Join(T, "00001", "E1", "Ann", "Our Company", "04/03/2024 08:01", ""), lines(1))
+            ' A file that can't be written is not reported as exported, as text or as Excel.
+            For Each excel In {False, True}
+                Assert.DoesNotContain(Export(f, Path.Combine(dir, "no such folder", "rec.out"), Sub(x) x.RadioButton2.Checked = excel), Function(m) m.Contains(mdtext.txtSuccess & " : "))
+            Next
         Finally
             Thread.CurrentThread.CurrentCulture = culture
             S.strex = old
