@@ -252,7 +252,7 @@ Module callGseries8
     '//            strTimeInfos  |Record the time groups information,
     '//            which pass back to the pointer
     '// return true success, false fail
-    Public Declare Ansi Function GetPassTime Lib "Data\\RIMSDAPI.dll" (ByVal dn As Integer, ByRef strTimeInfos As Integer) As Boolean
+    Public Declare Ansi Function GetPassTime Lib "Data\\RIMSDAPI.dll" (ByVal dn As Integer, ByRef strTimeInfos As String) As Boolean
 
     '// 3D Time Groups
     '// To set the time groups information of the device

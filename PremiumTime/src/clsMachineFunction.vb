@@ -24,7 +24,7 @@ Public Class clsMachineFunction
             ' False and the device is not re-enabled.
             j = FK_EnableDevice(iIdx, 0)
             If j <> 1 Then Exit Function
-            If FK_PowerOffDevice(sMachine) = 1 Then PoweroffDeviceG6 = True
+            If FK_PowerOffDevice(iIdx) = 1 Then PoweroffDeviceG6 = True
 
             ' Re-enabling runs whether or not the power-off succeeded.
             Try
@@ -52,7 +52,7 @@ Public Class clsMachineFunction
             j = FK_EnableDevice(iIdx, 0)
             If j <> 1 Then Exit Function
 
-            If FK_PowerOffDevice(sMachine) = 1 Then RestartDeviceG6 = True
+            If FK_PowerOffDevice(iIdx) = 1 Then RestartDeviceG6 = True
             Try
                 FK_EnableDevice(iIdx, 1)
             Catch ex As Exception

@@ -42,8 +42,8 @@ Partial Public Class frm_realtime
 
     ''' <summary>
     ''' Each download runs on its own background thread so the form stays responsive. IsBackground
-    ''' lets the process exit without waiting for it. Every click starts a new thread and overwrites
-    ''' newThread.
+    ''' lets the process exit without waiting for it. A click while a download still runs does
+    ''' nothing.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
