@@ -987,16 +987,17 @@ Public Class pupup_reportofDay
         Else
             ' Within one month the day difference must be at least 6, so the 1st to the 7th is
             ' accepted and the 1st to the 6th is rejected. Months are counted across years.
-            If DateDiff(DateInterval.Month, DateTimePicker1.Value, DateTimePicker2.Value) = 0 Then
+            Dim months As Long = DateDiff(DateInterval.Month, DateTimePicker1.Value, DateTimePicker2.Value)
+            If months = 0 Then
                 If DateTimePicker2.Value.Day - DateTimePicker1.Value.Day < 6 Then
                     MsgBox("ช่วงเวลาอย่างน้อย 1 สัปดาห์")
                     Exit Sub
                 End If
-            ElseIf DateDiff(DateInterval.Month, DateTimePicker1.Value, DateTimePicker2.Value) > 0 Then
+            ElseIf months > 0 Then
                 ' In the next month the end day must be below the start day, so the 15th to the
                 ' 14th of the next month is accepted and the 15th to the 15th is rejected; a
                 ' later month is always rejected.
-                If DateDiff(DateInterval.Month, DateTimePicker1.Value, DateTimePicker2.Value) > 1 OrElse DateTimePicker2.Value.Day >= DateTimePicker1.Value.Day Then
+                If months > 1 OrElse DateTimePicker2.Value.Day >= DateTimePicker1.Value.Day Then
                     MsgBox("สามารถกำหมดช่วงได้ไม่เกิน 1 รอบเดือน")
                     Exit Sub
                 End If
