@@ -99,9 +99,8 @@ Module Calculetor
                 If sMode = "OUT" Then
                     dteTmp = Date.ParseExact(strFromDate, "MM/dd/yyyy HH:mm", enUS)
                     dteTmp2 = dteTmp.AddHours(plusdate)
-                    ' plusdate is still 0, so dteTmp2 equals dteTmp; an OUT window starting before
-                    ' 20:00 has its end pushed 24 hours later.
-                    If dteTmp2.Hour < 20 Then
+                    ' An OUT window whose end is before its start ends on the next day.
+                    If Date.ParseExact(strToDate, "MM/dd/yyyy HH:mm", enUS) < dteTmp2 Then
                         plusdate = 24
                     End If
                 End If
@@ -157,7 +156,8 @@ Module Calculetor
         End If
 
         'OUT
-        Dim rowsOut As DataRow() = dtTime.Select("CHECKTIME >= #" & TimeCheckOut & "#", "CHECKTIME")
+        Dim rowsOut As DataRow() = dtTime.Select(" Badgenumber = '" & Badgenumber & _
+                                                 "' AND CHECKTIME >= #" & TimeCheckOut & "#", "CHECKTIME")
         If rowsOut Is Nothing OrElse rowsOut.Length = 0 Then
             TimeOut = ""
         Else

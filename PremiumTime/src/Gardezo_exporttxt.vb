@@ -269,7 +269,7 @@ Partial Public Class Gardezo_exporttxt
 
                 'Export header
                 For i = 0 To dtexport.Columns.Count - 2
-                    sw.Write(dtexport.Columns(i).ColumnName)
+                    sw.Write(dtexport.Columns(i).ColumnName & vbTab & Space(spacefiled))
                 Next
                 ' A table with no columns makes this index -1, which throws. The Catch below then
                 ' reports the exception in a message box.
@@ -279,10 +279,10 @@ Partial Public Class Gardezo_exporttxt
             End If
             For Each dr As DataRow In dtexport.Rows
                 Dim arrr As Object() = dr.ItemArray
-                ' Values in a row are concatenated with no separator. A DBNull value writes as an
-                ' empty string.
+                ' Values in a row are separated by a tab and spacefiled spaces. A DBNull value
+                ' writes as an empty string.
                 For i As Integer = 0 To arrr.Length - 2
-                    sw.Write(arrr(i).ToString)
+                    sw.Write(arrr(i).ToString & vbTab & Space(spacefiled))
                 Next
                 ' A table with no columns throws here too. A table with columns but no rows writes
                 ' only the header.

@@ -398,7 +398,7 @@ Partial Public Class frm_ExportText
                                 If Date.Parse(MyStrdateBD, dayFirst) <= mydate And mydate <= Date.Parse(MyStrdateKT, dayFirst) Then
                                     ' The panel is shown and the buttons disabled once per
                                     ' matching row. They are only restored after every checked
-                                    ' employee has been processed.
+                                    ' employee has been processed, or after an error.
                                     SetPanelvisible(True, Panel2)
                                     SetButtonEnable(False, btsearh)
                                     SetButtonEnable(False, ToolStripButton10)
@@ -469,8 +469,11 @@ Partial Public Class frm_ExportText
         Catch ex As Exception
 
         End Try
+        ' Runs after a swallowed error too, so the buttons come back unless the thread was aborted.
         Try
-
+            SetPanelvisible(False, Panel2)
+            SetButtonEnable(True, btsearh)
+            SetButtonEnable(True, ToolStripButton10)
         Catch ex As Exception
 
         End Try

@@ -135,7 +135,7 @@ Public Class gardezo_addpassingdoorPopup
                     sql = "INSERT INTO ACTimeZones([TimeZoneID],[Name],[SunStart],[SunEnd],[MonStart],[MonEnd]"
                     sql += " ,[TuesStart],[TuesEnd],[WedStart],[WedEnd],[ThursStart],[ThursEnd],[FriStart],[FriEnd],[SatStart],[SatEnd])Values("
                     ' With no item selected, SelectedItem is Nothing and the exception ends the
-                    ' insert silently with the dialog still open.
+                    ' insert with its message, the dialog still open.
                     sql += "" & CInt(ComboBox1.SelectedItem.ToString) & " ,"
                     ' OleDb binds "?" by position, not by name. This is the only placeholder, so
                     ' the single parameter added below fills it.
@@ -162,12 +162,13 @@ Public Class gardezo_addpassingdoorPopup
 
                     cmd = New OleDbCommand(sql, clsConn.DBConn)
                     cmd.Parameters.AddWithValue("@Name", TextBox1.Text)
-                    ' The message and Close run only when the command succeeds. Any failure is
-                    ' swallowed and the dialog stays open.
+                    ' The message and Close run only when the command succeeds. A failure shows
+                    ' its message and the dialog stays open.
                     cmd.ExecuteNonQuery()
                     MsgBox(mdtext.txtOperationTH, MsgBoxStyle.OkOnly, HeaderMsg)
                     Me.Close()
                 Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.OkOnly, HeaderMsg)
                 End Try
 
             Case 1
@@ -204,6 +205,7 @@ Public Class gardezo_addpassingdoorPopup
                     Me.Close()
 
                 Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.OkOnly, HeaderMsg)
                 End Try
         End Select
 

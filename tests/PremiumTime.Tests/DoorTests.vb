@@ -38,12 +38,18 @@ Public Class DoorTests
                                         If p.ComboBox1.Enabled Then p.ComboBox1.SelectedItem = "3"
                                         p.TextBox1.Text = If(p.ComboBox1.Enabled, "Office", "Gate")
                                         p.DateTimePicker13.Value = Today.AddHours(8)
-                                        p.BeginInvoke(Sub() p.Button1.PerformClick())
+                                        p.BeginInvoke(Sub()
+                                                          p.Button1.PerformClick()
+                                                          If p.Visible Then p.Close()
+                                                      End Sub)
                                     End Sub)
             f.btadd.PerformClick()
             Assert.Equal("3", f.T1.Item(0, 0).Value)
             Assert.Equal("08:00-23:59", f.T1.Item(8, 0).Value)
             f.btedit.PerformClick()
+            ' A second zone 3 is refused with the database's message.
+            f.btadd.PerformClick()
+            Assert.Contains("TimeZoneID", d.Texts.Last())
         End Using
         Assert.Equal("Gate", TestDb.Scalar("SELECT Name FROM ACTimeZones WHERE TimeZoneID=3"))
         Using d = DialogAnswer.Always(DialogResult.OK)

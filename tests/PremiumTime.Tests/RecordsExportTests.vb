@@ -132,6 +132,14 @@ Public Class RecordsExportTests
             For Each excel In {False, True}
                 Assert.DoesNotContain(Export(f, Path.Combine(dir, "no such folder", "rec.out"), Sub(x) x.RadioButton2.Checked = excel), Function(m) m.Contains(mdtext.txtSuccess & " : "))
             Next
+            ' The plain table writer separates its fields.
+            Dim table As New DataTable
+            table.Columns.Add("Badgenumber") : table.Columns.Add("Name")
+            table.Rows.Add("1", "Ann")
+            Using d = DialogAnswer.Always(DialogResult.OK)
+                Call New Gardezo_exporttxt().exporttextfile(table, Path.Combine(dir, "plain.txt"))
+            End Using
+            Assert.Equal({"Badgenumber" & T & "Name", "1" & T & "Ann"}, File.ReadAllLines(Path.Combine(dir, "plain.txt")))
         Finally
             Thread.CurrentThread.CurrentCulture = culture
             S.strex = old

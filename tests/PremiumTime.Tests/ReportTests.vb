@@ -163,6 +163,27 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub PunchLookupsKeepToTheBadgeAndTheWindow()
+        Employees()
+        For Each p In {"1 3/4/2024 17:05", "2 3/4/2024 18:30", "1 3/5/2024 1:00", "1 3/5/2024 8:00"}
+            TestDb.Exec("INSERT INTO CHECKINOUT (Badgenumber, CHECKTIME, SN) VALUES (?, ?, 'U')", p.Split(" "c)(0), Date.Parse(p.Substring(2), Globalization.CultureInfo.InvariantCulture))
+        Next
+        Dim w As New DataTable
+        w.Columns.Add("S") : w.Columns.Add("E")
+        ' A day window ends that day; one whose end is before its start ends the next day.
+        w.Rows.Add("16:00", "20:00")
+        Assert.Equal("17:05", Calculetor.GetTimeIN_OUT(w, "S", "E", #3/4/2024#, "1", "OUT"))
+        w.Rows(0).ItemArray = {"22:00", "02:00"}
+        Assert.Equal("01:00", Calculetor.GetTimeIN_OUT(w, "S", "E", #3/4/2024#, "1", "OUT"))
+        Dim punches As New DataTable
+        punches.Columns.Add("Badgenumber") : punches.Columns.Add("CHECKTIME", GetType(Date))
+        punches.Rows.Add("1", #3/4/2024 8:00:00 AM#) : punches.Rows.Add("1", #3/4/2024 5:05:00 PM#) : punches.Rows.Add("2", #3/4/2024 6:30:00 PM#)
+        Dim tIn = "", tOut = ""
+        Calculetor.CheckTimeINOUT("03/04/2024 06:00", "03/04/2024 16:00", punches, "1", tIn, tOut)
+        Assert.Equal({"08:00", "17:05"}, {tIn, tOut})
+    End Sub
+
+    <Fact>
     Public Sub WorkTimeOfTwoEmployeesOverTwoDays()
         Employees()
         Dim T = Function(h As Integer, m As Integer) New Date(1899, 12, 30, h, m, 0)
